@@ -1,0 +1,729 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DSDeklaracijaEPD"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class DSDeklaracijaEPD
+    Inherits Global.System.Data.DataSet
+    
+    Private tableDeklaracija As DeklaracijaDataTable
+    
+    Private tableDeklaracijaNaimenovanje As DeklaracijaNaimenovanjeDataTable
+    
+    Private tableDeklaracijaObracun As DeklaracijaObracunDataTable
+    
+    Private tableNaimPrilozeneIsprave As NaimPrilozeneIspraveDataTable
+    
+    Private tableSpecifikacijaVozila As SpecifikacijaVozilaDataTable
+    
+    Private tableSpecifikacijaIsprava As SpecifikacijaIspravaDataTable
+    
+    Private tableNAPPoruka As NAPPorukaDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("Deklaracija")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaDataTable(ds.Tables("Deklaracija")))
+            End If
+            If (Not (ds.Tables("DeklaracijaNaimenovanje")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaNaimenovanjeDataTable(ds.Tables("DeklaracijaNaimenovanje")))
+            End If
+            If (Not (ds.Tables("DeklaracijaObracun")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaObracunDataTable(ds.Tables("DeklaracijaObracun")))
+            End If
+            If (Not (ds.Tables("NaimPrilozeneIsprave")) Is Nothing) Then
+                MyBase.Tables.Add(New NaimPrilozeneIspraveDataTable(ds.Tables("NaimPrilozeneIsprave")))
+            End If
+            If (Not (ds.Tables("SpecifikacijaVozila")) Is Nothing) Then
+                MyBase.Tables.Add(New SpecifikacijaVozilaDataTable(ds.Tables("SpecifikacijaVozila")))
+            End If
+            If (Not (ds.Tables("SpecifikacijaIsprava")) Is Nothing) Then
+                MyBase.Tables.Add(New SpecifikacijaIspravaDataTable(ds.Tables("SpecifikacijaIsprava")))
+            End If
+            If (Not (ds.Tables("NAPPoruka")) Is Nothing) Then
+                MyBase.Tables.Add(New NAPPorukaDataTable(ds.Tables("NAPPoruka")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Deklaracija() As DeklaracijaDataTable
+        Get
+            Return Me.tableDeklaracija
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DeklaracijaNaimenovanje() As DeklaracijaNaimenovanjeDataTable
+        Get
+            Return Me.tableDeklaracijaNaimenovanje
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DeklaracijaObracun() As DeklaracijaObracunDataTable
+        Get
+            Return Me.tableDeklaracijaObracun
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property NaimPrilozeneIsprave() As NaimPrilozeneIspraveDataTable
+        Get
+            Return Me.tableNaimPrilozeneIsprave
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property SpecifikacijaVozila() As SpecifikacijaVozilaDataTable
+        Get
+            Return Me.tableSpecifikacijaVozila
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property SpecifikacijaIsprava() As SpecifikacijaIspravaDataTable
+        Get
+            Return Me.tableSpecifikacijaIsprava
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property NAPPoruka() As NAPPorukaDataTable
+        Get
+            Return Me.tableNAPPoruka
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DSDeklaracijaEPD = CType(MyBase.Clone,DSDeklaracijaEPD)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("Deklaracija")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaDataTable(ds.Tables("Deklaracija")))
+            End If
+            If (Not (ds.Tables("DeklaracijaNaimenovanje")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaNaimenovanjeDataTable(ds.Tables("DeklaracijaNaimenovanje")))
+            End If
+            If (Not (ds.Tables("DeklaracijaObracun")) Is Nothing) Then
+                MyBase.Tables.Add(New DeklaracijaObracunDataTable(ds.Tables("DeklaracijaObracun")))
+            End If
+            If (Not (ds.Tables("NaimPrilozeneIsprave")) Is Nothing) Then
+                MyBase.Tables.Add(New NaimPrilozeneIspraveDataTable(ds.Tables("NaimPrilozeneIsprave")))
+            End If
+            If (Not (ds.Tables("SpecifikacijaVozila")) Is Nothing) Then
+                MyBase.Tables.Add(New SpecifikacijaVozilaDataTable(ds.Tables("SpecifikacijaVozila")))
+            End If
+            If (Not (ds.Tables("SpecifikacijaIsprava")) Is Nothing) Then
+                MyBase.Tables.Add(New SpecifikacijaIspravaDataTable(ds.Tables("SpecifikacijaIsprava")))
+            End If
+            If (Not (ds.Tables("NAPPoruka")) Is Nothing) Then
+                MyBase.Tables.Add(New NAPPorukaDataTable(ds.Tables("NAPPoruka")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableDeklaracija = CType(MyBase.Tables("Deklaracija"),DeklaracijaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDeklaracija) Is Nothing) Then
+                Me.tableDeklaracija.InitVars
+            End If
+        End If
+        Me.tableDeklaracijaNaimenovanje = CType(MyBase.Tables("DeklaracijaNaimenovanje"),DeklaracijaNaimenovanjeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDeklaracijaNaimenovanje) Is Nothing) Then
+                Me.tableDeklaracijaNaimenovanje.InitVars
+            End If
+        End If
+        Me.tableDeklaracijaObracun = CType(MyBase.Tables("DeklaracijaObracun"),DeklaracijaObracunDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDeklaracijaObracun) Is Nothing) Then
+                Me.tableDeklaracijaObracun.InitVars
+            End If
+        End If
+        Me.tableNaimPrilozeneIsprave = CType(MyBase.Tables("NaimPrilozeneIsprave"),NaimPrilozeneIspraveDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableNaimPrilozeneIsprave) Is Nothing) Then
+                Me.tableNaimPrilozeneIsprave.InitVars
+            End If
+        End If
+        Me.tableSpecifikacijaVozila = CType(MyBase.Tables("SpecifikacijaVozila"),SpecifikacijaVozilaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSpecifikacijaVozila) Is Nothing) Then
+                Me.tableSpecifikacijaVozila.InitVars
+            End If
+        End If
+        Me.tableSpecifikacijaIsprava = CType(MyBase.Tables("SpecifikacijaIsprava"),SpecifikacijaIspravaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSpecifikacijaIsprava) Is Nothing) Then
+                Me.tableSpecifikacijaIsprava.InitVars
+            End If
+        End If
+        Me.tableNAPPoruka = CType(MyBase.Tables("NAPPoruka"),NAPPorukaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableNAPPoruka) Is Nothing) Then
+                Me.tableNAPPoruka.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DSDeklaracijaEPD"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DSDeklaracijaEPD.xsd"
+        Me.Locale = New Global.System.Globalization.CultureInfo("en-US")
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableDeklaracija = New DeklaracijaDataTable()
+        MyBase.Tables.Add(Me.tableDeklaracija)
+        Me.tableDeklaracijaNaimenovanje = New DeklaracijaNaimenovanjeDataTable()
+        MyBase.Tables.Add(Me.tableDeklaracijaNaimenovanje)
+        Me.tableDeklaracijaObracun = New DeklaracijaObracunDataTable()
+        MyBase.Tables.Add(Me.tableDeklaracijaObracun)
+        Me.tableNaimPrilozeneIsprave = New NaimPrilozeneIspraveDataTable()
+        MyBase.Tables.Add(Me.tableNaimPrilozeneIsprave)
+        Me.tableSpecifikacijaVozila = New SpecifikacijaVozilaDataTable()
+        MyBase.Tables.Add(Me.tableSpecifikacijaVozila)
+        Me.tableSpecifikacijaIsprava = New SpecifikacijaIspravaDataTable()
+        MyBase.Tables.Add(Me.tableSpecifikacijaIsprava)
+        Me.tableNAPPoruka = New NAPPorukaDataTable()
+        MyBase.Tables.Add(Me.tableNAPPoruka)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeDeklaracija() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeDeklaracijaNaimenovanje() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeDeklaracijaObracun() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeNaimPrilozeneIsprave() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeSpecifikacijaVozila() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeSpecifikacijaIsprava() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeNAPPoruka() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DSDeklaracijaEPD = New DSDeklaracijaEPD()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class DeklaracijaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DeklaracijaRow)
+        
+        Private columnBrojDokumenta As Global.System.Data.DataColumn
+        
+        Private columnBrojOriginalDokumenta As Global.System.Data.DataColumn
+        
+        Private columnOrgJedID As Global.System.Data.DataColumn
+        
+        Private columnKorisnikID As Global.System.Data.DataColumn
+        
+        Private columnTipDokumenta As Global.System.Data.DataColumn
+        
+        Private columnEPDStatus As Global.System.Data.DataColumn
+        
+        Private columnEPDUpdate As Global.System.Data.DataColumn
+        
+        Private columnVrstaDokumentaID As Global.System.Data.DataColumn
+        
+        Private columnDatum As Global.System.Data.DataColumn
+        
+        Private columnDatum2 As Global.System.Data.DataColumn
+        
+        Private columnPozicija As Global.System.Data.DataColumn
+        
+        Private columnOpis As Global.System.Data.DataColumn
+        
+        Private columnPostupak As Global.System.Data.DataColumn
+        
+        Private columnSpecifikacijaVozila As Global.System.Data.DataColumn
+        
+        Private columnSpisakPosiljke As Global.System.Data.DataColumn
+        
+        Private columnRUB1P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB1P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB1P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB1P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB2P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB2P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB2P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB2P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB2P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB3P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB3P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB4P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB5P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB6P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB7P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB7P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB8P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB8P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB8P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB8P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB8P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB9P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB10P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB10P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB11P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB12P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB13P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB14P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB14P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB14P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB14P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB14P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB14PP As Global.System.Data.DataColumn
+        
+        Private columnRUB15P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB15P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB15P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB16P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB16P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB17P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB17P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB17P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB18P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB18P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB18P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB19P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB20P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB20P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB20P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB21P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB21P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB21P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB22P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB22P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB23P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB24P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB24P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB25P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB26P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB27P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB28P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB28P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB29P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB30P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB48P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB48P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB48P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB48P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB48P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB49P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB49P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB49P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB49P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB50P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB50P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB50P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB50P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB50P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P5 As Global.System.Data.DataColumn
+        
+        Private columnRUB51P6 As Global.System.Data.DataColumn
+        
+        Private columnRUB52P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB52P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB52P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB52P4 As Global.System.Data.DataColumn
+        
+        Private columnRUB53P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB54P1 As Global.System.Data.DataColumn
+        
+        Private columnRUB54P2 As Global.System.Data.DataColumn
+        
+        Private columnRUB54P3 As Global.System.Data.DataColumn
+        
+        Private columnRUB54P4 As Global.System.Data.DataColumn
+        
+        Private columnRUBAP1 As Global.System.Data.DataColumn
+        
+        Private columnRUBAP2 As Global.System.Data.DataColumn
+        
+        Private columnRUBAP3 As Global.System.Data.DataColumn
+        
+        Private columnRUBCP1 As Global.System.Data.DataColumn
+        
+        Private columnRUBCP2 As Global.System.Data.DataColumn
+        
+        Private columnRUBCP3 As Global.System.Data.DataColumn
+        
+        Private columnRUBDJP1 As Global.System.Data.DataColumn
+        
+        Private columnRUBDJP2 As Global.System.Data.DataColumn
+        
+        Private columnRUBDJP3 As Global.System.Data.DataColumn
+        
+        Private columnRUBDJP4 As Global.System.Data.DataColumn
+        
+        Private columnRUBDJP5 As Global.System.Data.DataColumn
+        
+        Private columnRUBBP1 As Global.System.Data.DataColumn
+        
+        Private columnPosaoVrstaID As Global.System.Data.DataColumn
+        
+        Private columnNacinPlacanja As Global.System.Data.DataColumn
+        
+        Private columnScenarioID As Global.System.Data.DataColumn
+        
+        Private columnPackageID As Global.System.Data.DataColumn
+        
+        Private columnOrganizationID As Global.System.Data.DataColumn
+        
+        Private columnNAP As Global.System.Data.DataColumn
+        
+        Private columnNAPStatus As Global.System.Data.DataColumn
+        
+        Private columnEPDVerzija As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event DeklaracijaRowChanging As DeklaracijaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event DeklaracijaRowChanged As DeklaracijaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event DeklaracijaRowDeleting As DeklaracijaRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event DeklaracijaRowDeleted As DeklaracijaRowChangeEventHandler
+        
+    End Class
+    
+End Class

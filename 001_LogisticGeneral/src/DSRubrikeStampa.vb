@@ -1,0 +1,3 @@
+Partial Class DSRubrikeStampa
+
+End Class
