@@ -1,0 +1,35 @@
+''' <summary>
+''' Delivery of declarations that came from KC. A declaration is from KC when its KCDatum is set;
+''' KCStatus then says whether it was delivered (1) or not (0).
+''' </summary>
+Public Class clsKCData
+
+    ''' <summary>True when the declaration is saved and has a KCDatum.</summary>
+    Public Function ProveriDeklaracijuZaKC(ByVal brojDokumenta As String) As Boolean
+        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta AND KCDatum IS NOT NULL", cn)
+            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDokumenta)
+            Return CInt(cmd.ExecuteScalar()) > 0
+        End Using
+    End Function
+
+    Public Sub KCDostavljen(ByVal brojDokumenta As String)
+        UpisiKCStatus(brojDokumenta, 1)
+    End Sub
+
+    Public Sub KCNijeDostavljen(ByVal brojDokumenta As String)
+        UpisiKCStatus(brojDokumenta, 0)
+    End Sub
+
+    Private Shared Sub UpisiKCStatus(ByVal brojDokumenta As String, ByVal KCStatus As Integer)
+        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET KCStatus = @KCStatus WHERE BrojDokumenta = @BrojDokumenta", cn)
+            cmd.Parameters.AddWithValue("@KCStatus", KCStatus)
+            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDokumenta)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class
