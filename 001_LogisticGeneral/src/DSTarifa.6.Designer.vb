@@ -13,7 +13,6 @@ Partial Public Class DSTarifa
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub vCarinskaTarifaRowChangeEventHandler(ByVal sender As Object, ByVal e As vCarinskaTarifaRowChangeEvent)
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Partial Public Class OdeljakGlavaRowChangeEvent
         Inherits Global.System.EventArgs
         
