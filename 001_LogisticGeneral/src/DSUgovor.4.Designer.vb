@@ -15,9 +15,9 @@ Partial Public Class DSUgovor
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Function AddUgovorRow(ByVal RokUsluga As Integer, ByVal RokCarina As Integer, ByVal StatusID As Byte, ByVal RokFinansiranja As Integer, ByVal IznosFinansiranja As Decimal, ByVal NacinPlacanjaID As String, ByVal NacinPlacanjaNaziv As String, ByVal DepSredstva As Boolean, ByVal RBAneks As Integer, ByVal DatumVazenja As Date, ByVal AneksUgovoraID As Long, ByVal OrgJedID As String, ByVal OrgJedNaziv As String, ByVal Granicni As String, ByVal DelvBr As String, ByVal KomintentAdresa As String, ByVal KomintentMesto As String, ByVal UgovorID As Long, ByVal BrojUgovora As String, ByVal PIB As String, ByVal KomintentNaziv As String, ByVal TipUgovoraID As Integer, ByVal TipNaziv As String, ByVal DatumPotpisivanja As Date) As UgovorRow
+        Public Overloads Function AddUgovorRow(ByVal UgovorID As Long, ByVal BrojUgovora As String, ByVal PIB As String, ByVal KomintentNaziv As String, ByVal TipUgovoraID As Integer, ByVal TipNaziv As String, ByVal DatumPotpisivanja As Date, ByVal RokUsluga As Integer, ByVal RokCarina As Integer, ByVal StatusID As Byte, ByVal RokFinansiranja As Integer, ByVal IznosFinansiranja As Decimal, ByVal NacinPlacanjaID As String, ByVal NacinPlacanjaNaziv As String, ByVal DepSredstva As Boolean, ByVal RBAneks As Integer, ByVal DatumVazenja As Date, ByVal AneksUgovoraID As Long, ByVal OrgJedID As String, ByVal OrgJedNaziv As String, ByVal Granicni As String, ByVal DelvBr As String, ByVal KomintentAdresa As String, ByVal KomintentMesto As String) As UgovorRow
             Dim rowUgovorRow As UgovorRow = CType(Me.NewRow,UgovorRow)
-            Dim columnValuesArray() As Object = New Object() {RokUsluga, RokCarina, StatusID, RokFinansiranja, IznosFinansiranja, NacinPlacanjaID, NacinPlacanjaNaziv, DepSredstva, RBAneks, DatumVazenja, AneksUgovoraID, OrgJedID, OrgJedNaziv, Granicni, DelvBr, KomintentAdresa, KomintentMesto, UgovorID, BrojUgovora, PIB, KomintentNaziv, TipUgovoraID, TipNaziv, DatumPotpisivanja}
+            Dim columnValuesArray() As Object = New Object() {UgovorID, BrojUgovora, PIB, KomintentNaziv, TipUgovoraID, TipNaziv, DatumPotpisivanja, RokUsluga, RokCarina, StatusID, RokFinansiranja, IznosFinansiranja, NacinPlacanjaID, NacinPlacanjaNaziv, DepSredstva, RBAneks, DatumVazenja, AneksUgovoraID, OrgJedID, OrgJedNaziv, Granicni, DelvBr, KomintentAdresa, KomintentMesto}
             rowUgovorRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowUgovorRow)
             Return rowUgovorRow
@@ -40,6 +40,13 @@ Partial Public Class DSUgovor
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnUgovorID = MyBase.Columns("UgovorID")
+            Me.columnBrojUgovora = MyBase.Columns("BrojUgovora")
+            Me.columnPIB = MyBase.Columns("PIB")
+            Me.columnKomintentNaziv = MyBase.Columns("KomintentNaziv")
+            Me.columnTipUgovoraID = MyBase.Columns("TipUgovoraID")
+            Me.columnTipNaziv = MyBase.Columns("TipNaziv")
+            Me.columnDatumPotpisivanja = MyBase.Columns("DatumPotpisivanja")
             Me.columnRokUsluga = MyBase.Columns("RokUsluga")
             Me.columnRokCarina = MyBase.Columns("RokCarina")
             Me.columnStatusID = MyBase.Columns("StatusID")
@@ -57,18 +64,25 @@ Partial Public Class DSUgovor
             Me.columnDelvBr = MyBase.Columns("DelvBr")
             Me.columnKomintentAdresa = MyBase.Columns("KomintentAdresa")
             Me.columnKomintentMesto = MyBase.Columns("KomintentMesto")
-            Me.columnUgovorID = MyBase.Columns("UgovorID")
-            Me.columnBrojUgovora = MyBase.Columns("BrojUgovora")
-            Me.columnPIB = MyBase.Columns("PIB")
-            Me.columnKomintentNaziv = MyBase.Columns("KomintentNaziv")
-            Me.columnTipUgovoraID = MyBase.Columns("TipUgovoraID")
-            Me.columnTipNaziv = MyBase.Columns("TipNaziv")
-            Me.columnDatumPotpisivanja = MyBase.Columns("DatumPotpisivanja")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnUgovorID = New Global.System.Data.DataColumn("UgovorID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUgovorID)
+            Me.columnBrojUgovora = New Global.System.Data.DataColumn("BrojUgovora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBrojUgovora)
+            Me.columnPIB = New Global.System.Data.DataColumn("PIB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPIB)
+            Me.columnKomintentNaziv = New Global.System.Data.DataColumn("KomintentNaziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomintentNaziv)
+            Me.columnTipUgovoraID = New Global.System.Data.DataColumn("TipUgovoraID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipUgovoraID)
+            Me.columnTipNaziv = New Global.System.Data.DataColumn("TipNaziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipNaziv)
+            Me.columnDatumPotpisivanja = New Global.System.Data.DataColumn("DatumPotpisivanja", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatumPotpisivanja)
             Me.columnRokUsluga = New Global.System.Data.DataColumn("RokUsluga", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRokUsluga)
             Me.columnRokCarina = New Global.System.Data.DataColumn("RokCarina", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -103,20 +117,6 @@ Partial Public Class DSUgovor
             MyBase.Columns.Add(Me.columnKomintentAdresa)
             Me.columnKomintentMesto = New Global.System.Data.DataColumn("KomintentMesto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKomintentMesto)
-            Me.columnUgovorID = New Global.System.Data.DataColumn("UgovorID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUgovorID)
-            Me.columnBrojUgovora = New Global.System.Data.DataColumn("BrojUgovora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBrojUgovora)
-            Me.columnPIB = New Global.System.Data.DataColumn("PIB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPIB)
-            Me.columnKomintentNaziv = New Global.System.Data.DataColumn("KomintentNaziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKomintentNaziv)
-            Me.columnTipUgovoraID = New Global.System.Data.DataColumn("TipUgovoraID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipUgovoraID)
-            Me.columnTipNaziv = New Global.System.Data.DataColumn("TipNaziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipNaziv)
-            Me.columnDatumPotpisivanja = New Global.System.Data.DataColumn("DatumPotpisivanja", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDatumPotpisivanja)
             Me.columnRokUsluga.AllowDBNull = false
             Me.columnStatusID.AllowDBNull = false
         End Sub
