@@ -129,8 +129,10 @@ Namespace System.Data.SqlClient
                     If l(i).Je("MOVE") Then
                         Dim ime As String = vrednost(l(i + 1))
                         Dim fajl As String = vrednost(l(i + 3))
-                        Dim jeLog As Boolean = If(logIme IsNot Nothing, ime.Equals(logIme, StringComparison.OrdinalIgnoreCase),
-                                                   fajl.EndsWith(".ldf", StringComparison.OrdinalIgnoreCase))
+                        ' by the backup's logical names, else by the file's extension
+                        Dim jeLog As Boolean = fajl.EndsWith(".ldf", StringComparison.OrdinalIgnoreCase)
+                        If ime.Equals(logIme, StringComparison.OrdinalIgnoreCase) Then jeLog = True
+                        If ime.Equals(podaciIme, StringComparison.OrdinalIgnoreCase) Then jeLog = False
                         If jeLog Then
                             ldf = fajl : logIme = ime
                         Else
