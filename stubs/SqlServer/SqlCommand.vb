@@ -164,13 +164,11 @@ Namespace System.Data.SqlClient
             End Using
         End Function
 
-        ''' <summary>The first column of the first row; datetime text reads back as Date.</summary>
+        ''' <summary>The first column of the first row.</summary>
         Public Overrides Function ExecuteScalar() As Object
             Using r = ExecuteReader()
                 If r.FieldCount = 0 OrElse Not r.Read() Then Return Nothing
-                Dim v As Object = r.GetValue(0)
-                If TypeOf v Is String AndAlso SqlDataReader.JeDatum(CStr(v)) Then Return SqlDataReader.Datum(CStr(v))
-                Return v
+                Return r.GetValue(0)
             End Using
         End Function
 

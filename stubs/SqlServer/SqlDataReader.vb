@@ -14,18 +14,44 @@ Namespace System.Data.SqlClient
         Private ReadOnly _ponasanje As CommandBehavior
         Private _zatvoren As Boolean
 
+        ' The first row of each result is read ahead, so that an expression's column takes its type from it.
+        Private _imaRed As Boolean
+        Private _unapred As Boolean
+        Private _tipovi() As Type
+
         Friend Sub New(r As SqliteDataReader, komanda As SqlCommand, ponasanje As CommandBehavior)
             _r = r : _komanda = komanda : _ponasanje = ponasanje
+            ProcitajUnapred()
         End Sub
 
-        ''' <summary>The .NET type of a declared T-SQL column type, or Nothing for an expression.</summary>
+        Private Sub ProcitajUnapred()
+            If _r Is Nothing Then ReDim _tipovi(-1) : Return
+            _imaRed = _r.FieldCount > 0 AndAlso _r.Read()
+            _unapred = True
+            ReDim _tipovi(_r.FieldCount - 1)
+            For i As Integer = 0 To _r.FieldCount - 1
+                Dim t As Type = TipKolone(_r.GetDataTypeName(i))
+                If t Is Nothing Then
+                    ' an expression: SQL Server's int, decimal and datetime for SQLite's integer, real and datetime text
+                    Dim v As Object = If(_imaRed, _r.GetValue(i), DBNull.Value)
+                    t = If(v Is DBNull.Value, GetType(Object), v.GetType())
+                    If t Is GetType(Long) AndAlso CLng(v) <= Integer.MaxValue AndAlso CLng(v) >= Integer.MinValue Then t = GetType(Integer)
+                    If t Is GetType(Double) Then t = GetType(Decimal)
+                    If TypeOf v Is String AndAlso JeDatum(CStr(v)) Then t = GetType(DateTime)
+                End If
+                _tipovi(i) = t
+            Next
+        End Sub
+
+        ''' <summary>The .NET type of a declared T-SQL column type, or Nothing for an expression (SQLite names
+        ''' an expression's value TEXT, REAL, INTEGER or BLOB).</summary>
         Friend Shared Function TipKolone(deklarisan As String) As Type
             If String.IsNullOrEmpty(deklarisan) Then Return Nothing
             Dim t As String = deklarisan.ToLowerInvariant()
             If t.Contains("(") Then t = t.Substring(0, t.IndexOf("("c))
             t = t.Trim()
             Select Case t
-                Case "rowversion", "timestamp", "varbinary", "binary", "image", "blob" : Return GetType(Byte())
+                Case "rowversion", "timestamp", "varbinary", "binary", "image" : Return GetType(Byte())
                 Case "datetime", "date", "datetime2", "smalldatetime" : Return GetType(DateTime)
                 Case "bit" : Return GetType(Boolean)
                 Case "decimal", "numeric", "money", "smallmoney" : Return GetType(Decimal)
@@ -34,8 +60,7 @@ Namespace System.Data.SqlClient
                 Case "bigint" : Return GetType(Long)
                 Case "int", "integer" : Return GetType(Integer)
                 Case "float" : Return GetType(Double)
-                Case "real" : Return GetType(Single)
-                Case "char", "nchar", "varchar", "nvarchar", "text", "ntext" : Return GetType(String)
+                Case "char", "nchar", "varchar", "nvarchar", "ntext" : Return GetType(String)
             End Select
             Return Nothing
         End Function
@@ -50,13 +75,7 @@ Namespace System.Data.SqlClient
         End Function
 
         Public Overrides Function GetFieldType(ordinal As Integer) As Type
-            Dim t As Type = TipKolone(_r.GetDataTypeName(ordinal))
-            If t IsNot Nothing Then Return t
-            t = _r.GetFieldType(ordinal)
-            ' an expression: SQL Server's int and decimal for SQLite's integer and real
-            If t Is GetType(Long) Then Return GetType(Integer)
-            If t Is GetType(Double) Then Return GetType(Decimal)
-            Return t
+            Return _tipovi(ordinal)
         End Function
 
         Public Overrides Function GetValue(ordinal As Integer) As Object
@@ -65,7 +84,8 @@ Namespace System.Data.SqlClient
             Dim t As Type = GetFieldType(ordinal)
             If v.GetType() Is t Then Return v
             If t Is GetType(DateTime) Then
-                If TypeOf v Is String Then Return Datum(CStr(v))
+                Dim d As DateTime
+                If TypeOf v Is String AndAlso DateTime.TryParse(CStr(v), CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
                 Return v
             End If
             If t Is GetType(Boolean) Then
@@ -135,11 +155,18 @@ Namespace System.Data.SqlClient
         End Property
 
         Public Overrides Function Read() As Boolean
-            Return _r IsNot Nothing AndAlso _r.Read()
+            If _r Is Nothing Then Return False
+            If _unapred Then
+                _unapred = False
+                Return _imaRed
+            End If
+            Return _r.Read()
         End Function
 
         Public Overrides Function NextResult() As Boolean
-            Return _r IsNot Nothing AndAlso _r.NextResult()
+            If _r Is Nothing OrElse Not _r.NextResult() Then Return False
+            ProcitajUnapred()
+            Return True
         End Function
 
         Public Overrides Sub Close()
