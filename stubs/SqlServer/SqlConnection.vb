@@ -164,7 +164,7 @@ Namespace System.Data.SqlClient
             Dim f = Funkcija.Iz(sql)
             Using cmd = Inner.CreateCommand()
                 If Transakcija IsNot Nothing Then cmd.Transaction = Transakcija.Inner
-                cmd.CommandText = "CREATE TABLE IF NOT EXISTS main.sys_functions (name TEXT PRIMARY KEY COLLATE NOCASE, sql TEXT); INSERT INTO main.sys_functions VALUES (@n, @s)"
+                cmd.CommandText = "CREATE TABLE IF NOT EXISTS main.sys_functions (name TEXT PRIMARY KEY COLLATE NOCASE, sql TEXT); INSERT OR REPLACE INTO main.sys_functions VALUES (@n, @s)"
                 cmd.Parameters.AddWithValue("@n", f.Ime)
                 cmd.Parameters.AddWithValue("@s", sql)
                 cmd.ExecuteNonQuery()
