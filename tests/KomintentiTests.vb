@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -38,11 +39,11 @@ Public Class KomintentiTests
         Dim dt = User.UcitajKomintente()
         Assert.Equal(2, dt.Rows.Count)
         Dim Red = dt.Select("PIB = '100200300'").Single()
-        Assert.Equal("Alfa Trade", Red("Naziv"))
-        Assert.Equal("Niš", Red("Mesto"))
+        Assert.Equal("Alfa Trade", CStr(Red("Naziv")))
+        Assert.Equal("Niš", CStr(Red("Mesto")))
 
         User.ObrisiKomintenta(CInt(Red("KomintentID")))
-        Assert.Equal("Beta", User.UcitajKomintente().Rows.Cast(Of DataRow).Single()("Naziv"))
+        Assert.Equal("Beta", CStr(User.UcitajKomintente().Rows.Cast(Of DataRow).Single()("Naziv")))
     End Sub
 
     <Fact>
@@ -164,8 +165,8 @@ Public Class KomintentiTests
         Dim User As New clsUgovoriUser
         Dim dt = User.UcitajUgovore()
         Assert.Equal(2, dt.Rows.Count)
-        Assert.Equal("Z", dt.Select("UgovorID = 5").Single()("TipSK"))
-        Assert.Equal("F", dt.Select("UgovorID = 6").Single()("TipSK"))
+        Assert.Equal("Z", CStr(dt.Select("UgovorID = 5").Single()("TipSK")))
+        Assert.Equal("F", CStr(dt.Select("UgovorID = 6").Single()("TipSK")))
 
         Dim ds = User.DajUgovor(5)
         Assert.Equal("U-5/2026", ds.Ugovor.Single().BrojUgovora)

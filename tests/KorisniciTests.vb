@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -61,7 +62,7 @@ Public Class KorisniciTests
         Dim ds = User.UcitajKorisnike()
         Assert.Equal(1, ds.vKorisnik.Count)
         Assert.Equal("Marković", ds.vKorisnik(0).Prezime)
-        Assert.Equal("Petar Marković", ds.vKorisnik(0)("ImePrezime"))
+        Assert.Equal("Petar Marković", CStr(ds.vKorisnik(0)("ImePrezime")))
 
         Dim KorisnikData As New clsKorisnikData
         Assert.True(KorisnikData.ProveriKorisnikaZaSnimanje("0101990710001"))

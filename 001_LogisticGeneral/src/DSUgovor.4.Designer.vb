@@ -1163,7 +1163,7 @@ Partial Public Class DSUgovor
             Me.columnUgovorID = MyBase.Columns("UgovorID")
             Me.columnRedniBroj = MyBase.Columns("RedniBroj")
             Me.columnOD = MyBase.Columns("OD")
-            Me.column_DO = MyBase.Columns("_DO")
+            Me.column_DO = MyBase.Columns("DO")
             Me.columnIznos = MyBase.Columns("Iznos")
         End Sub
         
@@ -1176,7 +1176,7 @@ Partial Public Class DSUgovor
             MyBase.Columns.Add(Me.columnRedniBroj)
             Me.columnOD = New Global.System.Data.DataColumn("OD", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOD)
-            Me.column_DO = New Global.System.Data.DataColumn("_DO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.column_DO = New Global.System.Data.DataColumn("DO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column_DO)
             Me.columnIznos = New Global.System.Data.DataColumn("Iznos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIznos)
