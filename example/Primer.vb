@@ -18,6 +18,29 @@ Module Primer
         For Each Red As DataRow In Admin.UcitajLokacijuBaze().Rows
             Console.WriteLine("  " & String.Join(" | ", Red.ItemArray))
         Next
+        Dim Podesavanje As New clsPodesavanjeUser
+        Console.WriteLine("Verzija servera: " & Podesavanje.UcitajVerzijuSQL())
+
+        ' The initial settings: the company, the local org unit and the first user.
+        Dim Preduzece As New clsOsnovnaPodesavanja
+        Preduzece.NazivPreduzeca = "Špedicija d.o.o."
+        Preduzece.AdresaPreduzeca = "Bulevar 1, Beograd"
+        Preduzece.PIBPreduzeca = "100200300"
+        Preduzece.SnimanjeInterval = 30
+        Dim OrgJed As New clsOrgJed
+        OrgJed.OrgJedID = "BG1"
+        OrgJed.Naziv = "Centrala"
+        OrgJed.Mesto = "Beograd"
+        Dim Korisnik As New clsKorisnik
+        Korisnik.Ime = "Petar"
+        Korisnik.Prezime = "Petrović"
+        Korisnik.KorisnikID = "0101990710001"
+        Korisnik.KorisnickoIme = "petar"
+        Korisnik.Lozinka = "lozinka"
+        Podesavanje.SnimiInicijalnaPodesavanja(Preduzece, OrgJed, Korisnik)
+
+        Dim Prijavljen As clsKorisnik = New clsKorisnikUser().UcitajKorisnickiNalog("petar", "lozinka")
+        Console.WriteLine("Prijavljen: " & Prijavljen.Ime & " " & Prijavljen.Prezime & " (" & Prijavljen.OrgJedID & ")")
     End Sub
 
 End Module

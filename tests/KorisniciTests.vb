@@ -308,18 +308,18 @@ Public Class KorisniciTests
     Public Sub ProveriRBKlijenta_PrihvataSamoPoslednjiIzdatiPecat_ObrisiRedniBrojKlijenta()
         TestBaza.NovaBaza()
         Dim User As New clsPodesavanjeUser
-        ' A client not registered yet holds an empty stamp.
-        Dim Pecat1 = User.ProveriRBKlijenta("K1", New Byte() {})
-        Assert.NotEmpty(Pecat1)
-        Dim Pecat2 = User.ProveriRBKlijenta("K1", Pecat1)
-        Assert.NotEqual(Pecat1, Pecat2)
+        ' Client numbers are registered outside the program: one that is not is refused.
+        Assert.ThrowsAny(Of Exception)(Sub() User.ProveriRBKlijenta("K1", New Byte() {}))
 
-        Dim ex = Assert.Throws(Of Exception)(Sub() User.ProveriRBKlijenta("K1", Pecat1))
+        Izvrsi("INSERT INTO dbo.RBKlijent (RB) VALUES (@p0)", "K1")
+        Dim Pecat0 As Byte() = New clsPodesavanjeData().ProveriRBKlijenta("K1")
+        Dim Pecat1 = User.ProveriRBKlijenta("K1", Pecat0)
+        Assert.NotEqual(Pecat0, Pecat1)
+        Dim ex = Assert.Throws(Of Exception)(Sub() User.ProveriRBKlijenta("K1", Pecat0))
         Assert.Equal("Greska pri autorizaciji klijenta!", ex.Message)
-        Assert.Throws(Of Exception)(Sub() User.ProveriRBKlijenta("K1", New Byte() {}))
 
         User.ObrisiRedniBrojKlijenta("K1")
-        Assert.NotEmpty(User.ProveriRBKlijenta("K1", New Byte() {}))
+        Assert.ThrowsAny(Of Exception)(Sub() User.ProveriRBKlijenta("K1", Pecat1))
     End Sub
 
 End Class

@@ -129,17 +129,14 @@ Public Class clsPodesavanjeData
             cn.Open()
             Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.RBKlijent WHERE RB = @RB", cn)
             cmd.Parameters.AddWithValue("@RB", RB)
-            Dim Izmena As Object = cmd.ExecuteScalar()
-            If Izmena Is Nothing OrElse IsDBNull(Izmena) Then
-                Return New Byte() {}
-            End If
-            Return CType(Izmena, Byte())
+            ' A client number that is not registered gives Nothing, which the check refuses.
+            Return CType(cmd.ExecuteScalar(), Byte())
         End Using
     End Function
 
     ''' <summary>
-    ''' Records the client's access (registering it the first time) and returns the new
-    ''' rowversion of its registration.
+    ''' Records the registered client's access and returns the new rowversion of its
+    ''' registration. Client numbers are registered outside this program.
     ''' </summary>
     Public Function AzurirajRBKlijent(RB As String) As Byte()
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
@@ -148,11 +145,7 @@ Public Class clsPodesavanjeData
             Try
                 Dim cmd As New SqlCommand("UPDATE dbo.RBKlijent SET DatumPristupa = GETDATE() WHERE RB = @RB", cn, tr)
                 cmd.Parameters.AddWithValue("@RB", RB)
-                If cmd.ExecuteNonQuery() = 0 Then
-                    cmd = New SqlCommand("INSERT INTO dbo.RBKlijent (RB, DatumPristupa) VALUES (@RB, GETDATE())", cn, tr)
-                    cmd.Parameters.AddWithValue("@RB", RB)
-                    cmd.ExecuteNonQuery()
-                End If
+                cmd.ExecuteNonQuery()
                 cmd = New SqlCommand("SELECT Izmena FROM dbo.RBKlijent WHERE RB = @RB", cn, tr)
                 cmd.Parameters.AddWithValue("@RB", RB)
                 Dim Izmena As Byte() = CType(cmd.ExecuteScalar(), Byte())
