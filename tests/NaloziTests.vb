@@ -40,22 +40,22 @@ Public Class NaloziTests
     Private Shared Function NoviNalogSS(BrojNaloga As String, Optional TipNaloga As Integer = 1, Optional Datum As Date = #2026-03-10#, _
                                         Optional VrstaNalogaID As Integer = 1) As DSNalogSS
         Dim ds As New DSNalogSS
-        Dim red As DataRow = ds.NalogSS.NewRow()
-        red("BrojNaloga") = BrojNaloga
-        red("Pozicija") = "P-" & BrojNaloga
-        red("OJKom") = "OJ1"
-        red("OJCar") = "OJ2"
-        red("OJIzvrs") = "OJ3"
-        red("ReferentKomID") = "1234567890123"
-        red("UvoznikNaziv") = "Uvoznik doo"
-        red("BrojSpecifikacije") = "SPEC-" & BrojNaloga
-        red("DatumKreiranja") = Datum
-        red("VrstaNalogaID") = VrstaNalogaID
-        red("TipNaloga") = TipNaloga
-        red("ERPStatus") = CByte(0)
-        red("AzuriranERP") = CByte(0)
-        red("StatusNaloga") = 0
-        ds.NalogSS.Rows.Add(red)
+        Dim red = ds.NalogSS.NewNalogSSRow()
+        red.BrojNaloga = BrojNaloga
+        red.Pozicija = "P-" & BrojNaloga
+        red.OJKom = "OJ1"
+        red.OJCar = "OJ2"
+        red.OJIzvrs = "OJ3"
+        red.ReferentKomID = "1234567890123"
+        red.UvoznikNaziv = "Uvoznik doo"
+        red.BrojSpecifikacije = "SPEC-" & BrojNaloga
+        red.DatumKreiranja = Datum
+        red.VrstaNalogaID = VrstaNalogaID
+        red.TipNaloga = TipNaloga
+        red.ERPStatus = 0
+        red.AzuriranERP = 0
+        red.StatusNaloga = 0
+        ds.NalogSS.AddNalogSSRow(red)
         Dim isp = ds.NalogSSIsprave.NewNalogSSIspraveRow()
         isp.BrojNaloga = BrojNaloga
         isp.RedniBroj = 1
@@ -162,11 +162,11 @@ Public Class NaloziTests
 
         Dim ds = NalogSS.UcitajNalogSS("SS-1")
         Assert.Equal(1, ds.NalogSS.Count)
-        Dim red As DataRow = ds.NalogSS(0)
-        Assert.Equal("Uvoznik doo", red("UvoznikNaziv"))
-        Assert.Equal("OJ3", red("OJIzvrs"))
-        Assert.Equal(0, CInt(red("StatusNaloga")))
-        Assert.Equal(0, CInt(red("ERPStatus")))
+        Dim red = ds.NalogSS(0)
+        Assert.Equal("Uvoznik doo", red.UvoznikNaziv)
+        Assert.Equal("OJ3", red.OJIzvrs)
+        Assert.Equal(0, red.StatusNaloga)
+        Assert.Equal(0, red.ERPStatus)
         Assert.Equal("FAK-1", ds.NalogSSIsprave(0).BrojIsprave)
     End Sub
 
@@ -177,30 +177,30 @@ Public Class NaloziTests
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-1"), "OJ1")
 
         Dim Carinski = NalogSS.UcitajNalogSS("SS-1")
-        Carinski.NalogSS(0)("ReferentCarIme") = "Carinski referent"
-        Carinski.NalogSS(0)("TarifnaOznaka") = "8703"
-        Carinski.NalogSS(0)("UvoznikNaziv") = "ne pise carinski"
+        Carinski.NalogSS(0).ReferentCarIme = "Carinski referent"
+        Carinski.NalogSS(0).TarifnaOznaka = "8703"
+        Carinski.NalogSS(0).UvoznikNaziv = "ne pise carinski"
         NalogSS.SnimiNalogSS(Carinski, "OJ2")
-        Assert.Equal("Uvoznik doo", NalogSS.UcitajNalogSS("SS-1").NalogSS(0)("UvoznikNaziv"))
+        Assert.Equal("Uvoznik doo", NalogSS.UcitajNalogSS("SS-1").NalogSS(0).UvoznikNaziv)
 
         Dim Izvrsilac = NalogSS.UcitajNalogSS("SS-1")
-        Izvrsilac.NalogSS(0)("IzvrsilacIme") = "Izvrsilac"
-        Izvrsilac.NalogSS(0)("PrimedbaIzvrsilac") = "roba preuzeta"
-        Izvrsilac.NalogSS(0)("TarifnaOznaka") = "ne pise izvrsilac"
+        Izvrsilac.NalogSS(0).IzvrsilacIme = "Izvrsilac"
+        Izvrsilac.NalogSS(0).PrimedbaIzvrsilac = "roba preuzeta"
+        Izvrsilac.NalogSS(0).TarifnaOznaka = "ne pise izvrsilac"
         NalogSS.SnimiNalogSS(Izvrsilac, "OJ3")
 
         Dim Komercijala = NalogSS.UcitajNalogSS("SS-1")
-        Komercijala.NalogSS(0)("UvoznikNaziv") = "Novi uvoznik"
-        Komercijala.NalogSS(0)("IzvrsilacIme") = "ne pise komercijala"
+        Komercijala.NalogSS(0).UvoznikNaziv = "Novi uvoznik"
+        Komercijala.NalogSS(0).IzvrsilacIme = "ne pise komercijala"
         Komercijala.NalogSSIsprave(0).BrojIsprave = "FAK-2"
         NalogSS.SnimiNalogSS(Komercijala, "OJ1")
 
-        Dim red As DataRow = NalogSS.UcitajNalogSS("SS-1").NalogSS(0)
-        Assert.Equal("Novi uvoznik", red("UvoznikNaziv"))
-        Assert.Equal("Carinski referent", red("ReferentCarIme"))
-        Assert.Equal("8703", red("TarifnaOznaka"))
-        Assert.Equal("Izvrsilac", red("IzvrsilacIme"))
-        Assert.Equal("roba preuzeta", red("PrimedbaIzvrsilac"))
+        Dim red = NalogSS.UcitajNalogSS("SS-1").NalogSS(0)
+        Assert.Equal("Novi uvoznik", red.UvoznikNaziv)
+        Assert.Equal("Carinski referent", red.ReferentCarIme)
+        Assert.Equal("8703", red.TarifnaOznaka)
+        Assert.Equal("Izvrsilac", red.IzvrsilacIme)
+        Assert.Equal("roba preuzeta", red.PrimedbaIzvrsilac)
         Assert.Equal("FAK-2", NalogSS.UcitajNalogSS("SS-1").NalogSSIsprave(0).BrojIsprave)
     End Sub
 
@@ -309,7 +309,7 @@ Public Class NaloziTests
         NalogSS.SnimiBrojJCI("SS-1", "C-999")
 
         Assert.Equal(2, NalogSS.DajStatusERP("SS-1"))
-        Assert.Equal("C-999", NalogSS.UcitajNalogSS("SS-1").NalogSS(0)("BrojJCI"))
+        Assert.Equal("C-999", NalogSS.UcitajNalogSS("SS-1").NalogSS(0).BrojJCI)
     End Sub
 
     ' ---- Overviews (clsPregledNalogaUser, clsPregledNalogaSSUser) ----
