@@ -41,6 +41,23 @@ Module Primer
 
         Dim Prijavljen As clsKorisnik = New clsKorisnikUser().UcitajKorisnickiNalog("petar", "lozinka")
         Console.WriteLine("Prijavljen: " & Prijavljen.Ime & " " & Prijavljen.Prezime & " (" & Prijavljen.OrgJedID & ")")
+
+        ' A declaration with one item, saved and opened again.
+        Dim JCI As New clsJCIUser
+        Dim Deklaracija As New clsDeklaracija(40, True)
+        Deklaracija.KorisnikID = Prijavljen.KorisnikID
+        Deklaracija.OrgJedID = Prijavljen.OrgJedID
+        Deklaracija.Datum = Date.Today
+        Deklaracija.TipDokumenta = TipDokumenta.Lokalni
+        Deklaracija.RUB1P1 = "IM"
+        Deklaracija.RUB8P1 = "Primalac d.o.o."
+        Deklaracija.Naimenovanja(0).RUB31P4 = "Vijci"
+        Deklaracija.Naimenovanja(0).RUB33P1 = "73181595"
+        Deklaracija.Naimenovanja(0).RUB35P1 = 120.25D
+        JCI.SnimiDeklaraciju(Deklaracija)
+        Dim Otvorena As clsDeklaracija = JCI.OtvoriDeklraciju(Deklaracija.BrojDokumenta)
+        Console.WriteLine("Deklaracija " & Otvorena.BrojDokumenta & ": " & Otvorena.RUB1P1 & ", " & Otvorena.RUB8P1 & ", " &
+                          Otvorena.Naimenovanja.Count & " naimenovanje: " & Otvorena.Naimenovanja(0).RUB31P4 & " " & Otvorena.Naimenovanja(0).RUB35P1 & " kg")
     End Sub
 
 End Module
