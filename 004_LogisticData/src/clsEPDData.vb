@@ -103,6 +103,16 @@ Public Class clsEPDData
             cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
             da = New SqlDataAdapter(cmd)
             da.Fill(ds.NaimPrilozeneIsprave)
+
+            cmd = New SqlCommand("SELECT * FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", cn)
+            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
+            da = New SqlDataAdapter(cmd)
+            da.Fill(ds.SpecifikacijaVozila)
+
+            cmd = New SqlCommand("SELECT * FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RBNaimenovanje, RedniBroj", cn)
+            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
+            da = New SqlDataAdapter(cmd)
+            da.Fill(ds.SpecifikacijaIsprava)
         End Using
         Return ds
     End Function
