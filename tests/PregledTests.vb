@@ -1,0 +1,301 @@
+Imports System.Data.SqlClient
+Imports Logistic.Data
+
+''' <summary>
+''' The overview of all documents, the NAP overview, the reports on the given T-SQL, notes, descriptions,
+''' the KC date and the customs mark, the deletion of a document, and the regulations and forms libraries.
+''' </summary>
+Public Class PregledTests
+
+    Private Const KorisnikID As String = "1234567890123"
+
+    Private Shared Sub Izvrsi(Upit As String, ParamArray Parametri As Object())
+        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand(Upit, cn)
+            For i As Integer = 0 To Parametri.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Sub SnimiKorisnika()
+        Dim Korisnik As New clsKorisnik
+        Korisnik.Ime = "Petar"
+        Korisnik.Prezime = "Petrović"
+        Korisnik.KorisnikID = KorisnikID
+        Korisnik.KorisnickoIme = "petar"
+        Korisnik.Lozinka = "lozinka"
+        Korisnik.OrgJedID = "01"
+        Call New clsKorisnikUser().SnimiKorisnika(Korisnik)
+    End Sub
+
+    ''' <summary>
+    ''' A declaration of the procedure, dated, at the position, with one item per tariff number (8 digits
+    ''' and 4 more), each of gross mass 10 and an invoice of the number given.
+    ''' </summary>
+    Private Shared Function SnimiDeklaraciju(Postupak As Integer, Datum As Date, Pozicija As String, RUBAP2 As String, _
+                                             RUB16P1 As String, ParamArray Tarife As String()) As String
+        Dim Deklaracija As New clsDeklaracija(Postupak, True)
+        Deklaracija.KorisnikID = KorisnikID
+        Deklaracija.OrgJedID = "01"
+        Deklaracija.Datum = Datum
+        Deklaracija.TipDokumenta = TipDokumenta.Lokalni
+        Deklaracija.Pozicija = Pozicija
+        Deklaracija.RUBAP2 = RUBAP2
+        Deklaracija.RUB16P1 = RUB16P1
+        Deklaracija.RUB20P1 = "FCO"
+        Deklaracija.RUB18P1 = "BG"
+        Deklaracija.RUB18P2 = "123-AA"
+        Deklaracija.RUB17P1 = "DE"
+        Deklaracija.RUB6P1 = Tarife.Length
+        For i As Integer = 0 To Tarife.Length - 1
+            If i > 0 Then
+                Dim Novo As New clsNaimenovanje(True)
+                Novo.RedniBroj = i + 1
+                Deklaracija.Naimenovanja.Add(Novo)
+            End If
+            Dim Naim As clsNaimenovanje = Deklaracija.Naimenovanja(i)
+            Naim.RUB31P4 = "Roba " & (i + 1)
+            Naim.RUB33P1 = Tarife(i).Substring(0, 8)
+            Naim.RUB33P2 = Tarife(i).Substring(8)
+            Naim.RUB34P1 = "IT"
+            Naim.RUB35P1 = 10D
+            Dim Isprava As New clsPrilozeneIsprave
+            Isprava.RedniBroj = 1
+            Isprava.Sifra = "F01"
+            Isprava.OriginalDok = "FAK-" & Pozicija
+            Naim.PrilozeneIsprave.Add(Isprava)
+        Next
+        Call New clsJCIUser().SnimiDeklaraciju(Deklaracija)
+        Return Deklaracija.BrojDokumenta
+    End Function
+
+    ''' <summary>A CMR, which no job of the program writes.</summary>
+    Private Shared Sub UnesiCMR(BrojDokumenta As String, Datum As Date, Pozicija As String)
+        Izvrsi("INSERT INTO dbo.CMR (BrojDokumenta, KorisnikID, TipDokumenta, VrstaDokumentaID, Datum, Pozicija, Napomena) " & _
+               "VALUES (@BrojDokumenta, @KorisnikID, 1, 5, @Datum, @Pozicija, NULL)", _
+               "@BrojDokumenta", BrojDokumenta, "@KorisnikID", KorisnikID, "@Datum", Datum, "@Pozicija", Pozicija)
+    End Sub
+
+    ''' <summary>Procedures 40 and 42 are of subkind 1 of job 7; procedure 10 of subkind 2 of job 8.</summary>
+    Private Shared Sub UnesiPoslove()
+        Izvrsi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (1, 7, 'Uvoz')")
+        Izvrsi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (2, 8, 'Izvoz')")
+        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (40, 1)")
+        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (42, 1)")
+        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (10, 2)")
+    End Sub
+
+    Private Shared Function Lista(ParamArray Vrednosti As Integer()) As ArrayList
+        Return New ArrayList(Vrednosti)
+    End Function
+
+    Private Shared Function Brojevi(t As DataTable) As String()
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("BrojDokumenta"))).ToArray()
+    End Function
+
+    ' ---- overview of the documents ----
+
+    <Fact>
+    Public Sub UcitajDokumenta_PoVrstamaDatumuIFilteru()
+        TestBaza.NovaBaza()
+        SnimiKorisnika()
+        Dim Prva As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
+        Dim Druga As String = SnimiDeklaraciju(40, #2026-04-15#, "P-2", "A", "RS", "8471300000")
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        UnesiCMR("CMR-2", #2026-05-01#, "P-3")
+        Dim EUR As New clsEUR With {.KorisnikID = KorisnikID, .Datum = #2026-03-10#, .Pozicija = "P-1"}
+        Call New clsEURUser().SnimiEUR(EUR)
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Dim Sva = Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5, 6), 0, Nothing, Nothing, 0, "")
+        Assert.Equal(5, Sva.Count)
+
+        Dim UMartu = Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5, 6), 1, #2026-03-01#, #2026-03-31#, 0, "")
+        Assert.Equal({"CMR-1", EUR.BrojDokumenta, Prva}, Brojevi(UMartu))
+        Assert.Equal({5, 6, 1}, UMartu.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("VrstaDokumentaID"))).ToArray())
+        Assert.Equal({"CMR-1", Prva}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5), 1, #2026-03-01#, #2026-03-31#, 0, "")))
+
+        Dim SamoDeklaracije = Pregled.UcitajDokumenta(New ArrayList, Lista(1), 0, Nothing, Nothing, 0, "Pozicija = 'P-2'")
+        Assert.Equal({Druga}, Brojevi(SamoDeklaracije))
+    End Sub
+
+    <Fact>
+    Public Sub UcitajDokumenta_FilterSaIzmenomPodatakaSeOdbija()
+        TestBaza.NovaBaza()
+        Dim Pregled As New clsPregledDokumenataUser
+        For Each Uslov As String In {"1=1; UPDATE Deklaracija SET Opis = ''", "1=1; INSERT INTO CMR (BrojDokumenta) VALUES ('X')", "1=1; DELETE FROM CMR"}
+            Dim ex = Assert.Throws(Of DataValidationException)(Function() Pregled.UcitajDokumenta(New ArrayList, Lista(5), 0, Nothing, Nothing, 0, Uslov))
+            Assert.Equal("Neispravan filter!", ex.Message)
+            Assert.Equal(1, ex.Kod)
+            Dim exNAP = Assert.Throws(Of DataValidationException)(Function() Pregled.UcitajDeklaracijeNAP(0, #2026-01-01#, #2026-12-31#, 0, Uslov))
+            Assert.Equal(1, exNAP.Kod)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub UcitajDokumenta_BezIzabranihVrstaNeVracaNista()
+        TestBaza.NovaBaza()
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        Assert.Null(New clsPregledDokumenataUser().UcitajDokumenta(New ArrayList, New ArrayList, 0, Nothing, Nothing, 0, ""))
+    End Sub
+
+    <Fact>
+    Public Sub UcitajDeklaracijeNAP_PoDatumuIStatusu()
+        TestBaza.NovaBaza()
+        SnimiKorisnika()
+        Dim Prva As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
+        SnimiDeklaraciju(40, #2026-04-15#, "P-2", "A", "RS", "8471300000")
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Dim UMartu = Pregled.UcitajDeklaracijeNAP(0, #2026-03-01#, #2026-03-31#, 0, "")
+        Assert.Equal({Prva}, Brojevi(UMartu))
+        Assert.Equal(2, Pregled.UcitajDeklaracijeNAP(0, #2026-01-01#, #2026-12-31#, 0, "").Count)
+        Assert.Equal(0, Pregled.UcitajDeklaracijeNAP(0, #2026-01-01#, #2026-12-31#, 0, "Pozicija = 'P-9'").Count)
+        ' a group shows the declarations of its EPD status
+        Call New clsEPDUser().ObeleziZaEPD(Prva, 1, 11)
+        Assert.Equal({Prva}, Brojevi(Pregled.UcitajDeklaracijeNAP(11, #2026-01-01#, #2026-12-31#, 0, "")))
+        Assert.Equal(0, Pregled.UcitajDeklaracijeNAP(12, #2026-01-01#, #2026-12-31#, 0, "").Count)
+    End Sub
+
+    <Fact>
+    Public Sub DajVrsteDokumenata()
+        TestBaza.NovaBaza()
+        Izvrsi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (5, 'CMR')")
+        Izvrsi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (1, 'Deklaracija')")
+        Dim Vrste = New clsPregledDokumenataUser().DajVrsteDokumenata()
+        Assert.Equal({"Deklaracija", "CMR"}, Vrste.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray())
+    End Sub
+
+    ''' <summary>Groups of the three overviews and of the orders' one, each listed by its own overview.</summary>
+    Private Shared Sub UnesiGrupe()
+        Dim Grupe = {New Object() {1, "Dokumenta", "Sva dokumenta", 0, Nothing},
+                     New Object() {2, "Dokumenta", "CMR", 1, 5},
+                     New Object() {3, "Propisi", "Zakoni", 0, 1},
+                     New Object() {4, "Formulari", "Obrasci", 0, 1},
+                     New Object() {5, "Nalozi", "Nalozi", 0, Nothing}}
+        For Each g In Grupe
+            Izvrsi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@GrupaID, @Pregled, @Naziv, NULL, @TipGrupe, @VrstaID, @GrupaID)", _
+                   "@GrupaID", g(0), "@Pregled", g(1), "@Naziv", g(2), "@TipGrupe", g(3), "@VrstaID", If(g(4), DBNull.Value))
+        Next
+    End Sub
+
+    Private Shared Function Nazivi(t As DataTable) As String()
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub DajGrupeDokumenata()
+        TestBaza.NovaBaza()
+        UnesiGrupe()
+        Assert.Equal({"Sva dokumenta", "CMR"}, Nazivi(New clsPregledDokumenataUser().DajGrupeDokumenata()))
+    End Sub
+
+    ' ---- reports ----
+
+    ''' <summary>
+    ''' Three declarations in March 2026: 000001 (procedure 40, position P-1, two items), 000002 (40, P-2,
+    ''' one item, RUB16P1 empty), 000003 (42, P-2, three items); and one CMR. The user is Petar Petrović.
+    ''' </summary>
+    Private Shared Sub SnimiDeklaracijeZaIzvestaje()
+        SnimiKorisnika()
+        UnesiPoslove()
+        SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A1", "RS", "847130000012", "847130000012")
+        SnimiDeklaraciju(40, #2026-03-05#, "P-2", "A1", "", "940360000000")
+        SnimiDeklaraciju(42, #2026-03-09#, "P-2", "A2", "RS", "847130000012", "940360000000", "940360000000")
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+    End Sub
+
+    Private Shared Function Opisi(t As DataTable) As String()
+        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Opis"))).OrderBy(Function(s) s).ToArray()
+    End Function
+
+    ' ---- notes, descriptions, KC date, customs mark ----
+
+    <Fact>
+    Public Sub SnimiNapomenuZaDokument_IUcitajNapomenu()
+        TestBaza.NovaBaza()
+        SnimiKorisnika()
+        Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Assert.Equal("", Pregled.UcitajNapomenuZaDokument("CMR-1", "5"))
+        Pregled.SnimiNapomenuZaDokument(Broj, 1, "Hitno")
+        Pregled.SnimiNapomenuZaDokument("CMR-1", 5, "Vozac javlja")
+        Assert.Equal("Hitno", Pregled.UcitajNapomenuZaDokument(Broj, "1"))
+        Assert.Equal("Vozac javlja", Pregled.UcitajNapomenuZaDokument("CMR-1", "5"))
+    End Sub
+
+    <Fact>
+    Public Sub SnimiOpisZaDokument()
+        TestBaza.NovaBaza()
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Pregled.SnimiOpisZaDokument("CMR-1", 5, "Kamion iz Beca", "P-7")
+        Dim Red As DataRow = Pregled.UcitajDokumenta(New ArrayList, Lista(5), 0, Nothing, Nothing, 0, "")(0)
+        Assert.Equal("Kamion iz Beca", CStr(Red("Opis")))
+        Assert.Equal("P-7", CStr(Red("Pozicija")))
+    End Sub
+
+    <Fact>
+    Public Sub SnimiDatumZaKC()
+        TestBaza.NovaBaza()
+        SnimiKorisnika()
+        Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Pregled.SnimiDatumZaKC(Broj, #2026-03-04 10:30:00#)
+        Dim Red As DataRow = Pregled.UcitajDeklaracijeNAP(0, #2026-03-01#, #2026-03-31#, 0, "")(0)
+        Assert.Equal(#2026-03-04 10:30:00#, CDate(Red("KCDatum")))
+    End Sub
+
+    <Fact>
+    Public Sub SnimiOpisZaNalogSS()
+        TestBaza.NovaBaza()
+        Dim NalogSS As New clsNalogSSUser
+        Dim ds As New DSNalogSS
+        Dim Red As DataRow = ds.NalogSS.NewRow()
+        Red("BrojNaloga") = "SS-1"
+        Red("Pozicija") = "P-1"
+        Red("OJKom") = "OJ1"
+        Red("OJCar") = "OJ2"
+        Red("ReferentKomID") = KorisnikID
+        Red("DatumKreiranja") = #2026-03-10#
+        Red("VrstaNalogaID") = 1
+        Red("TipNaloga") = 1
+        Red("ERPStatus") = CByte(0)
+        Red("AzuriranERP") = CByte(0)
+        Red("StatusNaloga") = 0
+        ds.NalogSS.Rows.Add(Red)
+        NalogSS.SnimiNalogSS(ds, "OJ1")
+
+        Call New clsPregledDokumenataUser().SnimiOpisZaNalogSS("SS-1", "Prevoz masina", "P-5")
+
+        Dim Nalog As DataRow = NalogSS.UcitajNalogSS("SS-1").NalogSS(0)
+        Assert.Equal("Prevoz masina", CStr(Nalog("Opis")))
+        Assert.Equal("P-5", CStr(Nalog("Pozicija")))
+    End Sub
+
+    ' ---- deletion ----
+
+    <Fact>
+    Public Sub ObrisiDokument_DemoOdbija()
+        TestBaza.NovaBaza()
+        SnimiKorisnika()
+        Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
+        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
+        Dim Pregled As New clsPregledDokumenataUser
+
+        For Each Dokument In {New Object() {Broj, 1}, New Object() {"CMR-1", 5}}
+            Dim ex = Assert.Throws(Of Exception)(Sub() Pregled.ObrisiDokument(CStr(Dokument(0)), CInt(Dokument(1))))
+            Assert.Equal("Koristite DEMO verziju programa!" & vbNewLine & "Brisanje dokumenata nije moguće.", ex.Message)
+        Next
+        Assert.Equal(2, Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5), 0, Nothing, Nothing, 0, "").Count)
+    End Sub
+
+End Class
