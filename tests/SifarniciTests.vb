@@ -49,7 +49,7 @@ Public Class SifarniciTests
 
         Assert.Equal(2, dt.Rows.Count)
         Assert.Equal(1000, CInt(dt.Rows(0)("PostupakID")))
-        Assert.Equal("Stavljanje u slobodan promet", dt.Rows(1)("Naziv"))
+        Assert.Equal("Stavljanje u slobodan promet", CStr(dt.Rows(1)("Naziv")))
     End Sub
 
     <Fact>
@@ -305,6 +305,21 @@ Public Class SifarniciTests
         Dim ds As DSEUPovlastica = New clsSifarnikUser().UcitajEUPovlastice("310")
 
         Assert.Equal(2D, Assert.Single(ds.EUPovlastica).EUStopa)
+    End Sub
+
+    <Fact>
+    Public Sub UcitajOrgJedinice_VracaOrganizacioneJedinice()
+        Dim Folder = TestBaza.NovaBaza()
+        Dim O As New clsOrgJed
+        O.OrgJedID = "BG1"
+        O.Naziv = "Beograd centar"
+        O.Mesto = "Beograd"
+        O.OJNAPID = "NAP1"
+        Call New clsOrgJedUser().SnimiOrgJed(O)
+
+        Dim ds As DSOrgJed = New clsSifarnikUser().UcitajOrgJedinice()
+
+        Assert.Equal("Beograd centar", Assert.Single(ds.OrgJed).Naziv)
     End Sub
 
 End Class

@@ -200,6 +200,10 @@ Public Class clsSifranikData
         Return ds
     End Function
 
+    Public Function UcitajOrgJedinice() As DSOrgJed
+        Return New clsOrgJedData().UcitajOrgJedinice()
+    End Function
+
     ''' <summary>Runs a SELECT (with at most one parameter) into the given table.</summary>
     Private Sub Popuni(Tabela As DataTable, Upit As String, Optional Parametar As String = Nothing, Optional Vrednost As Object = Nothing)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
