@@ -37,6 +37,7 @@ Module Primer
         Korisnik.KorisnikID = "0101990710001"
         Korisnik.KorisnickoIme = "petar"
         Korisnik.Lozinka = "lozinka"
+        Korisnik.OrgJedID = OrgJed.OrgJedID
         Podesavanje.SnimiInicijalnaPodesavanja(Preduzece, OrgJed, Korisnik)
 
         Dim Prijavljen As clsKorisnik = New clsKorisnikUser().UcitajKorisnickiNalog("petar", "lozinka")

@@ -243,7 +243,6 @@ Public Class KorisniciTests
         TestBaza.NovaBaza()
         Dim User As New clsPodesavanjeUser
         Dim K = Korisnik("0101990710001", "admin", "admin")
-        K.OrgJedID = ""
         User.SnimiInicijalnaPodesavanja(Podesavanja(), OrgJed("BG1", "Centrala"), K)
 
         Assert.Equal("Špedicija d.o.o.", User.UcitajOsnovnaPodesavanja().NazivPreduzeca)
@@ -309,7 +308,7 @@ Public Class KorisniciTests
         TestBaza.NovaBaza()
         Dim User As New clsPodesavanjeUser
         ' Client numbers are registered outside the program: one that is not is refused.
-        Assert.ThrowsAny(Of Exception)(Sub() User.ProveriRBKlijenta("K1", New Byte() {}))
+        Assert.Throws(Of NullReferenceException)(Sub() User.ProveriRBKlijenta("K1", New Byte() {}))
 
         Izvrsi("INSERT INTO dbo.RBKlijent (RB) VALUES (@p0)", "K1")
         Dim Pecat0 As Byte() = New clsPodesavanjeData().ProveriRBKlijenta("K1")
@@ -319,7 +318,7 @@ Public Class KorisniciTests
         Assert.Equal("Greska pri autorizaciji klijenta!", ex.Message)
 
         User.ObrisiRedniBrojKlijenta("K1")
-        Assert.ThrowsAny(Of Exception)(Sub() User.ProveriRBKlijenta("K1", Pecat1))
+        Assert.Throws(Of NullReferenceException)(Sub() User.ProveriRBKlijenta("K1", Pecat1))
     End Sub
 
 End Class

@@ -80,7 +80,6 @@ Public Class clsPodesavanjeData
 
     ''' <summary>
     ''' A new installation's settings, its local org unit and its first user, in one transaction.
-    ''' The first user belongs to that org unit.
     ''' </summary>
     Public Sub SnimiInicijalnaPodesavanja(objOsnovnaPodesavanja As clsOsnovnaPodesavanja, objOrgJed As clsOrgJed, objKorisnik As clsKorisnik)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
@@ -90,7 +89,6 @@ Public Class clsPodesavanjeData
                 SnimiOsnovnaPodesavanja(objOsnovnaPodesavanja, cn, tr)
                 Dim OrgJedData As New clsOrgJedData
                 OrgJedData.SnimiDefaultOrgJed(objOrgJed, cn, tr)
-                objKorisnik.OrgJedID = objOrgJed.OrgJedID
                 Dim KorisnikData As New clsKorisnikData
                 KorisnikData.SnimiKorisnika(objKorisnik, cn, tr)
                 tr.Commit()
@@ -121,15 +119,14 @@ Public Class clsPodesavanjeData
     End Function
 
     ''' <summary>
-    ''' The stored rowversion of a client's registration; an empty array for a client not
-    ''' registered yet.
+    ''' The stored rowversion of a client's registration; Nothing for a client number that is
+    ''' not registered.
     ''' </summary>
     Public Function ProveriRBKlijenta(RB As String) As Byte()
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.RBKlijent WHERE RB = @RB", cn)
             cmd.Parameters.AddWithValue("@RB", RB)
-            ' A client number that is not registered gives Nothing, which the check refuses.
             Return CType(cmd.ExecuteScalar(), Byte())
         End Using
     End Function
