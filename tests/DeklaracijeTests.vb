@@ -56,26 +56,45 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub SnimiDeklaraciju_NovaDobijaBrojIOtvaraSeSaNaimenovanjem()
         TestBaza.NovaBaza()
-        Dim Deklaracija As clsDeklaracija = SnimljenaDeklaracija()
-        Assert.Equal("000001", Deklaracija.BrojDokumenta)
-        Assert.Equal("000001", Deklaracija.Naimenovanja(0).BrojDeklaracije)
+        SnimiKorisnika()
+        Dim Deklaracija As New clsDeklaracija(40, True)
+        Popuni(Deklaracija, {"BrojDokumenta"})
+        Deklaracija.KorisnikID = KorisnikID
+        Deklaracija.TipDokumenta = TipDokumenta.Lokalni
+        Deklaracija.Datum = New Date(2026, 12, 14)
+        Deklaracija.SpecifikacijaVozila = True
+        Deklaracija.SpisakPosiljke = True
+        Deklaracija.KCDatum = New Date(2026, 12, 10)
+        Deklaracija.KCStatus = 2
+        Dim Naim As clsNaimenovanje = Deklaracija.Naimenovanja(0)
+        Popuni(Naim, {"BrojDeklaracije", "RedniBroj"})
+        Naim.SpecifikacijaIsprava = True
+        Naim.SpecifikacijaR44 = True
+        For Each Obracun As clsObracunDazbina In Naim.Obracuni
+            Popuni(Obracun, {"BrojDeklaracije", "NaimRBr", "RedniBroj"})
+        Next
+        Dim Isprava As New clsPrilozeneIsprave With {.RedniBroj = 1, .NaimRBr = 1}
+        Popuni(Isprava, {"BrojDeklaracije", "NaimRBr", "RedniBroj"})
+        Naim.PrilozeneIsprave.Add(Isprava)
 
+        Call New clsJCIUser().SnimiDeklaraciju(Deklaracija)
+
+        Assert.Equal("000001", Deklaracija.BrojDokumenta)
+        Assert.Equal("000001", Naim.BrojDeklaracije)
         Dim Otvorena As clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(Deklaracija.BrojDokumenta)
-        Assert.Equal(Deklaracija.Izmena, Otvorena.Izmena)
-        Assert.Equal(40, Otvorena.Postupak)
-        Assert.Equal("Primalac d.o.o.", Otvorena.RUB8P1)
-        Assert.Equal(1500.5D, Otvorena.RUB22P2)
-        Assert.Equal("", Otvorena.BrojKontrolnik)
+        ' OtvoriDeklraciju reads no BrojOriginalDokumenta and sets Ucitavanje itself.
+        Uporedi(Deklaracija, Otvorena, {"BrojOriginalDokumenta", "Ucitavanje"})
         Assert.Equal(1, Otvorena.Naimenovanja.Count)
-        Dim Naim As clsNaimenovanje = Otvorena.Naimenovanja(0)
-        Assert.Equal("Vijci", Naim.RUB31P4)
-        Assert.Equal(120.25D, Naim.RUB35P1)
-        Assert.Equal("40", Naim.RUB37P1I)
-        Assert.Equal(9, Naim.Obracuni.Count)
-        Assert.Equal("A00", Naim.Obracuni(0).Vrsta)
-        Assert.Equal("150", Naim.Obracuni(0).Iznos)
-        Assert.Equal(1, Naim.PrilozeneIsprave.Count)
-        Assert.Equal("Faktura 7/2026", Naim.PrilozeneIsprave(0).OriginalDok)
+        Dim Otvoreno As clsNaimenovanje = Otvorena.Naimenovanja(0)
+        ' Item fields that OtvoriDeklraciju does not read back.
+        Uporedi(Naim, Otvoreno, {"StopaPoreza", "RUB34P2", "KorigovanaCena", "ObracunajKorigovanu", "ImaEUR", "BrutoTemp", "Izabran"})
+        Assert.Equal(9, Otvoreno.Obracuni.Count)
+        For i As Integer = 0 To 8
+            Uporedi(Naim.Obracuni(i), Otvoreno.Obracuni(i), {})
+        Next
+        Assert.Equal(1, Otvoreno.PrilozeneIsprave.Count)
+        ' Izabrana is a selection mark that OtvoriDeklraciju does not read back.
+        Uporedi(Isprava, Otvoreno.PrilozeneIsprave(0), {"Izabrana"})
     End Sub
 
     <Fact>
@@ -318,18 +337,20 @@ Public Class DeklaracijeTests
         TestBaza.NovaBaza()
         SnimiKorisnika()
         Dim SD As New clsSazetaUser
-        Dim Sazeta As clsSazetaDeklaracija = NovaSazeta()
+        Dim Sazeta As New clsSazetaDeklaracija(True)
+        Popuni(Sazeta, {"BrojDokumenta"})
+        Sazeta.KorisnikID = KorisnikID
+        Sazeta.TipDokumenta = TipDokumenta.Lokalni
+        Sazeta.Datum = New Date(2026, 12, 14)
+        Sazeta.SpecifikacijaVozila = True
+        Popuni(Sazeta.Naimenovanja(0), {"BrojDeklaracije", "RedniBroj"})
         SD.SnimiSazetuDeklaraciju(Sazeta)
         Assert.Equal("000001", Sazeta.BrojDokumenta)
 
         Dim Ucitana As clsSazetaDeklaracija = SD.UcitajSazetuDeklaraciju(Sazeta.BrojDokumenta)
-        Assert.Equal(Sazeta.Izmena, Ucitana.Izmena)
-        Assert.Equal("SD", Ucitana.RUB1P1)
+        Uporedi(Sazeta, Ucitana, {})
         Assert.Equal(1, Ucitana.Naimenovanja.Count)
-        Assert.Equal("Kontejner", Ucitana.Naimenovanja(0).RUB8P1)
-        Assert.Equal(2000D, Ucitana.Naimenovanja(0).RUB10P1)
-        Assert.Equal(3, Ucitana.Naimenovanja(0).BrojRedova)
-        Assert.Equal("", Ucitana.Naimenovanja(0).MRN)
+        Uporedi(Sazeta.Naimenovanja(0), Ucitana.Naimenovanja(0), {})
 
         Ucitana.RUB1P1 = "SD2"
         SD.SnimiSazetuDeklaraciju(Ucitana)
