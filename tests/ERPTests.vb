@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports Logistic.Data
-
 ''' <summary>
 ''' The exchange with the ERP (clsERPUser): documents, orders and SS orders handed over and
 ''' confirmed; what the ERP sends saved and read back through the other parts' User classes.
@@ -9,30 +6,6 @@ Public Class ERPTests
 
     Private Shared Function ERP() As clsERPUser
         Return New clsERPUser
-    End Function
-
-    Private Shared Sub Izvrsi(ByVal Sql As String, ByVal ParamArray Parametri() As Object)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Using cmd As New SqlCommand(Sql, cn)
-                For i As Integer = 0 To Parametri.Length - 1 Step 2
-                    cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Shared Function Vrednost(ByVal Sql As String, ByVal ParamArray Parametri() As Object) As Object
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Using cmd As New SqlCommand(Sql, cn)
-                For i As Integer = 0 To Parametri.Length - 1 Step 2
-                    cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
     End Function
 
     ''' <summary>A complete record as the ERP sends it: every column it leaves empty gets its type's empty value.</summary>
@@ -422,7 +395,12 @@ Public Class ERPTests
     <Fact>
     Public Sub SnimiOrgJed_IzERPaSeCuvaSaVerzijom()
         Dim Folder = TestBaza.NovaBaza()
-        Izvrsi("INSERT INTO dbo.OrgJed (OrgJedID, Naziv, Mesto, OJNAPID, IsCurrent) VALUES ('001', 'Lokalna', 'Beograd', '', 1)")
+        Dim Lokalna As New clsOrgJed
+        Lokalna.OrgJedID = "001"
+        Lokalna.Naziv = "Lokalna"
+        Lokalna.Mesto = "Beograd"
+        Lokalna.OJNAPID = ""
+        Call New clsOrgJedUser().SnimiDefaultOrgJed(Lokalna)
         Assert.Equal(0, ERP.DajOrgJedMaxVerziju())
         Dim ds As New DSOrgJed
         ds.OrgJed.Columns.Add("Verzija", GetType(Integer))
