@@ -213,6 +213,98 @@ Public Class PregledTests
         Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Opis"))).OrderBy(Function(s) s).ToArray()
     End Function
 
+    <Fact>
+    Public Sub UcitajIzvestajOsnova_KorisniciPozicijeIRubrikaA()
+        TestBaza.NovaBaza()
+        SnimiDeklaracijeZaIzvestaje()
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Dim Korisnici = Pregled.UcitajIzvestajOsnova(1, #2026-03-01#, #2026-03-31#, 0, False)
+        Assert.Equal({"Petar Petrović"}, Opisi(Korisnici))
+        Assert.Equal(KorisnikID, CStr(Korisnici.Rows(0)("KorisnikID")))
+        Assert.Equal(0, CInt(Korisnici.Rows(0)("UKSve")))
+
+        Assert.Equal({"P-1", "P-2"}, Opisi(Pregled.UcitajIzvestajOsnova(2, #2026-03-01#, #2026-03-31#, 0, False)))
+        Assert.Equal({"P-2"}, Opisi(Pregled.UcitajIzvestajOsnova(2, #2026-03-04#, #2026-03-31#, 0, False)))
+        Assert.Equal({"A1", "A2"}, Opisi(Pregled.UcitajIzvestajOsnova(3, #2026-03-01#, #2026-03-31#, 0, False)))
+        ' none has a customs mark yet
+        Assert.Equal(0, Pregled.UcitajIzvestajOsnova(3, #2026-03-01#, #2026-03-31#, 0, True).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UcitajPregledPrometa_PoZemljiUslovuIsporukeITarifi()
+        TestBaza.NovaBaza()
+        SnimiDeklaracijeZaIzvestaje()
+        Dim Pregled As New clsPregledDokumenataUser
+
+        ' 15: the country of RUB16P1, else the item's origin RUB34P1
+        Dim Zemlje = Pregled.UcitajPregledPrometa(0, #2026-03-01#, #2026-03-31#, 7, 10)
+        Assert.Equal({"RS", "IT"}, Zemlje.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Sifra"))).ToArray())
+        Assert.Equal(5, CInt(Zemlje.Rows(0)("BrojNaimenovanja")))
+        Assert.Equal(2, CInt(Zemlje.Rows(0)("BrojDeklaracija")))
+        Assert.Equal(1, CInt(Zemlje.Rows(1)("BrojNaimenovanja")))
+        Assert.Equal(1, Pregled.UcitajPregledPrometa(0, #2026-03-01#, #2026-03-31#, 7, 1).Rows.Count)
+
+        ' 16: delivery terms
+        Dim Uslovi = Pregled.UcitajPregledPrometa(1, #2026-03-01#, #2026-03-31#, 7, 10)
+        Assert.Equal(1, Uslovi.Rows.Count)
+        Assert.Equal("FCO", CStr(Uslovi.Rows(0)("Sifra")))
+        Assert.Equal(6, CInt(Uslovi.Rows(0)("BrojNaimenovanja")))
+        Assert.Equal(3, CInt(Uslovi.Rows(0)("BrojDeklaracija")))
+
+        ' 17: tariff numbers, formatted
+        Dim Tarife = Pregled.UcitajPregledPrometa(2, #2026-03-01#, #2026-03-31#, 7, 10)
+        Assert.Equal({"8471 30 00 00 12", "9403 60 00 00 00"}, Tarife.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Sifra"))).OrderBy(Function(s) s).ToArray())
+        Assert.Equal({3, 3}, Tarife.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("BrojNaimenovanja"))).ToArray())
+        Assert.Equal({2, 2}, Tarife.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("BrojDeklaracija"))).ToArray())
+
+        ' job 8 has no declarations
+        Assert.Equal(0, Pregled.UcitajPregledPrometa(2, #2026-03-01#, #2026-03-31#, 8, 10).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UcitajIzvestaj_PoKorisnikuPozicijiIRubriciA()
+        TestBaza.NovaBaza()
+        SnimiDeklaracijeZaIzvestaje()
+        Dim Pregled As New clsPregledDokumenataUser
+
+        ' documents and items of the user
+        Assert.Equal(3, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-03-01#, #2026-03-31#, 0, False, False))
+        Assert.Equal(6, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-03-01#, #2026-03-31#, 0, False, True))
+        Assert.Equal(2, Pregled.UcitajIzvestaj(1, KorisnikID, "(40)", #2026-03-01#, #2026-03-31#, 0, False, False))
+        ' position
+        Assert.Equal(2, Pregled.UcitajIzvestaj(2, "P-2", "", #2026-03-01#, #2026-03-31#, 0, False, False))
+        Assert.Equal(1, Pregled.UcitajIzvestaj(2, "P-2", "(40, 41)", #2026-03-01#, #2026-03-31#, 0, False, True))
+        ' field A
+        Assert.Equal(3, Pregled.UcitajIzvestaj(3, "A1", "", #2026-03-01#, #2026-03-31#, 0, False, True))
+        Assert.Equal(1, Pregled.UcitajIzvestaj(3, "A2", "(42)", #2026-03-01#, #2026-03-31#, 0, False, False))
+        ' none has a customs mark
+        Assert.Equal(0, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-03-01#, #2026-03-31#, 0, True, False))
+    End Sub
+
+    <Fact>
+    Public Sub UcitajSpecifikacijuIzvoz()
+        TestBaza.NovaBaza()
+        SnimiDeklaracijeZaIzvestaje()
+        Dim Spec = New clsPregledDokumenataUser().UcitajSpecifikacijuIzvoz("'000001', '000003'")
+
+        Assert.Equal(2, Spec.Rows.Count)
+        Dim Prva As DataRow = Spec.Rows(0)
+        Assert.Equal(1, CInt(Prva("RB")))
+        Assert.Equal("000001", CStr(Prva("BrojDokumenta")))
+        Assert.Equal("BG/123-AA", CStr(Prva("BrojVozila")))
+        Assert.Equal("C1", CStr(Prva("DokumentSifra")))
+        Assert.Equal(20D, CDec(Prva("Bruto")))
+        Assert.Equal("Roba 1", CStr(Prva("OpisRobe")))
+        Assert.Equal("DE", CStr(Prva("RUB17P1")))
+        Assert.Equal("FAK-P-1, ", CStr(Prva("Fakture")))
+        Dim Druga As DataRow = Spec.Rows(1)
+        Assert.Equal(2, CInt(Druga("RB")))
+        Assert.Equal("000003", CStr(Druga("BrojDokumenta")))
+        Assert.Equal(30D, CDec(Druga("Bruto")))
+        Assert.Equal(3, CInt(Druga("RUB6P1")))
+    End Sub
+
     ' ---- notes, descriptions, KC date, customs mark ----
 
     <Fact>
@@ -279,6 +371,23 @@ Public Class PregledTests
         Dim Nalog As DataRow = NalogSS.UcitajNalogSS("SS-1").NalogSS(0)
         Assert.Equal("Prevoz masina", CStr(Nalog("Opis")))
         Assert.Equal("P-5", CStr(Nalog("Pozicija")))
+    End Sub
+
+    <Fact>
+    Public Sub UpisiCarinskuOznaku_UlaziUIzvestajePoDatumuOznake()
+        TestBaza.NovaBaza()
+        SnimiDeklaracijeZaIzvestaje()
+        Dim Pregled As New clsPregledDokumenataUser
+
+        Pregled.UpisiCarinskuOznaku("000003", "1", "C-4711", #2026-04-02#)
+
+        ' by the date of the customs mark: only 000003, in April
+        Assert.Equal(1, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-04-01#, #2026-04-30#, 2, True, False))
+        Assert.Equal(3, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-04-01#, #2026-04-30#, 2, True, True))
+        Assert.Equal(2, Pregled.UcitajIzvestaj(1, KorisnikID, "", #2026-03-01#, #2026-03-31#, 0, False, False))
+        Assert.Equal({"P-2"}, Opisi(Pregled.UcitajIzvestajOsnova(2, #2026-04-01#, #2026-04-30#, 2, True)))
+        Assert.Equal("C-4711", CStr(Pregled.UcitajSpecifikacijuIzvoz("'000003'").Rows(0)("CarinskaOznaka")))
+        Assert.Equal({"000003"}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(1), 1, #2026-04-01#, #2026-04-30#, 2, "")))
     End Sub
 
     ' ---- deletion ----
