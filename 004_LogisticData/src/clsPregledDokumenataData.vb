@@ -222,12 +222,14 @@ Public Class clsPregledDokumenataData
                               "SpecifikacijaIsprava", "BrojDeklaracije", _
                               "SpecifikacijaVozila", "BrojDeklaracije", _
                               "DeklaracijaNaimenovanje", "BrojDeklaracije", _
+                              "ERPPrimalac", "BrojDokumenta", _
                               "Deklaracija", "BrojDokumenta")
     End Sub
 
     Public Sub ObrisiSazetuDeklaraciju(ByVal BrojDokumenta As String)
         Obrisi(BrojDokumenta, "SpecifikacijaVozilaSD", "BrojDeklaracije", _
                               "SazetaDeklaracijaNaimenovanje", "BrojDeklaracije", _
+                              "ERPPrimalac", "BrojDokumenta", _
                               "SazetaDeklaracija", "BrojDokumenta")
     End Sub
 
