@@ -59,6 +59,13 @@ Module Primer
         Dim Otvorena As clsDeklaracija = JCI.OtvoriDeklraciju(Deklaracija.BrojDokumenta)
         Console.WriteLine("Deklaracija " & Otvorena.BrojDokumenta & ": " & Otvorena.RUB1P1 & ", " & Otvorena.RUB8P1 & ", " &
                           Otvorena.Naimenovanja.Count & " naimenovanje: " & Otvorena.Naimenovanja(0).RUB31P4 & " " & Otvorena.Naimenovanja(0).RUB35P1 & " kg")
+
+        ' The documents of every kind, all dates.
+        Dim Vrste As New ArrayList({1, 2, 5, 6, 7, 8, 9, 10})
+        Console.WriteLine("Dokumenta:")
+        For Each Dokument As DataRow In New clsPregledDokumenataUser().UcitajDokumenta(New ArrayList, Vrste, 0, Nothing, Nothing, 0, "").Rows
+            Console.WriteLine("  vrsta " & Dokument("VrstaDokumentaID").ToString() & ", broj " & Dokument("BrojDokumenta").ToString() & ", " & CDate(Dokument("Datum")).ToShortDateString())
+        Next
     End Sub
 
 End Module
