@@ -376,13 +376,13 @@ Public Class EPDTests
         p.Operacija = "POLLING"
         NAP.SnimiStatusnuPoruku(p)
         NAP.SnimiStatusnuPoruku(Poruka(Broj, "msg-9", "STATUS", "Nije polling"))
-
-        NAP.OznaciPorukuNepotvrdjena("poll-1")
-        NAP.OznaciPorukuNepotvrdjena("msg-9")
         Assert.Equal({"poll-1"}, NAP.UcitajNepotvrdjenePollingPoruke().Select(Function(r) r.MessageID))
 
         NAP.PotvridStatusPoruke("poll-1")
         Assert.Empty(NAP.UcitajNepotvrdjenePollingPoruke())
+
+        NAP.OznaciPorukuNepotvrdjena("poll-1")
+        Assert.Equal({"poll-1"}, NAP.UcitajNepotvrdjenePollingPoruke().Select(Function(r) r.MessageID))
     End Sub
 
     <Fact>

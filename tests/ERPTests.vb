@@ -132,6 +132,12 @@ Public Class ERPTests
         Assert.Equal("Vijci", CStr(Deklaracija.Naimenovanja(0).RUB31P2))
         Assert.Equal("CAR", CStr(Deklaracija.Naimenovanja(0).Obracuni(0).Vrsta))
         Assert.Equal("002", CStr(Assert.Single(ERP.UcitajPrimaoceZaDokument("100").ERPPrimalac)("OrgJedID")))
+
+        Dim Ponovo As DSDeklaracijaERP = DeklaracijaIzERPa("100")
+        Ponovo.Deklaracija.Rows(0)("Opis") = DBNull.Value
+        ERP.SnimiDeklaraciju(Ponovo)
+
+        Assert.DoesNotContain("<Opis>", ERP.DajDeklaraciju("100"))
     End Sub
 
     <Fact>
@@ -164,7 +170,8 @@ Public Class ERPTests
         Dim Stara As Byte() = Deklaracija.Izmena
         Call New clsJCIUser().SnimiDeklaraciju(Deklaracija)
 
-        Assert.ThrowsAny(Of Exception)(Function() ERP.ObeleziDokumentZaERP(Deklaracija.BrojDokumenta, 1, Stara))
+        Dim ex = Assert.Throws(Of Exception)(Function() ERP.ObeleziDokumentZaERP(Deklaracija.BrojDokumenta, 1, Stara))
+        Assert.StartsWith("Dokument je u međuvremenu izmenio drugi korisnik!", ex.Message)
 
         Assert.Empty(ERP.DajListuDokumenataERP().vDokumentacija)
     End Sub
@@ -257,7 +264,6 @@ Public Class ERPTests
         Nalog("DatumKreiranja") = New Date(2024, 6, 2)
         Nalog("VrstaNalogaID") = 1
         Nalog("TipNaloga") = 2
-        Nalog("StatusNaloga") = 0
         ds.NalogSS.Rows.Add(Nalog)
         Dim Isprava As DataRow = ds.NalogSSIsprave.NewRow()
         Isprava("BrojNaloga") = BrojNaloga
@@ -403,7 +409,6 @@ Public Class ERPTests
         Call New clsOrgJedUser().SnimiDefaultOrgJed(Lokalna)
         Assert.Equal(0, ERP.DajOrgJedMaxVerziju())
         Dim ds As New DSOrgJed
-        ds.OrgJed.Columns.Add("Verzija", GetType(Integer))
         For Each Jedinica In {New Object() {"001", "Centrala", 3}, New Object() {"002", "Ispostava Horgos", 5}}
             Dim Red As DataRow = ds.OrgJed.NewRow()
             Red("OrgJedID") = Jedinica(0)
@@ -466,10 +471,13 @@ Public Class ERPTests
         Ugovor("BrojUgovora") = "U-41"
         Ugovor("PIB") = "100200300"
         Ugovor("DatumPotpisivanja") = New Date(2024, 1, 15)
+        Ugovor("RokUsluga") = 30
+        Ugovor("StatusID") = 1
         ds.Ugovor.Rows.Add(Ugovor)
         Dim Cena As DataRow = ds.UgovorCene.NewRow()
         Cena("UgovorID") = 41L
         Cena("SifraUsluge") = "CAR"
+        Cena("NazivUsluge") = "Carinjenje"
         Cena("Iznos") = 1500D
         ds.UgovorCene.Rows.Add(Cena)
         Dim Kamata As DataRow = ds.UgovorenaKamata.NewRow()

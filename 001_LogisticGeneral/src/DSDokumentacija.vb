@@ -38,16 +38,6 @@ Partial Public Class DSDokumentacija
             MyBase.Columns.Add(Me.columnBrojDokumenta)
             Me.columnVrstaDokumentaID = New Global.System.Data.DataColumn("VrstaDokumentaID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVrstaDokumentaID)
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("BrojOriginalDokumenta", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("OrgJedID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("KorisnikID", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("TipDokumenta", GetType(Byte), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("EPDStatus", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Datum", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Pozicija", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Opis", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("Napomena", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("BrojAgenta", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public ReadOnly Property BrojDokumentaColumn() As Global.System.Data.DataColumn

@@ -41,6 +41,7 @@ Partial Public Class DSOrgJed
             MyBase.Columns.Add(Me.columnOJNAPID)
             Me.columnIsCurrent = New Global.System.Data.DataColumn("IsCurrent", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIsCurrent)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Verzija", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public ReadOnly Property OrgJedIDColumn() As Global.System.Data.DataColumn

@@ -5,8 +5,8 @@ Imports Logistic.General
 ''' status messages (NAPPoruka) that the customs system sends. NAP covers declarations (kind 1).
 ''' Messages of type ACK acknowledge a submission; the customs account arrives as the attachment
 ''' (Prilog) of a message of type CR, the authorised JCI as the attachment of a message of type JCI.
-''' Polling messages (Operacija POLLING) are confirmed to the customs system once saved; one whose
-''' confirmation failed is marked unconfirmed (Potvrdjena = 0) to be confirmed again.
+''' A message is saved unconfirmed (Potvrdjena = 0); a polling message (Operacija POLLING) is marked
+''' confirmed once its receipt is confirmed to the customs system, or unconfirmed again when that failed.
 ''' </summary>
 Public Class clsEPDNAPData
 
@@ -89,14 +89,13 @@ Public Class clsEPDNAPData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET EPDStatus = @EPDStatus, BrojAgenta = @BrojAgenta, ScenarioID = @ScenarioID, " & _
-                "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", cn)
+                "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta", cn)
             cmd.Parameters.AddWithValue("@EPDStatus", EPDStatus)
             cmd.Parameters.AddWithValue("@BrojAgenta", ParametarIliNull(BrojAgenta))
             cmd.Parameters.AddWithValue("@ScenarioID", ScenarioID)
             cmd.Parameters.AddWithValue("@PackageID", PackageID)
             cmd.Parameters.AddWithValue("@NAPStatus", NAPStatus)
             cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.Parameters.AddWithValue("@VrstaDokumentaID", VrstaDokumentaID)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -105,10 +104,8 @@ Public Class clsEPDNAPData
     Public Sub ResetujStatusNAP(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL " & _
-                "WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", cn)
+            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL WHERE BrojDokumenta = @BrojDokumenta", cn)
             cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.Parameters.AddWithValue("@VrstaDokumentaID", VrstaDokumentaID)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -127,9 +124,9 @@ Public Class clsEPDNAPData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Dim cmd As New SqlCommand("INSERT INTO dbo.NAPPoruka (Operacija, MessageID, TipPoruke, Rezultat, SifraPoruke, Opis, Datum, DatumNAP, " & _
-                "PackageID, ScenarioID, BrojDokumenta, KorisnikID, ErrCode, ErrType, ErrDescr, Prilog, BrojKontrolnik, LG) " & _
+                "PackageID, ScenarioID, BrojDokumenta, KorisnikID, ErrCode, ErrType, ErrDescr, Prilog, BrojKontrolnik, LG, Potvrdjena) " & _
                 "VALUES (@Operacija, @MessageID, @TipPoruke, @Rezultat, @SifraPoruke, @Opis, GETDATE(), @DatumNAP, " & _
-                "@PackageID, @ScenarioID, @BrojDokumenta, @KorisnikID, @ErrCode, @ErrType, @ErrDescr, @Prilog, @BrojKontrolnik, @LG)", cn)
+                "@PackageID, @ScenarioID, @BrojDokumenta, @KorisnikID, @ErrCode, @ErrType, @ErrDescr, @Prilog, @BrojKontrolnik, @LG, 0)", cn)
             With statusnaPoruka
                 cmd.Parameters.AddWithValue("@Operacija", ParametarIliNull(.Operacija))
                 cmd.Parameters.AddWithValue("@MessageID", ParametarIliNull(.MessageID))
@@ -214,11 +211,14 @@ Public Class clsEPDNAPData
     Private Function PoslednjaPoruka(ByVal Kolona As String, ByVal TipPoruke As String, ByVal BrojDokumenta As String) As String
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 [" & Kolona & "] FROM dbo.NAPPoruka WHERE BrojDokumenta = @BrojDokumenta AND TipPoruke = @TipPoruke " & _
+            Dim cmd As New SqlCommand("SELECT TOP 1 Opis, Prilog FROM dbo.NAPPoruka WHERE BrojDokumenta = @BrojDokumenta AND TipPoruke = @TipPoruke " & _
                 "ORDER BY PorukaID DESC", cn)
             cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
             cmd.Parameters.AddWithValue("@TipPoruke", TipPoruke)
-            Return Tekst(cmd.ExecuteScalar())
+            Using r As SqlDataReader = cmd.ExecuteReader()
+                If Not r.Read() Then Return ""
+                Return Tekst(r(Kolona))
+            End Using
         End Using
     End Function
 

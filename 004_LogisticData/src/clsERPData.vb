@@ -375,7 +375,7 @@ Public Class clsERPData
 
     ''' <summary>
     ''' The SS order from the ERP with its documents and specifications: a new one is inserted
-    ''' with ERP status 0, and the order is marked as changed by the ERP.
+    ''' with ERP status 0 and order status 0 (open), and the order is marked as changed by the ERP.
     ''' </summary>
     Public Sub SnimiNalogKomercijala(ByVal objDSNalog As DSNalogSSKomERP)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
@@ -391,6 +391,7 @@ Public Class clsERPData
                 Dim NoviNalog As New Dictionary(Of String, Object)
                 NoviNalog.Add("ERPStatus", ERPNijeZaERP)
                 NoviNalog.Add("AzuriranERP", 0)
+                NoviNalog.Add("StatusNaloga", 0)
                 Upisi(cn, tr, objDSNalog.NalogSS, "NalogSS", NoviNalog, "BrojNaloga")
                 Upisi(cn, tr, objDSNalog.NalogSSIsprave, "NalogSSIsprave", "BrojNaloga", "RedniBroj")
                 Upisi(cn, tr, objDSNalog.SpecIspravaNalogSS, "SpecIspravaNalogSS", "BrojNaloga", "RedniBroj")
@@ -460,7 +461,7 @@ Public Class clsERPData
     End Function
 
     ''' <summary>
-    ''' The org units from the ERP, with their Verzija when the table brings one. Which unit is
+    ''' The org units from the ERP, with their Verzija. Which unit is
     ''' the local one (IsCurrent) is this installation's own setting and is not taken over.
     ''' </summary>
     Public Sub SnimiOrgJed(ByVal objDSOrgJed As DSOrgJed)
@@ -675,9 +676,9 @@ Public Class clsERPData
     End Sub
 
     ''' <summary>
-    ''' Updates each row that the database table has under its key and inserts the others, with
-    ''' the columns both tables have and the row holds a value for; NoviRed gives values of
-    ''' columns a new row needs besides.
+    ''' Updates each row that the database table has under its key with the columns both tables
+    ''' have, and inserts the others with those columns the row holds a value for; NoviRed gives
+    ''' values of columns a new row needs besides.
     ''' </summary>
     Private Shared Sub Upisi(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable, NazivUBazi As String, _
                              NoviRed As Dictionary(Of String, Object), ByVal ParamArray Kljuc As String())
@@ -689,7 +690,7 @@ Public Class clsERPData
             DodajParametre(cmdProvera, red, Kljuc)
             Dim cmd As SqlCommand
             If CInt(cmdProvera.ExecuteScalar()) > 0 Then
-                Dim Ostale As List(Of String) = Pune.Where(Function(k) Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
+                Dim Ostale As List(Of String) = Kolone.Where(Function(k) Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
                 If Ostale.Count = 0 Then Continue For
                 cmd = New SqlCommand(UpitIzmene(NazivUBazi, Ostale, Kljuc), cn, tr)
                 DodajParametre(cmd, red, Ostale)

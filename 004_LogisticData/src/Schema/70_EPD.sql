@@ -14,8 +14,8 @@ ALTER TABLE dbo.Deklaracija ADD NAP nvarchar(max) NULL
 GO
 ALTER TABLE dbo.Deklaracija ADD Autorizovan int NULL
 GO
--- Status messages of NAP. Potvrdjena: NULL as saved, 1 when its receipt was confirmed,
--- 0 when the confirmation failed (to be confirmed again).
+-- Status messages of NAP. Potvrdjena: 0 as saved or when the confirmation failed (to be confirmed
+-- again), 1 when its receipt was confirmed.
 CREATE TABLE dbo.NAPPoruka (
     PorukaID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     Operacija nvarchar(50) NOT NULL,

@@ -3,13 +3,10 @@
 -- ERP, 2 handed over. ERPStatus of an SS order (column of part 5): 0 in preparation, 1 marked for
 -- the ERP, 2 handed over, 3 confirmed by the ERP, 4 cancelled by the ERP; its StatusNaloga:
 -- 0 open, 1 confirmed, 2 cancelled; its AzuriranERP: 1 while a change from the ERP is not reviewed.
+-- The customs mark (CarinskaOznaka) of both comes with 60_Pregled.sql.
 ALTER TABLE dbo.Deklaracija ADD ERPStatus int
 GO
-ALTER TABLE dbo.Deklaracija ADD CarinskaOznaka nvarchar(max)
-GO
 ALTER TABLE dbo.SazetaDeklaracija ADD ERPStatus int
-GO
-ALTER TABLE dbo.SazetaDeklaracija ADD CarinskaOznaka nvarchar(max)
 GO
 
 -- The org units a document goes to through the ERP; Status 1 once it is handed over.
