@@ -42,18 +42,8 @@ Public Class clsCT2Data
 
     Public Function UcitajCT2(ByVal BrojDokumenta As String) As DSCT2
         Dim ds As New DSCT2
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.CT2 WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.CT2)
-
-            Dim cmdBIS As New SqlCommand("SELECT * FROM dbo.CT2BIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmdBIS.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim daBIS As New SqlDataAdapter(cmdBIS)
-            daBIS.Fill(ds.CT2BIS)
-        End Using
+        Napuni(ds.CT2, "SELECT * FROM dbo.CT2 WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.CT2BIS, "SELECT * FROM dbo.CT2BIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -68,28 +58,15 @@ Public Class clsCT2Data
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Broj As String = objCT2.BrojDokumenta
-                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr)
+                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "CT2")
 
-                Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.CT2 WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Stara As Object = cmd.ExecuteScalar()
-                If Stara Is Nothing OrElse IsDBNull(Stara) Then
-                    cmd = New SqlCommand(SqlInsert, cn, tr)
-                Else
-                    If objCT2.Izmena IsNot Nothing AndAlso Not CType(Stara, Byte()).SequenceEqual(objCT2.Izmena) Then
-                        Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
-                    End If
-                    cmd = New SqlCommand(SqlUpdate, cn, tr)
-                End If
+                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "CT2", Broj, objCT2.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objCT2, Broj)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand("DELETE FROM dbo.CT2BIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                cmd.ExecuteNonQuery()
+                Komanda("DELETE FROM dbo.CT2BIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", Broj).ExecuteNonQuery()
                 For Each objBIS As clsCT2BIS In objCT2.CT2BIS
-                    cmd = New SqlCommand(SqlInsertBIS, cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
+                    cmd = Komanda(SqlInsertBIS, cn, tr, "@BrojDokumenta", Broj)
                     cmd.Parameters.AddWithValue("@RedniBroj", objBIS.RedniBroj)
                     cmd.Parameters.AddWithValue("@RUB6P1", objBIS.RUB6P1)
                     cmd.Parameters.AddWithValue("@RUB7P1", objBIS.RUB7P1)
@@ -112,9 +89,7 @@ Public Class clsCT2Data
                     cmd.ExecuteNonQuery()
                 Next
 
-                cmd = New SqlCommand("SELECT Izmena FROM dbo.CT2 WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Izmena As Byte() = CType(cmd.ExecuteScalar(), Byte())
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "CT2", Broj)
                 tr.Commit()
 
                 objCT2.BrojDokumenta = Broj
@@ -134,14 +109,7 @@ Public Class clsCT2Data
     ''' when it has none.
     ''' </summary>
     Public Function UcitajBrojCT2ZaDeklaraciju(ByVal BrojDeklaracije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojDokumenta FROM dbo.CT2 WHERE BrojOriginalDokumenta = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            Dim Broj As Object = cmd.ExecuteScalar()
-            If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-            Return CStr(Broj)
-        End Using
+        Return BrojZaDeklaraciju("CT2", BrojDeklaracije)
     End Function
 
     Private Sub DodajParametre(ByVal cmd As SqlCommand, ByVal objCT2 As clsCT2, ByVal Broj As String)
@@ -197,21 +165,5 @@ Public Class clsCT2Data
         cmd.Parameters.AddWithValue("@RUB13P4", objCT2.RUB13P4)
         cmd.Parameters.AddWithValue("@RUB13P5", objCT2.RUB13P5)
     End Sub
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.CT2.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.CT2", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
-    End Function
 
 End Class

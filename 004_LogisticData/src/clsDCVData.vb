@@ -53,18 +53,8 @@ Public Class clsDCVData
 
     Public Function UcitajDCV(ByVal BrojDokumenta As String) As DSDCV
         Dim ds As New DSDCV
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.DCV WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.DCV)
-
-            Dim cmdBIS As New SqlCommand("SELECT * FROM dbo.DCVBIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmdBIS.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim daBIS As New SqlDataAdapter(cmdBIS)
-            daBIS.Fill(ds.DCVBIS)
-        End Using
+        Napuni(ds.DCV, "SELECT * FROM dbo.DCV WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.DCVBIS, "SELECT * FROM dbo.DCVBIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -78,10 +68,9 @@ Public Class clsDCVData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Broj As String = objDCV.BrojDokumenta
-                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr)
+                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "DCV")
 
-                Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.DCV WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
+                Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo.DCV WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", Broj)
                 If CInt(cmd.ExecuteScalar()) = 0 Then
                     cmd = New SqlCommand(SqlInsert, cn, tr)
                 Else
@@ -90,12 +79,9 @@ Public Class clsDCVData
                 DodajParametre(cmd, objDCV, Broj)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand("DELETE FROM dbo.DCVBIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                cmd.ExecuteNonQuery()
+                Komanda("DELETE FROM dbo.DCVBIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", Broj).ExecuteNonQuery()
                 For Each objBIS As clsDCVBIS In objDCV.DCVBIS
-                    cmd = New SqlCommand(SqlInsertBIS, cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
+                    cmd = Komanda(SqlInsertBIS, cn, tr, "@BrojDokumenta", Broj)
                     cmd.Parameters.AddWithValue("@RedniBroj", objBIS.RedniBroj)
                     cmd.Parameters.AddWithValue("@RUBSB2", objBIS.RUBSB2)
                     cmd.Parameters.AddWithValue("@RUBNP1", objBIS.RUBNP1)
@@ -195,14 +181,7 @@ Public Class clsDCVData
     ''' when it has none.
     ''' </summary>
     Public Function UcitajBrojDCVZaDeklaraciju(ByVal BrojDeklaracije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojDokumenta FROM dbo.DCV WHERE BrojOriginalDokumenta = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            Dim Broj As Object = cmd.ExecuteScalar()
-            If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-            Return CStr(Broj)
-        End Using
+        Return BrojZaDeklaraciju("DCV", BrojDeklaracije)
     End Function
 
     Private Sub DodajParametre(ByVal cmd As SqlCommand, ByVal objDCV As clsDCV, ByVal Broj As String)
@@ -253,21 +232,5 @@ Public Class clsDCVData
         cmd.Parameters.AddWithValue("@RUB10P3", objDCV.RUB10P3)
         cmd.Parameters.AddWithValue("@RUB10P4", objDCV.RUB10P4)
     End Sub
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.DCV.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.DCV", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
-    End Function
 
 End Class

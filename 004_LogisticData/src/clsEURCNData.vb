@@ -40,13 +40,7 @@ Public Class clsEURCNData
 
     Public Function UcitajEURCN(ByVal BrojDokumenta As String) As DSEURCN
         Dim ds As New DSEURCN
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.EURCN WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.EURCN)
-        End Using
+        Napuni(ds.EURCN, "SELECT * FROM dbo.EURCN WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -61,25 +55,13 @@ Public Class clsEURCNData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Broj As String = objEURCN.BrojDokumenta
-                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr)
+                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "EURCN")
 
-                Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.EURCN WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Stara As Object = cmd.ExecuteScalar()
-                If Stara Is Nothing OrElse IsDBNull(Stara) Then
-                    cmd = New SqlCommand(SqlInsert, cn, tr)
-                Else
-                    If objEURCN.Izmena IsNot Nothing AndAlso Not CType(Stara, Byte()).SequenceEqual(objEURCN.Izmena) Then
-                        Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
-                    End If
-                    cmd = New SqlCommand(SqlUpdate, cn, tr)
-                End If
+                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "EURCN", Broj, objEURCN.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objEURCN, Broj)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand("SELECT Izmena FROM dbo.EURCN WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Izmena As Byte() = CType(cmd.ExecuteScalar(), Byte())
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "EURCN", Broj)
                 tr.Commit()
 
                 objEURCN.BrojDokumenta = Broj
@@ -96,14 +78,7 @@ Public Class clsEURCNData
     ''' when it has none.
     ''' </summary>
     Public Function UcitajBrojEURCNZaDeklaraciju(ByVal BrojDeklaracije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojDokumenta FROM dbo.EURCN WHERE BrojOriginalDokumenta = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            Dim Broj As Object = cmd.ExecuteScalar()
-            If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-            Return CStr(Broj)
-        End Using
+        Return BrojZaDeklaraciju("EURCN", BrojDeklaracije)
     End Function
 
     Private Sub DodajParametre(ByVal cmd As SqlCommand, ByVal objEURCN As clsEURCN, ByVal Broj As String)
@@ -169,21 +144,5 @@ Public Class clsEURCNData
         cmd.Parameters.AddWithValue("@RUB14P6", objEURCN.RUB14P6)
         cmd.Parameters.AddWithValue("@RUB14P7", objEURCN.RUB14P7)
     End Sub
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.EURCN.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.EURCN", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
-    End Function
 
 End Class

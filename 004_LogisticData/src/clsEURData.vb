@@ -40,18 +40,8 @@ Public Class clsEURData
 
     Public Function UcitajEUR(ByVal BrojDokumenta As String) As DSEUR
         Dim ds As New DSEUR
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.EUR WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.EUR)
-
-            Dim cmdBIS As New SqlCommand("SELECT * FROM dbo.EURBIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmdBIS.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim daBIS As New SqlDataAdapter(cmdBIS)
-            daBIS.Fill(ds.EURBIS)
-        End Using
+        Napuni(ds.EUR, "SELECT * FROM dbo.EUR WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.EURBIS, "SELECT * FROM dbo.EURBIS WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -66,28 +56,15 @@ Public Class clsEURData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Broj As String = objEUR.BrojDokumenta
-                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr)
+                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "EUR")
 
-                Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.EUR WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Stara As Object = cmd.ExecuteScalar()
-                If Stara Is Nothing OrElse IsDBNull(Stara) Then
-                    cmd = New SqlCommand(SqlInsert, cn, tr)
-                Else
-                    If objEUR.Izmena IsNot Nothing AndAlso Not CType(Stara, Byte()).SequenceEqual(objEUR.Izmena) Then
-                        Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
-                    End If
-                    cmd = New SqlCommand(SqlUpdate, cn, tr)
-                End If
+                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "EUR", Broj, objEUR.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objEUR, Broj)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand("DELETE FROM dbo.EURBIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                cmd.ExecuteNonQuery()
+                Komanda("DELETE FROM dbo.EURBIS WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", Broj).ExecuteNonQuery()
                 For Each objBIS As clsEURBIS In objEUR.EURBIS
-                    cmd = New SqlCommand(SqlInsertBIS, cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
+                    cmd = Komanda(SqlInsertBIS, cn, tr, "@BrojDokumenta", Broj)
                     cmd.Parameters.AddWithValue("@RedniBroj", objBIS.RedniBroj)
                     cmd.Parameters.AddWithValue("@RUB1P1", objBIS.RUB1P1)
                     cmd.Parameters.AddWithValue("@RUB1P2", objBIS.RUB1P2)
@@ -105,9 +82,7 @@ Public Class clsEURData
                     cmd.ExecuteNonQuery()
                 Next
 
-                cmd = New SqlCommand("SELECT Izmena FROM dbo.EUR WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Izmena As Byte() = CType(cmd.ExecuteScalar(), Byte())
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "EUR", Broj)
                 tr.Commit()
 
                 objEUR.BrojDokumenta = Broj
@@ -127,14 +102,7 @@ Public Class clsEURData
     ''' when it has none.
     ''' </summary>
     Public Function UcitajBrojEURZaDeklaraciju(ByVal BrojDeklaracije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojDokumenta FROM dbo.EUR WHERE BrojOriginalDokumenta = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            Dim Broj As Object = cmd.ExecuteScalar()
-            If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-            Return CStr(Broj)
-        End Using
+        Return BrojZaDeklaraciju("EUR", BrojDeklaracije)
     End Function
 
     Private Sub DodajParametre(ByVal cmd As SqlCommand, ByVal objEUR As clsEUR, ByVal Broj As String)
@@ -189,21 +157,5 @@ Public Class clsEURData
         cmd.Parameters.AddWithValue("@RUB12P3", objEUR.RUB12P3)
         cmd.Parameters.AddWithValue("@RUB12P4", objEUR.RUB12P4)
     End Sub
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.EUR.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.EUR", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
-    End Function
 
 End Class

@@ -41,13 +41,7 @@ Public Class clsFBLData
 
     Public Function UcitajFBL(ByVal BrojDokumenta As String) As DSFBL
         Dim ds As New DSFBL
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.FBL WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.FBL)
-        End Using
+        Napuni(ds.FBL, "SELECT * FROM dbo.FBL WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -62,25 +56,13 @@ Public Class clsFBLData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Broj As String = objFBL.BrojDokumenta
-                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr)
+                If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "FBL")
 
-                Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.FBL WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Stara As Object = cmd.ExecuteScalar()
-                If Stara Is Nothing OrElse IsDBNull(Stara) Then
-                    cmd = New SqlCommand(SqlInsert, cn, tr)
-                Else
-                    If objFBL.Izmena IsNot Nothing AndAlso Not CType(Stara, Byte()).SequenceEqual(objFBL.Izmena) Then
-                        Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
-                    End If
-                    cmd = New SqlCommand(SqlUpdate, cn, tr)
-                End If
+                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "FBL", Broj, objFBL.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objFBL, Broj)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand("SELECT Izmena FROM dbo.FBL WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                Dim Izmena As Byte() = CType(cmd.ExecuteScalar(), Byte())
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "FBL", Broj)
                 tr.Commit()
 
                 objFBL.BrojDokumenta = Broj
@@ -173,21 +155,5 @@ Public Class clsFBLData
         cmd.Parameters.AddWithValue("@R18P4", objFBL.R18P4)
         cmd.Parameters.AddWithValue("@R18P5", objFBL.R18P5)
     End Sub
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.FBL.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.FBL", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
-    End Function
 
 End Class

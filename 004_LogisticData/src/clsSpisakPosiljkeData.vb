@@ -18,13 +18,7 @@ Public Class clsSpisakPosiljkeData
 
     Public Function UcitajSpisakPosiljke(ByVal BrojDokumenta As String) As DSSpisakPosiljke
         Dim ds As New DSSpisakPosiljke
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.SpisakPosiljke)
-        End Using
+        Napuni(ds.SpisakPosiljke, "SELECT * FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -43,18 +37,15 @@ Public Class clsSpisakPosiljkeData
                 For Each objSP As clsSpisakPosiljke In ListaSpisakPosiljke
                     Dim Broj As String = objSP.BrojDokumenta
                     If Broj = "" Then
-                        If NoviBroj = "" Then NoviBroj = NoviBrojDokumenta(cn, tr)
+                        If NoviBroj = "" Then NoviBroj = NoviBrojDokumenta(cn, tr, "SpisakPosiljke")
                         Broj = NoviBroj
                     End If
                     Dim cmd As SqlCommand
                     If Not Snimljeni.Contains(Broj) Then
-                        cmd = New SqlCommand("DELETE FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                        cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
-                        cmd.ExecuteNonQuery()
+                        Komanda("DELETE FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", Broj).ExecuteNonQuery()
                         Snimljeni.Add(Broj)
                     End If
-                    cmd = New SqlCommand(SqlInsert, cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDokumenta", Broj)
+                    cmd = Komanda(SqlInsert, cn, tr, "@BrojDokumenta", Broj)
                     cmd.Parameters.AddWithValue("@RedniBroj", objSP.RedniBroj)
                     cmd.Parameters.AddWithValue("@BrojOriginalDokumenta", objSP.BrojOriginalDokumenta)
                     cmd.Parameters.AddWithValue("@OrgJedID", objSP.OrgJedID)
@@ -99,14 +90,7 @@ Public Class clsSpisakPosiljkeData
     ''' when it has none.
     ''' </summary>
     Public Function UcitajBrojSPZaDeklaraciju(ByVal BrojDeklaracije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojDokumenta FROM dbo.SpisakPosiljke WHERE BrojOriginalDokumenta = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            Dim Broj As Object = cmd.ExecuteScalar()
-            If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-            Return CStr(Broj)
-        End Using
+        Return BrojZaDeklaraciju("SpisakPosiljke", BrojDeklaracije)
     End Function
 
     ''' <summary>
@@ -118,16 +102,9 @@ Public Class clsSpisakPosiljkeData
             cn.Open()
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
-                Dim cmd As New SqlCommand("SELECT TOP 1 Izmena FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-                Dim Stara As Object = cmd.ExecuteScalar()
-                If Izmena IsNot Nothing AndAlso Stara IsNot Nothing AndAlso Not IsDBNull(Stara) AndAlso Not CType(Stara, Byte()).SequenceEqual(Izmena) Then
-                    Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
-                End If
+                ProveriIzmenu(Komanda("SELECT TOP 1 Izmena FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta ORDER BY RedniBroj", cn, tr, "@BrojDokumenta", BrojDokumenta), Izmena)
 
-                cmd = New SqlCommand("DELETE FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-                cmd.ExecuteNonQuery()
+                Komanda("DELETE FROM dbo.SpisakPosiljke WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
                 tr.Commit()
                 Return Nothing
             Catch
@@ -135,22 +112,6 @@ Public Class clsSpisakPosiljkeData
                 Throw
             End Try
         End Using
-    End Function
-
-    ''' <summary>
-    ''' The next number: one past the highest numeric BrojDokumenta in dbo.SpisakPosiljke.
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim cmd As New SqlCommand("SELECT BrojDokumenta FROM dbo.SpisakPosiljke", cn, tr)
-        Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(tbl)
-        Dim Najveci As Integer = 0
-        For Each Red As DataRow In tbl.Rows
-            Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
-        Next
-        Return (Najveci + 1).ToString()
     End Function
 
 End Class
