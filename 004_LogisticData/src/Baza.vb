@@ -1,3 +1,5 @@
+Imports Logistic.General
+
 ''' <summary>
 ''' Pieces the data classes share: a command with its parameters, filling a typed table, one
 ''' statement or one value on a connection of its own, the Izmena (rowversion) check and the
@@ -82,9 +84,111 @@ Friend Module Baza
     ''' BrojOriginalDokumenta), or "" when it has none.
     ''' </summary>
     Friend Function BrojZaDeklaraciju(ByVal Tabela As String, ByVal BrojDeklaracije As String) As String
-        Dim Broj As Object = Vrednost("SELECT TOP 1 BrojDokumenta FROM dbo." & Tabela & " WHERE BrojOriginalDokumenta = @BrojDeklaracije", "@BrojDeklaracije", BrojDeklaracije)
-        If Broj Is Nothing OrElse IsDBNull(Broj) Then Return ""
-        Return CStr(Broj)
+        Return Tekst(Vrednost("SELECT TOP 1 BrojDokumenta FROM dbo." & Tabela & " WHERE BrojOriginalDokumenta = @BrojDeklaracije", "@BrojDeklaracije", BrojDeklaracije))
+    End Function
+
+    ''' <summary>The groups of the overview named Pregled.</summary>
+    Friend Function Grupe(ByVal Pregled As String) As DSGrupePregled.GrupeDataTable
+        Dim ds As New DSGrupePregled
+        Napuni(ds.Grupe, "SELECT GrupaID, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled FROM dbo.Grupe " & _
+                         "WHERE Pregled = @Pregled ORDER BY Redosled, GrupaID", "@Pregled", Pregled)
+        Return ds.Grupe
+    End Function
+
+    ''' <summary>
+    ''' The list "@Vrsta0, @Vrsta1, …" of an IN (…) for the given kinds; their pairs (name, value)
+    ''' are added to Parametri.
+    ''' </summary>
+    Friend Function ListaVrsta(ByVal VrsteID As ArrayList, ByVal Parametri As List(Of Object)) As String
+        Dim Vrste As New List(Of String)
+        For i As Integer = 0 To VrsteID.Count - 1
+            Vrste.Add("@Vrsta" & i)
+            Parametri.Add("@Vrsta" & i)
+            Parametri.Add(VrsteID(i))
+        Next
+        Return String.Join(", ", Vrste)
+    End Function
+
+    ''' <summary>The Filter, when given, as a condition to add to a WHERE clause; else "".</summary>
+    Friend Function UslovFiltera(ByVal Filter As String) As String
+        If Filter IsNot Nothing AndAlso Filter.Trim() <> "" Then Return " AND (" & Filter & ")"
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Fills the table with the view's rows whose KolonaVrste is one of the given kinds. TipGrupe 0
+    ''' takes all dates; any other group type takes the rows whose KolonaDatuma is from DatumOD to
+    ''' DatumDO (both days included). Filter, when given, is a condition added to the WHERE clause.
+    ''' </summary>
+    Friend Sub NapuniPregled(ByVal Tabela As DataTable, ByVal Pogled As String, ByVal KolonaVrste As String, ByVal VrsteID As ArrayList, _
+                             ByVal TipGrupe As Integer, ByVal KolonaDatuma As String, ByVal DatumOD As Date, ByVal DatumDO As Date, _
+                             ByVal Filter As String, ByVal Redosled As String)
+        Dim Parametri As New List(Of Object)
+        Dim Upit As String = "SELECT * FROM dbo." & Pogled & " WHERE " & KolonaVrste & " IN (" & ListaVrsta(VrsteID, Parametri) & ")"
+        If TipGrupe <> 0 Then
+            Upit &= " AND " & KolonaDatuma & " >= @DatumOD AND " & KolonaDatuma & " < @DatumDO"
+            Parametri.AddRange(New Object() {"@DatumOD", DatumOD.Date, "@DatumDO", DatumDO.Date.AddDays(1)})
+        End If
+        Napuni(Tabela, Upit & UslovFiltera(Filter) & " ORDER BY " & Redosled, Parametri.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Inserts the row of a goods code list (table Tabela, the given columns) and writes the new
+    ''' RobaID back into it.
+    ''' </summary>
+    Friend Sub UbaciRobu(ByVal row As DataRow, ByVal Tabela As String, ByVal Kolone() As String, ByVal cn As SqlConnection, ByVal tr As SqlTransaction)
+        Dim cmd As New SqlCommand("INSERT INTO dbo." & Tabela & " (" & String.Join(", ", Kolone) & ") VALUES (@" & String.Join(", @", Kolone) & "); SELECT SCOPE_IDENTITY()", cn, tr)
+        For Each Kolona As String In Kolone
+            cmd.Parameters.AddWithValue("@" & Kolona, row(Kolona))
+        Next
+        row("RobaID") = CInt(cmd.ExecuteScalar())
+    End Sub
+
+    ''' <summary>
+    ''' Writes the added, changed and deleted rows of a goods code list (table Tabela, the given
+    ''' columns, key RobaID) in one transaction.
+    ''' </summary>
+    Friend Sub SnimiRobu(ByVal Redovi As DataTable, ByVal Tabela As String, ByVal Kolone() As String)
+        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
+            cn.Open()
+            Dim tr As SqlTransaction = cn.BeginTransaction()
+            Try
+                For Each row As DataRow In Redovi.Rows
+                    Select Case row.RowState
+                        Case DataRowState.Added
+                            UbaciRobu(row, Tabela, Kolone, cn, tr)
+                        Case DataRowState.Modified
+                            Dim Postavi As New List(Of String)
+                            Dim cmd As New SqlCommand("", cn, tr)
+                            For Each Kolona As String In Kolone
+                                Postavi.Add(Kolona & " = @" & Kolona)
+                                cmd.Parameters.AddWithValue("@" & Kolona, row(Kolona))
+                            Next
+                            cmd.CommandText = "UPDATE dbo." & Tabela & " SET " & String.Join(", ", Postavi) & " WHERE RobaID = @RobaID"
+                            cmd.Parameters.AddWithValue("@RobaID", row("RobaID"))
+                            cmd.ExecuteNonQuery()
+                        Case DataRowState.Deleted
+                            Komanda("DELETE FROM dbo." & Tabela & " WHERE RobaID = @RobaID", cn, tr, "@RobaID", CInt(row("RobaID", DataRowVersion.Original))).ExecuteNonQuery()
+                    End Select
+                Next
+                tr.Commit()
+            Catch
+                tr.Rollback()
+                Throw
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>The bytes a SELECT returned; Nothing for no row or NULL.</summary>
+    Friend Function Bajtovi(ByVal Rezultat As Object) As Byte()
+        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return Nothing
+        Return CType(Rezultat, Byte())
+    End Function
+
+    ''' <summary>The text a SELECT returned; "" for no row or NULL.</summary>
+    Friend Function Tekst(ByVal Rezultat As Object) As String
+        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return ""
+        Return CStr(Rezultat)
     End Function
 
 End Module

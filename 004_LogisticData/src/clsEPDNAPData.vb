@@ -39,22 +39,6 @@ Public Class clsEPDNAPData
         Return ds.vDokumentacija
     End Function
 
-    Private Function Vrednost(ByVal SQL As String, ByVal Naziv As String, ByVal Vred As Object) As Object
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SQL, cn)
-            cmd.Parameters.AddWithValue(Naziv, Vred)
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Function Tekst(ByVal Rezultat As Object) As String
-        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then
-            Return ""
-        End If
-        Return CStr(Rezultat)
-    End Function
-
     Private Function ParametarIliNull(ByVal Vred As Object) As Object
         If Vred Is Nothing Then
             Return DBNull.Value

@@ -54,34 +54,7 @@ Public Class clsPregledDokumenataData
                                     ByVal VrstaDatuma As Integer, _
                                     ByVal Filter As String) As DSDokumentacija.vDokumentacijaDataTable
         Dim ds As New DSDokumentacija
-
-        Dim Vrste As New List(Of String)
-        For i As Integer = 0 To VrstaDokumentaID.Count - 1
-            Vrste.Add("@Vrsta" & i)
-        Next
-        Dim Upit As String = "SELECT * FROM dbo.vDokumentacija WHERE VrstaDokumentaID IN (" & String.Join(", ", Vrste) & ")"
-        If TipGrupe <> 0 Then
-            Upit &= " AND " & KolonaDatuma(VrstaDatuma) & " >= @DatumOD AND " & KolonaDatuma(VrstaDatuma) & " < @DatumDO"
-        End If
-        If Filter IsNot Nothing AndAlso Filter.Trim() <> "" Then
-            Upit &= " AND (" & Filter & ")"
-        End If
-        Upit &= " ORDER BY Datum DESC, BrojDokumenta"
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To VrstaDokumentaID.Count - 1
-                cmd.Parameters.AddWithValue("@Vrsta" & i, VrstaDokumentaID(i))
-            Next
-            If TipGrupe <> 0 Then
-                cmd.Parameters.AddWithValue("@DatumOD", DatumOD.Date)
-                cmd.Parameters.AddWithValue("@DatumDO", DatumDO.Date.AddDays(1))
-            End If
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vDokumentacija)
-        End Using
-
+        NapuniPregled(ds.vDokumentacija, "vDokumentacija", "VrstaDokumentaID", VrstaDokumentaID, TipGrupe, KolonaDatuma(VrstaDatuma), DatumOD, DatumDO, Filter, "Datum DESC, BrojDokumenta")
         Return ds.vDokumentacija
     End Function
 
@@ -96,104 +69,47 @@ Public Class clsPregledDokumenataData
                                          ByVal VrstaDatuma As Integer, _
                                          ByVal Filter As String) As DSDeklaracijaNAP.vDeklaracijaNAPDataTable
         Dim ds As New DSDeklaracijaNAP
-
+        Dim Parametri As New List(Of Object)(New Object() {"@DatumOD", DatumOD.Date, "@DatumDO", DatumDO.Date.AddDays(1)})
         Dim Upit As String = "SELECT * FROM dbo.vDeklaracijaNAP WHERE " & KolonaDatuma(VrstaDatuma) & " >= @DatumOD AND " & KolonaDatuma(VrstaDatuma) & " < @DatumDO"
         If grupaID <> 0 Then
             Upit &= " AND EPDStatus = @EPDStatus"
+            Parametri.AddRange(New Object() {"@EPDStatus", grupaID})
         End If
-        If Filter IsNot Nothing AndAlso Filter.Trim() <> "" Then
-            Upit &= " AND (" & Filter & ")"
-        End If
-        Upit &= " ORDER BY Datum DESC, BrojDokumenta"
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            cmd.Parameters.AddWithValue("@DatumOD", DatumOD.Date)
-            cmd.Parameters.AddWithValue("@DatumDO", DatumDO.Date.AddDays(1))
-            If grupaID <> 0 Then
-                cmd.Parameters.AddWithValue("@EPDStatus", grupaID)
-            End If
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vDeklaracijaNAP)
-        End Using
-
+        Napuni(ds.vDeklaracijaNAP, Upit & UslovFiltera(Filter) & " ORDER BY Datum DESC, BrojDokumenta", Parametri.ToArray())
         Return ds.vDeklaracijaNAP
     End Function
 
     Public Function DajVrsteDokumenata() As DSVrsteDokumenata.VrstaDokumentaDataTable
         Dim ds As New DSVrsteDokumenata
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT VrstaDokumentaID, Naziv FROM dbo.VrstaDokumenta ORDER BY VrstaDokumentaID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.VrstaDokumenta)
-        End Using
+        Napuni(ds.VrstaDokumenta, "SELECT VrstaDokumentaID, Naziv FROM dbo.VrstaDokumenta ORDER BY VrstaDokumentaID")
         Return ds.VrstaDokumenta
     End Function
 
     Public Function DajGrupeDokumenata() As DSGrupePregled.GrupeDataTable
-        Dim ds As New DSGrupePregled
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT GrupaID, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled FROM dbo.Grupe " & _
-                                      "WHERE Pregled = @Pregled ORDER BY Redosled, GrupaID", cn)
-            cmd.Parameters.AddWithValue("@Pregled", "Dokumenta")
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.Grupe)
-        End Using
-        Return ds.Grupe
+        Return Grupe("Dokumenta")
     End Function
 
     ''' <summary>The report's basis: the rows (users, positions, …) that the given query lists.</summary>
     Public Function UcitajIzvestajOsnova(ByVal Upit As String, ByVal DatumOD As Date, ByVal DatumDO As Date) As DataTable
         Dim tbl As New DataTable("Izvestaj")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            cmd.Parameters.AddWithValue("@DatumOD", DatumOD)
-            cmd.Parameters.AddWithValue("@DatumDO", DatumDO)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(tbl)
-        End Using
+        Napuni(tbl, Upit, "@DatumOD", DatumOD, "@DatumDO", DatumDO)
         Return tbl
     End Function
 
     Public Function UcitajPregledPrometa(ByVal Upit As String, ByVal DatumOD As Date, ByVal DatumDO As Date, ByVal Posao As Integer, ByVal Top As Integer) As DataTable
         Dim tbl As New DataTable("PregledPrometa")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            cmd.Parameters.AddWithValue("@DatumOD", DatumOD)
-            cmd.Parameters.AddWithValue("@DatumDO", DatumDO)
-            cmd.Parameters.AddWithValue("@Posao", Posao)
-            cmd.Parameters.AddWithValue("@TOP", Top)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(tbl)
-        End Using
+        Napuni(tbl, Upit, "@DatumOD", DatumOD, "@DatumDO", DatumDO, "@Posao", Posao, "@TOP", Top)
         Return tbl
     End Function
 
     ''' <summary>The count that the given query gives; its procedures (Postupak) are already in the query.</summary>
     Public Function UcitajIzvestaj(ByVal Upit As String, ByVal KriterijumVrednost As String, ByVal Postupak As String, ByVal DatumOD As Date, ByVal DatumDO As Date) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            cmd.Parameters.AddWithValue("@KriterijumVrednost", KriterijumVrednost)
-            cmd.Parameters.AddWithValue("@DatumOD", DatumOD)
-            cmd.Parameters.AddWithValue("@DatumDO", DatumDO)
-            Return CInt(cmd.ExecuteScalar())
-        End Using
+        Return CInt(Vrednost(Upit, "@KriterijumVrednost", KriterijumVrednost, "@DatumOD", DatumOD, "@DatumDO", DatumDO))
     End Function
 
     Public Function UcitajSpecifikacijuIzvoz(ByVal Upit As String) As DataTable
         Dim tbl As New DataTable("SpecifikacijaIzvoz")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(tbl)
-        End Using
+        Napuni(tbl, Upit)
         Return tbl
     End Function
 
@@ -204,9 +120,7 @@ Public Class clsPregledDokumenataData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 For i As Integer = 0 To TabeleIKolone.Length - 1 Step 2
-                    Dim cmd As New SqlCommand("DELETE FROM dbo." & TabeleIKolone(i) & " WHERE " & TabeleIKolone(i + 1) & " = @BrojDokumenta", cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-                    cmd.ExecuteNonQuery()
+                    Komanda("DELETE FROM dbo." & TabeleIKolone(i) & " WHERE " & TabeleIKolone(i + 1) & " = @BrojDokumenta", cn, tr, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
                 Next
                 tr.Commit()
             Catch
@@ -266,18 +180,13 @@ Public Class clsPregledDokumenataData
             Return
         End If
         Dim Dodele As New List(Of String)
+        Dim Parametri As New List(Of Object)
         For i As Integer = 0 To Kolone.Length - 1
             Dodele.Add(Kolone(i) & " = @" & Kolone(i))
+            Parametri.AddRange(New Object() {"@" & Kolone(i), If(Vrednosti(i), DBNull.Value)})
         Next
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo." & Tbl & " SET " & String.Join(", ", Dodele) & " WHERE BrojDokumenta = @BrojDokumenta", cn)
-            For i As Integer = 0 To Kolone.Length - 1
-                cmd.Parameters.AddWithValue("@" & Kolone(i), If(Vrednosti(i), DBNull.Value))
-            Next
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Parametri.AddRange(New Object() {"@BrojDokumenta", BrojDokumenta})
+        Izvrsi("UPDATE dbo." & Tbl & " SET " & String.Join(", ", Dodele) & " WHERE BrojDokumenta = @BrojDokumenta", Parametri.ToArray())
     End Sub
 
     Public Sub SnimiNapomenuZaDokument(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer, ByVal Napomena As String)
@@ -293,14 +202,8 @@ Public Class clsPregledDokumenataData
     End Sub
 
     Public Sub SnimiOpisZaNalogSS(ByVal BrojNaloga As String, ByVal Opis As String, ByVal Pozicija As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.NalogSS SET Opis = @Opis, Pozicija = @Pozicija WHERE BrojNaloga = @BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@Opis", If(Opis, DBNull.Value))
-            cmd.Parameters.AddWithValue("@Pozicija", If(Pozicija, DBNull.Value))
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.NalogSS SET Opis = @Opis, Pozicija = @Pozicija WHERE BrojNaloga = @BrojNaloga", _
+               "@Opis", If(Opis, DBNull.Value), "@Pozicija", If(Pozicija, DBNull.Value), "@BrojNaloga", BrojNaloga)
     End Sub
 
     ''' <summary>The document's note; "" when it has none.</summary>
@@ -309,16 +212,7 @@ Public Class clsPregledDokumenataData
         If Tbl Is Nothing Then
             Return ""
         End If
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT Napomena FROM dbo." & Tbl & " WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then
-                Return ""
-            End If
-            Return CStr(Rezultat)
-        End Using
+        Return Tekst(Vrednost("SELECT Napomena FROM dbo." & Tbl & " WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta))
     End Function
 
     ''' <summary>The customs mark and its date, held by declarations (1) and summary declarations (2).</summary>

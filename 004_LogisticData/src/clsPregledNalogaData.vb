@@ -6,18 +6,7 @@ Imports Logistic.General
 Public Class clsPregledNalogaData
 
     Public Function DajGrupeNaloga() As DSGrupePregled.GrupeDataTable
-        Dim ds As New DSGrupePregled
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT GrupaID, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled FROM dbo.Grupe " & _
-                                      "WHERE Pregled = @Pregled ORDER BY Redosled, GrupaID", cn)
-            cmd.Parameters.AddWithValue("@Pregled", "Nalozi")
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.Grupe)
-        End Using
-
-        Return ds.Grupe
+        Return Grupe("Nalozi")
     End Function
 
     ''' <summary>
@@ -31,38 +20,9 @@ Public Class clsPregledNalogaData
                                  ByVal DatumDO As Date, _
                                  ByVal Filter As String) As DSNalozi.vNalogCarinjenjeDataTable
         Dim ds As New DSNalozi
-
-        If VrstaNalogaID.Count = 0 Then
-            Return ds.vNalogCarinjenje
+        If VrstaNalogaID.Count > 0 Then
+            NapuniPregled(ds.vNalogCarinjenje, "vNalogCarinjenje", "VrstaNalogaID", VrstaNalogaID, TipGrupe, "DatumNaloga", DatumOD, DatumDO, Filter, "DatumNaloga DESC, NalogID")
         End If
-
-        Dim Vrste As New List(Of String)
-        For i As Integer = 0 To VrstaNalogaID.Count - 1
-            Vrste.Add("@Vrsta" & i)
-        Next
-        Dim Upit As String = "SELECT * FROM dbo.vNalogCarinjenje WHERE VrstaNalogaID IN (" & String.Join(", ", Vrste) & ")"
-        If TipGrupe <> 0 Then
-            Upit &= " AND DatumNaloga >= @DatumOD AND DatumNaloga < @DatumDO"
-        End If
-        If Filter IsNot Nothing AndAlso Filter.Trim() <> "" Then
-            Upit &= " AND (" & Filter & ")"
-        End If
-        Upit &= " ORDER BY DatumNaloga DESC, NalogID"
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To VrstaNalogaID.Count - 1
-                cmd.Parameters.AddWithValue("@Vrsta" & i, VrstaNalogaID(i))
-            Next
-            If TipGrupe <> 0 Then
-                cmd.Parameters.AddWithValue("@DatumOD", DatumOD.Date)
-                cmd.Parameters.AddWithValue("@DatumDO", DatumDO.Date.AddDays(1))
-            End If
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vNalogCarinjenje)
-        End Using
-
         Return ds.vNalogCarinjenje
     End Function
 

@@ -6,18 +6,7 @@ Imports Logistic.General
 Public Class clsPregledNalogaSSData
 
     Public Function DajGrupeNalogaSS() As DSGrupePregled.GrupeDataTable
-        Dim ds As New DSGrupePregled
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT GrupaID, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled FROM dbo.Grupe " & _
-                                      "WHERE Pregled = @Pregled ORDER BY Redosled, GrupaID", cn)
-            cmd.Parameters.AddWithValue("@Pregled", "NaloziSS")
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.Grupe)
-        End Using
-
-        Return ds.Grupe
+        Return Grupe("NaloziSS")
     End Function
 
     ''' <summary>
@@ -31,38 +20,9 @@ Public Class clsPregledNalogaSSData
                                  ByVal DatumDO As Date, _
                                  ByVal Filter As String) As DSNaloziSS.vNalogSSDataTable
         Dim ds As New DSNaloziSS
-
-        If VrstaNalogaID.Count = 0 Then
-            Return ds.vNalogSS
+        If VrstaNalogaID.Count > 0 Then
+            NapuniPregled(ds.vNalogSS, "vNalogSS", "VrstaNalogaID", VrstaNalogaID, TipGrupe, "DatumKreiranja", DatumOD, DatumDO, Filter, "DatumKreiranja DESC, BrojNaloga")
         End If
-
-        Dim Vrste As New List(Of String)
-        For i As Integer = 0 To VrstaNalogaID.Count - 1
-            Vrste.Add("@Vrsta" & i)
-        Next
-        Dim Upit As String = "SELECT * FROM dbo.vNalogSS WHERE VrstaNalogaID IN (" & String.Join(", ", Vrste) & ")"
-        If TipGrupe <> 0 Then
-            Upit &= " AND DatumKreiranja >= @DatumOD AND DatumKreiranja < @DatumDO"
-        End If
-        If Filter IsNot Nothing AndAlso Filter.Trim() <> "" Then
-            Upit &= " AND (" & Filter & ")"
-        End If
-        Upit &= " ORDER BY DatumKreiranja DESC, BrojNaloga"
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To VrstaNalogaID.Count - 1
-                cmd.Parameters.AddWithValue("@Vrsta" & i, VrstaNalogaID(i))
-            Next
-            If TipGrupe <> 0 Then
-                cmd.Parameters.AddWithValue("@DatumOD", DatumOD.Date)
-                cmd.Parameters.AddWithValue("@DatumDO", DatumDO.Date.AddDays(1))
-            End If
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vNalogSS)
-        End Using
-
         Return ds.vNalogSS
     End Function
 
