@@ -191,4 +191,62 @@ Friend Module Baza
         Return CStr(Rezultat)
     End Function
 
+    ''' <summary>Adds a parameter; Nothing goes in as DBNull.</summary>
+    Friend Sub Parametar(ByVal cmd As SqlCommand, ByVal Naziv As String, ByVal Vrednost As Object)
+        cmd.Parameters.AddWithValue(Naziv, If(Vrednost Is Nothing, DBNull.Value, Vrednost))
+    End Sub
+
+    ''' <summary>The ordinal number of the next new declaration in the table: those saved so far plus one.</summary>
+    Friend Function VratiBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String) As Integer
+        Return CInt(New SqlCommand("SELECT COUNT(*) FROM dbo." & Tabela, cn, tr).ExecuteScalar()) + 1
+    End Function
+
+    ''' <summary>The next free declaration number in the table: the next ordinal, moved on while that number is taken.</summary>
+    Friend Function NoviRedniBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String) As String
+        Dim Redni As Integer = VratiBroj(cn, tr, Tabela)
+        Do While Postoji(cn, tr, Tabela, Redni.ToString("000000"))
+            Redni += 1
+        Loop
+        Return Redni.ToString("000000")
+    End Function
+
+    ''' <summary>True when the table holds a document with this number.</summary>
+    Friend Function Postoji(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String, ByVal BrojDokumenta As String) As Boolean
+        Return CInt(Komanda("SELECT COUNT(*) FROM dbo." & Tabela & " WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", BrojDokumenta).ExecuteScalar()) > 0
+    End Function
+
+    ''' <summary>Refuses a declaration (of the table) that is not saved or whose stored Izmena differs from the one handed in.</summary>
+    Friend Sub ProveriIzmenuDeklaracije(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String, ByVal BrojDokumenta As String, ByVal Izmena As Byte())
+        Dim Sacuvana As Byte() = IzmenaDokumenta(cn, tr, Tabela, BrojDokumenta)
+        If Sacuvana Is Nothing Then Throw New Exception("Deklaracija " & BrojDokumenta & " ne postoji!")
+        If Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then Throw New Exception("Deklaraciju je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite je ponovo.")
+    End Sub
+
+    ''' <summary>
+    ''' Writes every row of the data set into the table under this declaration: a row whose
+    ''' RedniBroj is saved is updated, any other is inserted. Rows deleted in the data set are skipped.
+    ''' </summary>
+    Friend Sub SnimiVozila(ByVal Tabela As String, ByVal BrojDeklaracije As String, ByVal objDS As DSSpecifikacijaVozila)
+        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
+            cn.Open()
+            Using tr As SqlTransaction = cn.BeginTransaction()
+                For Each Red As DSSpecifikacijaVozila.SpecifikacijaVozilaRow In objDS.SpecifikacijaVozila
+                    If Red.RowState = DataRowState.Deleted Then Continue For
+                    Dim Uslov As String = " WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj"
+                    Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo." & Tabela & Uslov, cn, tr, "@BrojDeklaracije", BrojDeklaracije, "@RedniBroj", Red.RedniBroj)
+                    If CInt(cmd.ExecuteScalar()) > 0 Then
+                        cmd.CommandText = "UPDATE dbo." & Tabela & " SET RegBroj = @RegBroj, RegBrojPrikolice = @RegBrojPrikolice, Zemlja = @Zemlja" & Uslov
+                    Else
+                        cmd.CommandText = "INSERT INTO dbo." & Tabela & " (BrojDeklaracije, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja) VALUES (@BrojDeklaracije, @RedniBroj, @RegBroj, @RegBrojPrikolice, @Zemlja)"
+                    End If
+                    Parametar(cmd, "@RegBroj", Red("RegBroj"))
+                    Parametar(cmd, "@RegBrojPrikolice", Red("RegBrojPrikolice"))
+                    Parametar(cmd, "@Zemlja", Red("Zemlja"))
+                    cmd.ExecuteNonQuery()
+                Next
+                tr.Commit()
+            End Using
+        End Using
+    End Sub
+
 End Module

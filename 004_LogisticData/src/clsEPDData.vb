@@ -24,13 +24,7 @@ Public Class clsEPDData
 
     Private Function UcitajListu(ByVal SQL As String, ByVal KorisnikID As String) As DSDokumentacija.vDokumentacijaDataTable
         Dim ds As New DSDokumentacija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SQL, cn)
-            cmd.Parameters.AddWithValue("@KorisnikID", KorisnikID)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vDokumentacija)
-        End Using
+        Napuni(ds.vDokumentacija, SQL, "@KorisnikID", KorisnikID)
         Return ds.vDokumentacija
     End Function
 
@@ -48,14 +42,7 @@ Public Class clsEPDData
             Case Else
                 Return
         End Select
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SQL, cn)
-            cmd.Parameters.AddWithValue("@EPDStatus", EPDStatus)
-            cmd.Parameters.AddWithValue("@BrojAgenta", BrojAgenta)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi(SQL, "@EPDStatus", EPDStatus, "@BrojAgenta", BrojAgenta, "@BrojDokumenta", BrojDokumenta)
     End Sub
 
     ''' <summary>
@@ -71,13 +58,7 @@ Public Class clsEPDData
             Case Else
                 Return
         End Select
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SQL, cn)
-            cmd.Parameters.AddWithValue("@EPDUpdate", EPDUpdate)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi(SQL, "@EPDUpdate", EPDUpdate, "@BrojDokumenta", BrojDokumenta)
     End Sub
 
     Public Function UcitajDeklaracijuZaEPD(ByVal BrojDokumenta As String) As DSDeklaracijaEPD
@@ -143,12 +124,7 @@ Public Class clsEPDData
     ''' The customs system authorised the declaration (JCI).
     ''' </summary>
     Public Sub ObeleziJCIAutorizovan(ByVal BrojDokumenta As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET Autorizovan = 1 WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET Autorizovan = 1 WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
     End Sub
 
 End Class

@@ -29,13 +29,7 @@ Public Class clsEPDNAPData
 
     Private Function UcitajListu(ByVal SQL As String, ByVal KorisnikID As String) As DSDokumentacija.vDokumentacijaDataTable
         Dim ds As New DSDokumentacija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SQL, cn)
-            cmd.Parameters.AddWithValue("@KorisnikID", KorisnikID)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vDokumentacija)
-        End Using
+        Napuni(ds.vDokumentacija, SQL, "@KorisnikID", KorisnikID)
         Return ds.vDokumentacija
     End Function
 
@@ -70,28 +64,14 @@ Public Class clsEPDNAPData
 
     Public Sub ObeleziZaEPD(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer, ByVal EPDStatus As Integer, ByVal BrojAgenta As String, _
                             ByVal ScenarioID As String, ByVal PackageID As String, ByVal NAPStatus As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET EPDStatus = @EPDStatus, BrojAgenta = @BrojAgenta, ScenarioID = @ScenarioID, " & _
-                "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@EPDStatus", EPDStatus)
-            cmd.Parameters.AddWithValue("@BrojAgenta", ParametarIliNull(BrojAgenta))
-            cmd.Parameters.AddWithValue("@ScenarioID", ScenarioID)
-            cmd.Parameters.AddWithValue("@PackageID", PackageID)
-            cmd.Parameters.AddWithValue("@NAPStatus", NAPStatus)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET EPDStatus = @EPDStatus, BrojAgenta = @BrojAgenta, ScenarioID = @ScenarioID, " & _
+               "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta", _
+               "@EPDStatus", EPDStatus, "@BrojAgenta", ParametarIliNull(BrojAgenta), "@ScenarioID", ScenarioID, "@PackageID", PackageID, "@NAPStatus", NAPStatus, "@BrojDokumenta", BrojDokumenta)
     End Sub
 
     ''' <summary>Takes the declaration out of NAP: no EPD status and no NAP status. Its scenario and package stay.</summary>
     Public Sub ResetujStatusNAP(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
     End Sub
 
     Public Function UcitajDeklaracijuZaEPD(ByVal BrojDokumenta As String) As DSDeklaracijaEPD
@@ -145,36 +125,18 @@ Public Class clsEPDNAPData
     End Sub
 
     Private Sub OznaciPotvrdu(ByVal messageID As String, ByVal Potvrdjena As Boolean)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.NAPPoruka SET Potvrdjena = @Potvrdjena WHERE MessageID = @MessageID", cn)
-            cmd.Parameters.AddWithValue("@Potvrdjena", Potvrdjena)
-            cmd.Parameters.AddWithValue("@MessageID", messageID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.NAPPoruka SET Potvrdjena = @Potvrdjena WHERE MessageID = @MessageID", "@Potvrdjena", Potvrdjena, "@MessageID", messageID)
     End Sub
 
     Public Sub SnimiStatusDeklaracije(ByVal brojDeklaraicje As String, ByVal napStatus As String, ByVal brojKontrolnik As String, ByVal napPoruka As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET NAPStatus = @NAPStatus, NAPBrojKontrolnik = @NAPBrojKontrolnik, NAP = @NAP " & _
-                "WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@NAPStatus", ParametarIliNull(napStatus))
-            cmd.Parameters.AddWithValue("@NAPBrojKontrolnik", ParametarIliNull(brojKontrolnik))
-            cmd.Parameters.AddWithValue("@NAP", ParametarIliNull(napPoruka))
-            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDeklaraicje)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET NAPStatus = @NAPStatus, NAPBrojKontrolnik = @NAPBrojKontrolnik, NAP = @NAP " & _
+               "WHERE BrojDokumenta = @BrojDokumenta", _
+               "@NAPStatus", ParametarIliNull(napStatus), "@NAPBrojKontrolnik", ParametarIliNull(brojKontrolnik), "@NAP", ParametarIliNull(napPoruka), "@BrojDokumenta", brojDeklaraicje)
     End Sub
 
     Public Sub SnimiNAPPorukuZaDeklaraciju(ByVal brojDeklaraicje As String, ByVal napPoruka As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET NAP = @NAP WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@NAP", ParametarIliNull(napPoruka))
-            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDeklaraicje)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET NAP = @NAP WHERE BrojDokumenta = @BrojDokumenta", _
+               "@NAP", ParametarIliNull(napPoruka), "@BrojDokumenta", brojDeklaraicje)
     End Sub
 
     ''' <summary>The text (Opis) of the declaration's last ACK message, "" when there is none.</summary>
@@ -213,13 +175,8 @@ Public Class clsEPDNAPData
 
     ''' <summary>True when the message of the scenario is already saved.</summary>
     Public Function ProeriPorukuZaID(ByVal porukaID As String, ByVal scenarioID As String) As Boolean
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.NAPPoruka WHERE MessageID = @MessageID AND ScenarioID = @ScenarioID", cn)
-            cmd.Parameters.AddWithValue("@MessageID", porukaID)
-            cmd.Parameters.AddWithValue("@ScenarioID", scenarioID)
-            Return CInt(cmd.ExecuteScalar()) > 0
-        End Using
+        Return CInt(Vrednost("SELECT COUNT(*) FROM dbo.NAPPoruka WHERE MessageID = @MessageID AND ScenarioID = @ScenarioID", _
+                             "@MessageID", porukaID, "@ScenarioID", scenarioID)) > 0
     End Function
 
     Public Function UcitajNepotvrdjenePollingPoruke() As DSDeklaracijaEPD.NAPPorukaDataTable

@@ -39,13 +39,7 @@ Public Class clsERPData
 
     Public Function DajListuDokumenataERP() As DSDokumentacija
         Dim ds As New DSDokumentacija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(SqlListaDokumenata, cn)
-            cmd.Parameters.AddWithValue("@ERPStatus", ERPObelezen)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vDokumentacija)
-        End Using
+        Napuni(ds.vDokumentacija, SqlListaDokumenata, "@ERPStatus", ERPObelezen)
         Return ds
     End Function
 
@@ -177,14 +171,9 @@ Public Class clsERPData
 
     Public Function UcitajPrimaoceZaDokument(ByVal BrojDokumenta As String) As DSERPPrimalac
         Dim ds As New DSERPPrimalac
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT OrgJedID, BrojDokumenta, VrstaDokumentaID, Status FROM dbo.ERPPrimalac " & _
-                                      "WHERE BrojDokumenta = @BrojDokumenta ORDER BY OrgJedID", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.ERPPrimalac)
-        End Using
+        Napuni(ds.ERPPrimalac, "SELECT OrgJedID, BrojDokumenta, VrstaDokumentaID, Status FROM dbo.ERPPrimalac " & _
+                               "WHERE BrojDokumenta = @BrojDokumenta ORDER BY OrgJedID", _
+                               "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
@@ -216,23 +205,13 @@ Public Class clsERPData
     ''' <summary>The clearance orders that have a recipient they were not handed over to yet.</summary>
     Public Function DajListuNalogaERP() As DSNalozi
         Dim ds As New DSNalozi
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.vNalogCarinjenje WHERE NalogID IN " & _
-                                      "(SELECT NalogID FROM dbo.ERPPrimalacNalog WHERE ISNULL(Status, 0) = 0) ORDER BY NalogID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vNalogCarinjenje)
-        End Using
+        Napuni(ds.vNalogCarinjenje, "SELECT * FROM dbo.vNalogCarinjenje WHERE NalogID IN " & _
+                                    "(SELECT NalogID FROM dbo.ERPPrimalacNalog WHERE ISNULL(Status, 0) = 0) ORDER BY NalogID")
         Return ds
     End Function
 
     Public Sub PotvrdiSlanjeNaloga(ByVal NalogID As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.ERPPrimalacNalog SET Status = 1 WHERE NalogID = @NalogID", cn)
-            cmd.Parameters.AddWithValue("@NalogID", NalogID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.ERPPrimalacNalog SET Status = 1 WHERE NalogID = @NalogID", "@NalogID", NalogID)
     End Sub
 
     ''' <summary>The clearance order with its items, as the XML of DSNalogCarinjenjeERP.</summary>
@@ -268,14 +247,9 @@ Public Class clsERPData
 
     Public Function UcitajPrimaoceZaNalog(ByVal BrojDokumenta As String) As DSERPPrimalac
         Dim ds As New DSERPPrimalac
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT OrgJedID, NalogID AS BrojDokumenta, Status FROM dbo.ERPPrimalacNalog " & _
-                                      "WHERE NalogID = @NalogID ORDER BY OrgJedID", cn)
-            cmd.Parameters.AddWithValue("@NalogID", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.ERPPrimalac)
-        End Using
+        Napuni(ds.ERPPrimalac, "SELECT OrgJedID, NalogID AS BrojDokumenta, Status FROM dbo.ERPPrimalacNalog " & _
+                               "WHERE NalogID = @NalogID ORDER BY OrgJedID", _
+                               "@NalogID", BrojDokumenta)
         Return ds
     End Function
 
@@ -442,21 +416,12 @@ Public Class clsERPData
 
     ''' <summary>The highest version of the org units that came from the ERP, 0 when there is none.</summary>
     Public Function DajOrgJedMaxVerziju() As Int32
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT ISNULL(MAX(Verzija), 0) FROM dbo.OrgJed", cn)
-            Return CInt(cmd.ExecuteScalar())
-        End Using
+        Return CInt(Vrednost("SELECT ISNULL(MAX(Verzija), 0) FROM dbo.OrgJed"))
     End Function
 
     Public Function UcitajOrgJedinice() As DSOrgJed
         Dim ds As New DSOrgJed
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.OrgJed ORDER BY OrgJedID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.OrgJed)
-        End Using
+        Napuni(ds.OrgJed, "SELECT * FROM dbo.OrgJed ORDER BY OrgJedID")
         Return ds
     End Function
 
@@ -587,25 +552,13 @@ Public Class clsERPData
     ''' <summary>The SS orders of the org unit in the given role that are marked for the ERP.</summary>
     Private Shared Function ListaNalogaSS(Kolona As String, OrgJedID As String) As DSNaloziSS
         Dim ds As New DSNaloziSS
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.vNalogSS WHERE " & Kolona & " = @OrgJedID AND ERPStatus = @ERPStatus ORDER BY BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@OrgJedID", OrgJedID)
-            cmd.Parameters.AddWithValue("@ERPStatus", ERPObelezen)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.vNalogSS)
-        End Using
+        Napuni(ds.vNalogSS, "SELECT * FROM dbo.vNalogSS WHERE " & Kolona & " = @OrgJedID AND ERPStatus = @ERPStatus ORDER BY BrojNaloga", _
+               "@OrgJedID", OrgJedID, "@ERPStatus", ERPObelezen)
         Return ds
     End Function
 
     Private Shared Sub PostaviNalogSS(Kolona As String, Vrednost As Integer, BrojNaloga As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.NalogSS SET " & Kolona & " = @Vrednost WHERE BrojNaloga = @BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@Vrednost", Vrednost)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.NalogSS SET " & Kolona & " = @Vrednost WHERE BrojNaloga = @BrojNaloga", "@Vrednost", Vrednost, "@BrojNaloga", BrojNaloga)
     End Sub
 
     Private Shared Sub AzurirajNalogSS(Tabela As DataTable)

@@ -7,12 +7,7 @@ Public Class clsGarancijeData
 
     Public Function UcitajGarancije() As DSGarancije
         Dim ds As New DSGarancije
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.Garancija ORDER BY GarancijaID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.Garancija.TableName)
-        End Using
+        Napuni(ds.Garancija, "SELECT * FROM dbo.Garancija ORDER BY GarancijaID")
         Return ds
     End Function
 
@@ -58,12 +53,7 @@ Public Class clsGarancijeData
     End Sub
 
     Public Sub ObrisiGaranciju(GarancijaID As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.Garancija WHERE GarancijaID = @GarancijaID", cn)
-            cmd.Parameters.AddWithValue("@GarancijaID", GarancijaID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.Garancija WHERE GarancijaID = @GarancijaID", "@GarancijaID", GarancijaID)
     End Sub
 
 End Class

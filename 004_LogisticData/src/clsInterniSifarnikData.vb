@@ -7,12 +7,7 @@ Public Class clsInterniSifarnikData
 
     Public Function UcitajInterniSifarnik() As DSInterniSifarnik
         Dim ds As New DSInterniSifarnik
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.InterniSifarnik ORDER BY ISID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.InterniSifarnik.TableName)
-        End Using
+        Napuni(ds.InterniSifarnik, "SELECT * FROM dbo.InterniSifarnik ORDER BY ISID")
         Return ds
     End Function
 
@@ -40,12 +35,7 @@ Public Class clsInterniSifarnikData
     End Sub
 
     Public Sub ObrisiInterniSifarnik(ISID As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.InterniSifarnik WHERE ISID = @ISID", cn)
-            cmd.Parameters.AddWithValue("@ISID", ISID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.InterniSifarnik WHERE ISID = @ISID", "@ISID", ISID)
     End Sub
 
 End Class

@@ -108,7 +108,7 @@ Public Class clsJCIData
     Public Function VratiBrojDeklaracija() As Integer
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Return VratiBroj(cn, Nothing)
+            Return VratiBroj(cn, Nothing, "Deklaracija")
         End Using
     End Function
 
@@ -121,12 +121,12 @@ Public Class clsJCIData
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
                 Dim Broj As String = Deklaracija.BrojDokumenta
-                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, Broj)
-                If Broj = "" Then Broj = NoviBroj(cn, tr)
+                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, "Deklaracija", Broj)
+                If Broj = "" Then Broj = NoviRedniBroj(cn, tr, "Deklaracija")
 
                 Dim cmd As SqlCommand
                 If Postojeca Then
-                    ProveriIzmenu(cn, tr, Broj, Deklaracija.Izmena)
+                    ProveriIzmenuDeklaracije(cn, tr, "Deklaracija", Broj, Deklaracija.Izmena)
                     cmd = New SqlCommand(SqlUpdateZaglavlje, cn, tr)
                 Else
                     cmd = New SqlCommand(SqlInsertZaglavlje, cn, tr)
@@ -145,7 +145,7 @@ Public Class clsJCIData
                     UpisiNaimenovanje(cn, tr, Broj, Naim)
                 Next
 
-                Dim Izmena As Byte() = DajIzmenu(cn, tr, Broj)
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "Deklaracija", Broj)
                 tr.Commit()
 
                 Deklaracija.BrojDokumenta = Broj
@@ -166,13 +166,10 @@ Public Class clsJCIData
     ''' </summary>
     Public Function OtvoriJCI(ByVal BrojDokumenta As String) As DSDeklaracija
         Dim ds As New DSDeklaracija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Napuni(cn, "SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @Broj", BrojDokumenta, ds.Deklaracija)
-            Napuni(cn, "SELECT * FROM dbo.DeklaracijaNaimenovanje WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", BrojDokumenta, ds.DeklaracijaNaimenovanje)
-            Napuni(cn, "SELECT * FROM dbo.DeklaracijaObracun WHERE BrojDeklaracije = @Broj ORDER BY NaimRbr, RedniBroj", BrojDokumenta, ds.DeklaracijaObracun)
-            Napuni(cn, "SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj ORDER BY NaimRBr, RedniBroj", BrojDokumenta, ds.NaimPrilozeneIsprave)
-        End Using
+        Napuni(ds.Deklaracija, "SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
+        Napuni(ds.DeklaracijaNaimenovanje, "SELECT * FROM dbo.DeklaracijaNaimenovanje WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", "@Broj", BrojDokumenta)
+        Napuni(ds.DeklaracijaObracun, "SELECT * FROM dbo.DeklaracijaObracun WHERE BrojDeklaracije = @Broj ORDER BY NaimRbr, RedniBroj", "@Broj", BrojDokumenta)
+        Napuni(ds.NaimPrilozeneIsprave, "SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj ORDER BY NaimRBr, RedniBroj", "@Broj", BrojDokumenta)
         Return ds
     End Function
 
@@ -180,28 +177,20 @@ Public Class clsJCIData
     Public Function ProveriDeklaraciju(ByVal BrojDokumenta As String) As Boolean
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Return Postoji(cn, Nothing, BrojDokumenta)
+            Return Postoji(cn, Nothing, "Deklaracija", BrojDokumenta)
         End Using
     End Function
 
     ''' <summary>The declaration's EPDStatus; 0 when there is no such declaration.</summary>
     Public Function DajEPDStatusDeklaracije(ByVal BrojDokumenta As String) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT ISNULL(EPDStatus, 0) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return 0
-            Return CInt(Rezultat)
-        End Using
+        Dim Rezultat As Object = Vrednost("SELECT ISNULL(EPDStatus, 0) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return 0
+        Return CInt(Rezultat)
     End Function
 
     Public Function UsitajDeklaracijuZaglavlje(ByVal brojDeklaracije As String) As DSDeklaracija.DeklaracijaDataTable
         Dim ds As New DSDeklaracija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Napuni(cn, "SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @Broj", brojDeklaracije, ds.Deklaracija)
-        End Using
+        Napuni(ds.Deklaracija, "SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @Broj", "@Broj", brojDeklaracije)
         Return ds.Deklaracija
     End Function
 
@@ -233,7 +222,7 @@ Public Class clsJCIData
             Parametar(cmd, "@NAPBrojKontrolnik", brojKontrolnik)
             cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDeklaracije)
             cmd.ExecuteNonQuery()
-            Return DajIzmenu(cn, Nothing, BrojDeklaracije)
+            Return IzmenaDokumenta(cn, Nothing, "Deklaracija", BrojDeklaracije)
         End Using
     End Function
 
@@ -249,7 +238,7 @@ Public Class clsJCIData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
-                ProveriIzmenu(cn, tr, Naim.BrojDeklaracije, Izmena)
+                ProveriIzmenuDeklaracije(cn, tr, "Deklaracija", Naim.BrojDeklaracije, Izmena)
                 UpisiNaimenovanje(cn, tr, Naim.BrojDeklaracije, Naim)
                 tr.Commit()
             End Using
@@ -264,7 +253,7 @@ Public Class clsJCIData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
-                ProveriIzmenu(cn, tr, Naim.BrojDeklaracije, Izmena)
+                ProveriIzmenuDeklaracije(cn, tr, "Deklaracija", Naim.BrojDeklaracije, Izmena)
                 Dim Brisanja As String() = {
                     "DELETE FROM dbo.DeklaracijaObracun WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRbr = @RedniBroj",
                     "DELETE FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRBr = @RedniBroj",
@@ -282,14 +271,8 @@ Public Class clsJCIData
 
     ''' <summary>Deletes one attached document of one item.</summary>
     Public Sub ObrisiIspravu(ByVal RedniBroj As Integer, ByVal BrojDeklaracije As String, ByVal BrojNaimenovanja As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRBr = @NaimRBr AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@NaimRBr", BrojNaimenovanja)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRBr = @NaimRBr AND RedniBroj = @RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@NaimRBr", BrojNaimenovanja, "@RedniBroj", RedniBroj)
     End Sub
 
 #End Region
@@ -298,10 +281,7 @@ Public Class clsJCIData
 
     Public Function UcitajSpecifikacijuVozila(ByVal BrojDeklaracije As String) As DSSpecifikacijaVozila
         Dim ds As New DSSpecifikacijaVozila
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Napuni(cn, "SELECT * FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", BrojDeklaracije, ds.SpecifikacijaVozila)
-        End Using
+        Napuni(ds.SpecifikacijaVozila, "SELECT * FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", "@Broj", BrojDeklaracije)
         Return ds
     End Function
 
@@ -310,48 +290,16 @@ Public Class clsJCIData
     ''' updated, any other is inserted. Rows deleted in the data set are skipped.
     ''' </summary>
     Public Sub SnimiSpecifikacijuVozila(ByVal BrojDeklaracije As String, ByVal objDS As DSSpecifikacijaVozila)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Using tr As SqlTransaction = cn.BeginTransaction()
-                For Each Red As DSSpecifikacijaVozila.SpecifikacijaVozilaRow In objDS.SpecifikacijaVozila
-                    If Red.RowState = DataRowState.Deleted Then Continue For
-                    Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-                    cmd.Parameters.AddWithValue("@RedniBroj", Red.RedniBroj)
-                    If CInt(cmd.ExecuteScalar()) > 0 Then
-                        cmd = New SqlCommand("UPDATE dbo.SpecifikacijaVozila SET RegBroj = @RegBroj, RegBrojPrikolice = @RegBrojPrikolice, Zemlja = @Zemlja WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn, tr)
-                    Else
-                        cmd = New SqlCommand("INSERT INTO dbo.SpecifikacijaVozila (BrojDeklaracije, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja) VALUES (@BrojDeklaracije, @RedniBroj, @RegBroj, @RegBrojPrikolice, @Zemlja)", cn, tr)
-                    End If
-                    cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-                    cmd.Parameters.AddWithValue("@RedniBroj", Red.RedniBroj)
-                    Parametar(cmd, "@RegBroj", Red("RegBroj"))
-                    Parametar(cmd, "@RegBrojPrikolice", Red("RegBrojPrikolice"))
-                    Parametar(cmd, "@Zemlja", Red("Zemlja"))
-                    cmd.ExecuteNonQuery()
-                Next
-                tr.Commit()
-            End Using
-        End Using
+        SnimiVozila("SpecifikacijaVozila", BrojDeklaracije, objDS)
     End Sub
 
     Public Sub ObrisiStavkuSpecifikacijeVozila(ByVal BrojDeklaracije As String, ByVal RedniBroj As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@RedniBroj", RedniBroj)
     End Sub
 
     Public Sub ObrisiSpecifikacijuVozila(ByVal BrojDeklaracije As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDeklaracije", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDeklaracije", "@BrojDeklaracije", BrojDeklaracije)
     End Sub
 
 #End Region
@@ -360,14 +308,8 @@ Public Class clsJCIData
 
     Public Function UcitajSpecifikacijuIsprava(ByVal BrojDeklaracije As String, ByVal BrojNaimenovanja As Integer) As DSSpecifikacijaIsprava
         Dim ds As New DSSpecifikacijaIsprava
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@RBNaimenovanje", BrojNaimenovanja)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecifikacijaIsprava)
-        End Using
+        Napuni(ds.SpecifikacijaIsprava, "SELECT * FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje ORDER BY RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@RBNaimenovanje", BrojNaimenovanja)
         Return ds
     End Function
 
@@ -407,64 +349,18 @@ Public Class clsJCIData
     End Sub
 
     Public Sub ObrisiSpecifikacijuIsprava(ByVal BrojDeklaracije As String, ByVal RBNaimenovanje As Integer, ByVal RedniBroj As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@RBNaimenovanje", RBNaimenovanje)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje AND RedniBroj = @RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@RBNaimenovanje", RBNaimenovanje, "@RedniBroj", RedniBroj)
     End Sub
 
     Public Sub ObrisiSpecifikacijuIspravaZaNaimenovanje(ByVal BrojDeklaracije As String, ByVal RBNaimenovanje As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@RBNaimenovanje", RBNaimenovanje)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDeklaracije AND RBNaimenovanje = @RBNaimenovanje", _
+               "@BrojDeklaracije", BrojDeklaracije, "@RBNaimenovanje", RBNaimenovanje)
     End Sub
 
 #End Region
 
 #Region "Pomocne"
-
-    Private Shared Function VratiBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As Integer
-        Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Deklaracija", cn, tr)
-        Return CInt(cmd.ExecuteScalar()) + 1
-    End Function
-
-    ''' <summary>The next free number: the next ordinal, moved on while that number is taken.</summary>
-    Private Shared Function NoviBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim Redni As Integer = VratiBroj(cn, tr)
-        Do While Postoji(cn, tr, Redni.ToString("000000"))
-            Redni += 1
-        Loop
-        Return Redni.ToString("000000")
-    End Function
-
-    Private Shared Function Postoji(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String) As Boolean
-        Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        Return CInt(cmd.ExecuteScalar()) > 0
-    End Function
-
-    Private Shared Function DajIzmenu(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String) As Byte()
-        Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        Dim Rezultat As Object = cmd.ExecuteScalar()
-        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return Nothing
-        Return CType(Rezultat, Byte())
-    End Function
-
-    ''' <summary>Refuses a declaration that is not saved or whose stored Izmena differs from the one handed in.</summary>
-    Private Shared Sub ProveriIzmenu(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String, ByVal Izmena As Byte())
-        Dim Sacuvana As Byte() = DajIzmenu(cn, tr, BrojDokumenta)
-        If Sacuvana Is Nothing Then Throw New Exception("Deklaracija " & BrojDokumenta & " ne postoji!")
-        If Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then Throw New Exception("Deklaraciju je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite je ponovo.")
-    End Sub
 
     Private Shared Sub UpisiNaimenovanje(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Broj As String, ByVal Naim As clsNaimenovanje)
         Dim cmd As New SqlCommand(SqlInsertNaimenovanje, cn, tr)
@@ -673,18 +569,6 @@ Public Class clsJCIData
         Parametar(cmd, "@KCDatum", If(Deklaracija.KCDatum.HasValue, CType(Deklaracija.KCDatum.Value, Object), DBNull.Value))
         Parametar(cmd, "@KCStatus", If(Deklaracija.KCStatus.HasValue, Deklaracija.KCStatus.Value, 0))
         Parametar(cmd, "@NAPBrojKontrolnik", Deklaracija.BrojKontrolnik)
-    End Sub
-
-    Private Shared Sub Napuni(ByVal cn As SqlConnection, ByVal Sql As String, ByVal Broj As Object, ByVal Tabela As DataTable)
-        Dim cmd As New SqlCommand(Sql, cn)
-        Parametar(cmd, "@Broj", Broj)
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(Tabela)
-    End Sub
-
-    ''' <summary>Adds a parameter; Nothing goes in as DBNull.</summary>
-    Private Shared Sub Parametar(ByVal cmd As SqlCommand, ByVal Naziv As String, ByVal Vrednost As Object)
-        cmd.Parameters.AddWithValue(Naziv, If(Vrednost Is Nothing, DBNull.Value, Vrednost))
     End Sub
 
 #End Region

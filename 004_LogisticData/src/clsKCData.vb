@@ -6,12 +6,7 @@ Public Class clsKCData
 
     ''' <summary>True when the declaration is saved and has a KCDatum.</summary>
     Public Function ProveriDeklaracijuZaKC(ByVal brojDokumenta As String) As Boolean
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta AND KCDatum IS NOT NULL", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDokumenta)
-            Return CInt(cmd.ExecuteScalar()) > 0
-        End Using
+        Return CInt(Vrednost("SELECT COUNT(*) FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta AND KCDatum IS NOT NULL", "@BrojDokumenta", brojDokumenta)) > 0
     End Function
 
     Public Sub KCDostavljen(ByVal brojDokumenta As String)
@@ -23,13 +18,8 @@ Public Class clsKCData
     End Sub
 
     Private Shared Sub UpisiKCStatus(ByVal brojDokumenta As String, ByVal KCStatus As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.Deklaracija SET KCStatus = @KCStatus WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@KCStatus", KCStatus)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", brojDokumenta)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.Deklaracija SET KCStatus = @KCStatus WHERE BrojDokumenta = @BrojDokumenta", _
+               "@KCStatus", KCStatus, "@BrojDokumenta", brojDokumenta)
     End Sub
 
 End Class

@@ -7,12 +7,7 @@ Public Class clsKomintentData
 
     Public Function UcitajKomintente() As DataTable
         Dim dt As New DataTable("Komintent")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT KomintentID, PIB, Naziv, Adresa, Mesto FROM dbo.Komintent ORDER BY Naziv", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT KomintentID, PIB, Naziv, Adresa, Mesto FROM dbo.Komintent ORDER BY Naziv")
         Return dt
     End Function
 
@@ -45,22 +40,12 @@ Public Class clsKomintentData
     End Sub
 
     Public Sub ObrisiKomintenta(KomintentID As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.Komintent WHERE KomintentID = @KomintentID", cn)
-            cmd.Parameters.AddWithValue("@KomintentID", KomintentID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.Komintent WHERE KomintentID = @KomintentID", "@KomintentID", KomintentID)
     End Sub
 
     Public Function UcitajCrnuListu() As DSCrnaLista
         Dim ds As New DSCrnaLista
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.CrnaLista ORDER BY Naziv", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.CrnaLista.TableName)
-        End Using
+        Napuni(ds.CrnaLista, "SELECT * FROM dbo.CrnaLista ORDER BY Naziv")
         Return ds
     End Function
 
@@ -83,28 +68,18 @@ Public Class clsKomintentData
     End Sub
 
     Public Sub ObrisiKomintentaCrnaLista(PIB As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.CrnaLista WHERE PIB = @PIB", cn)
-            cmd.Parameters.AddWithValue("@PIB", PIB)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.CrnaLista WHERE PIB = @PIB", "@PIB", PIB)
     End Sub
 
     ''' <summary>
     ''' The Status of the PIB's entry on the black list; 0 for a PIB not on it.
     ''' </summary>
     Public Function VratiStatusKomintentCrnaLista(PIB As String) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT Status FROM dbo.CrnaLista WHERE PIB = @PIB", cn)
-            cmd.Parameters.AddWithValue("@PIB", PIB)
-            Dim Status As Object = cmd.ExecuteScalar()
-            If Status Is Nothing OrElse IsDBNull(Status) Then
-                Return 0
-            End If
-            Return CInt(Status)
-        End Using
+        Dim Status As Object = Vrednost("SELECT Status FROM dbo.CrnaLista WHERE PIB = @PIB", "@PIB", PIB)
+        If Status Is Nothing OrElse IsDBNull(Status) Then
+            Return 0
+        End If
+        Return CInt(Status)
     End Function
 
 End Class

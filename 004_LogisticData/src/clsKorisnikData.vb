@@ -8,12 +8,7 @@ Public Class clsKorisnikData
 
     Public Function UcitajKorisnike() As DSKorisnik
         Dim ds As New DSKorisnik
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.vKorisnik ORDER BY Prezime, Ime", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.vKorisnik.TableName)
-        End Using
+        Napuni(ds.vKorisnik, "SELECT * FROM dbo.vKorisnik ORDER BY Prezime, Ime")
         Return ds
     End Function
 
@@ -60,14 +55,8 @@ Public Class clsKorisnikData
 
     Public Function UcitajKorisnickiNalog(KorisnickoIme As String, Lozinka As String) As DSKorisnik
         Dim ds As New DSKorisnik
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.vKorisnik WHERE KorisnickoIme = @KorisnickoIme AND Lozinka = @Lozinka", cn)
-            cmd.Parameters.AddWithValue("@KorisnickoIme", KorisnickoIme)
-            cmd.Parameters.AddWithValue("@Lozinka", Lozinka)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.vKorisnik.TableName)
-        End Using
+        Napuni(ds.vKorisnik, "SELECT * FROM dbo.vKorisnik WHERE KorisnickoIme = @KorisnickoIme AND Lozinka = @Lozinka", _
+               "@KorisnickoIme", KorisnickoIme, "@Lozinka", Lozinka)
         Return ds
     End Function
 
@@ -75,12 +64,7 @@ Public Class clsKorisnikData
     ''' A user may save documents when an account with this KorisnikID exists.
     ''' </summary>
     Public Function ProveriKorisnikaZaSnimanje(KorisnikID As String) As Boolean
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Korisnik WHERE KorisnikID = @KorisnikID", cn)
-            cmd.Parameters.AddWithValue("@KorisnikID", KorisnikID)
-            Return CInt(cmd.ExecuteScalar()) > 0
-        End Using
+        Return CInt(Vrednost("SELECT COUNT(*) FROM dbo.Korisnik WHERE KorisnikID = @KorisnikID", "@KorisnikID", KorisnikID)) > 0
     End Function
 
 End Class

@@ -6,13 +6,7 @@ Public Class clsKursnaListaData
 
     Public Function UcitajKursnuListu(Datum As Date) As DataTable
         Dim dt As New DataTable("KursnaLista")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT Datum, Valuta, Kurs, Verzija FROM dbo.KursnaLista WHERE Datum = @Datum ORDER BY Valuta", cn)
-            cmd.Parameters.AddWithValue("@Datum", Datum.Date)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT Datum, Valuta, Kurs, Verzija FROM dbo.KursnaLista WHERE Datum = @Datum ORDER BY Valuta", "@Datum", Datum.Date)
         Return dt
     End Function
 
@@ -46,23 +40,13 @@ Public Class clsKursnaListaData
 
     ''' <summary>The latest rate of the currency; 0 when there is none.</summary>
     Public Function UcitajKursZaValutu(Valuta As String) As Decimal
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 Kurs FROM dbo.KursnaLista WHERE Valuta = @Valuta ORDER BY Datum DESC", cn)
-            cmd.Parameters.AddWithValue("@Valuta", Valuta)
-            Return UKurs(cmd.ExecuteScalar())
-        End Using
+        Return UKurs(Vrednost("SELECT TOP 1 Kurs FROM dbo.KursnaLista WHERE Valuta = @Valuta ORDER BY Datum DESC", "@Valuta", Valuta))
     End Function
 
     ''' <summary>The rate of the currency valid on the day: that of the latest list up to it; 0 when there is none.</summary>
     Public Function UcitajKursZaValutuNaDan(Valuta As String, Datum As Date) As Decimal
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 Kurs FROM dbo.KursnaLista WHERE Valuta = @Valuta AND Datum <= @Datum ORDER BY Datum DESC", cn)
-            cmd.Parameters.AddWithValue("@Valuta", Valuta)
-            cmd.Parameters.AddWithValue("@Datum", Datum.Date)
-            Return UKurs(cmd.ExecuteScalar())
-        End Using
+        Return UKurs(Vrednost("SELECT TOP 1 Kurs FROM dbo.KursnaLista WHERE Valuta = @Valuta AND Datum <= @Datum ORDER BY Datum DESC", _
+                              "@Valuta", Valuta, "@Datum", Datum.Date))
     End Function
 
     Private Function UKurs(Vrednost As Object) As Decimal
@@ -73,24 +57,16 @@ Public Class clsKursnaListaData
     End Function
 
     Public Function DajMaxVerzijuKursnaLista() As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT ISNULL(MAX(Verzija), 0) FROM dbo.KursnaLista", cn)
-            Return CInt(cmd.ExecuteScalar())
-        End Using
+        Return CInt(Vrednost("SELECT ISNULL(MAX(Verzija), 0) FROM dbo.KursnaLista"))
     End Function
 
     ''' <summary>The day of the latest list; Date's default value when there is none.</summary>
     Public Function DajMaxDatumKursnaLista() As Date
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT MAX(Datum) FROM dbo.KursnaLista", cn)
-            Dim Datum As Object = cmd.ExecuteScalar()
-            If Datum Is Nothing OrElse IsDBNull(Datum) Then
-                Return Nothing
-            End If
-            Return CDate(Datum)
-        End Using
+        Dim Datum As Object = Vrednost("SELECT MAX(Datum) FROM dbo.KursnaLista")
+        If Datum Is Nothing OrElse IsDBNull(Datum) Then
+            Return Nothing
+        End If
+        Return CDate(Datum)
     End Function
 
 End Class

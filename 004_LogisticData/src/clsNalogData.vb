@@ -110,39 +110,24 @@ Public Class clsNalogData
     End Sub
 
     Public Sub ObrisiStavkuNaloga(NalogID As String, RedniBroj As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.NalogCarinjenjeStavka WHERE NalogID = @NalogID AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@NalogID", NalogID)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.NalogCarinjenjeStavka WHERE NalogID = @NalogID AND RedniBroj = @RedniBroj", _
+               "@NalogID", NalogID, "@RedniBroj", RedniBroj)
     End Sub
 
     ''' <summary>
     ''' The number of the SS order made for the given specification, or "" when there is none.
     ''' </summary>
     Public Function DajBrojNalogaSS(BrojSpecifikacije As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 BrojNaloga FROM dbo.NalogSS WHERE BrojSpecifikacije = @BrojSpecifikacije ORDER BY BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@BrojSpecifikacije", BrojSpecifikacije)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then
-                Return ""
-            End If
-            Return CStr(Rezultat)
-        End Using
+        Dim Rezultat As Object = Vrednost("SELECT TOP 1 BrojNaloga FROM dbo.NalogSS WHERE BrojSpecifikacije = @BrojSpecifikacije ORDER BY BrojNaloga", _
+                                          "@BrojSpecifikacije", BrojSpecifikacije)
+        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then
+            Return ""
+        End If
+        Return CStr(Rezultat)
     End Function
 
     Public Sub SnimiBrojJCI(NalogID As String, BrojJCI As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.NalogCarinjenje SET BrojJCI = @BrojJCI WHERE NalogID = @NalogID", cn)
-            cmd.Parameters.AddWithValue("@BrojJCI", BrojJCI)
-            cmd.Parameters.AddWithValue("@NalogID", NalogID)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.NalogCarinjenje SET BrojJCI = @BrojJCI WHERE NalogID = @NalogID", "@BrojJCI", BrojJCI, "@NalogID", NalogID)
     End Sub
 
     ''' <summary>One parameter per column of the row, named as the column.</summary>

@@ -141,14 +141,9 @@ Public Class clsNalogSSData
     Public Function UcitajSpecifikacijuVozila(BrojNaloga As String) As DSSpecVozilaNalogSS
         Dim ds As New DSSpecVozilaNalogSS
 
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT BrojNaloga, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja FROM dbo.SpecVozilaNalogSS " & _
-                                      "WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecVozilaNalogSS)
-        End Using
+        Napuni(ds.SpecVozilaNalogSS, "SELECT BrojNaloga, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja FROM dbo.SpecVozilaNalogSS " & _
+                                     "WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", _
+                                     "@BrojNaloga", BrojNaloga)
 
         Return ds
     End Function
@@ -164,14 +159,9 @@ Public Class clsNalogSSData
     Public Function UcitajSpecifikacijuIsprava(BrojNaloga As String) As DSSpecIspravaNalogSS
         Dim ds As New DSSpecIspravaNalogSS
 
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT BrojNaloga, RedniBroj, CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, Naimenovanje, " & _
-                                      "BrutoMasa, BrojKoleta FROM dbo.SpecIspravaNalogSS WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecIspravaNalogSS)
-        End Using
+        Napuni(ds.SpecIspravaNalogSS, "SELECT BrojNaloga, RedniBroj, CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, Naimenovanje, " & _
+                                      "BrutoMasa, BrojKoleta FROM dbo.SpecIspravaNalogSS WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", _
+                                      "@BrojNaloga", BrojNaloga)
 
         Return ds
     End Function
@@ -189,27 +179,16 @@ Public Class clsNalogSSData
     End Function
 
     Public Sub SnimiBrojJCI(BrojNaloga As String, BrojJCI As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("UPDATE dbo.NalogSS SET BrojJCI = @BrojJCI WHERE BrojNaloga = @BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@BrojJCI", BrojJCI)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("UPDATE dbo.NalogSS SET BrojJCI = @BrojJCI WHERE BrojNaloga = @BrojNaloga", "@BrojJCI", BrojJCI, "@BrojNaloga", BrojNaloga)
     End Sub
 
     ''' <summary>One integer field of the order, 0 when the order is not there.</summary>
     Private Function Polje(Kolona As String, BrojNaloga As String) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT " & Kolona & " FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then
-                Return 0
-            End If
-            Return CInt(Rezultat)
-        End Using
+        Dim Rezultat As Object = Vrednost("SELECT " & Kolona & " FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", "@BrojNaloga", BrojNaloga)
+        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then
+            Return 0
+        End If
+        Return CInt(Rezultat)
     End Function
 
     Private Sub Azuriraj(objDSNalog As DSNalogSS, Kolone As String())
@@ -266,13 +245,8 @@ Public Class clsNalogSSData
     End Sub
 
     Private Sub ObrisiStavku(Tabela As String, BrojNaloga As String, RedniBroj As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo." & Tabela & " WHERE BrojNaloga = @BrojNaloga AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo." & Tabela & " WHERE BrojNaloga = @BrojNaloga AND RedniBroj = @RedniBroj", _
+               "@BrojNaloga", BrojNaloga, "@RedniBroj", RedniBroj)
     End Sub
 
     ''' <summary>UPDATE dbo.Tabela SET Kolona = @Kolona, ... WHERE Uslov</summary>

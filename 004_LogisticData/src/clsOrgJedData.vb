@@ -7,12 +7,7 @@ Public Class clsOrgJedData
 
     Public Function UcitajOrgJedinice() As DSOrgJed
         Dim ds As New DSOrgJed
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.OrgJed ORDER BY OrgJedID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.OrgJed.TableName)
-        End Using
+        Napuni(ds.OrgJed, "SELECT * FROM dbo.OrgJed ORDER BY OrgJedID")
         Return ds
     End Function
 
@@ -70,12 +65,7 @@ Public Class clsOrgJedData
 
     Public Function UcitajDefaultOrgJedinicu() As DSOrgJed
         Dim ds As New DSOrgJed
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.OrgJed WHERE IsCurrent = 1", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.OrgJed.TableName)
-        End Using
+        Napuni(ds.OrgJed, "SELECT * FROM dbo.OrgJed WHERE IsCurrent = 1")
         Return ds
     End Function
 

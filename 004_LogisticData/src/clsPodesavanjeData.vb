@@ -8,12 +8,7 @@ Public Class clsPodesavanjeData
 
     Public Function UcitajOsnovnaPodesavanja() As DSOsnovnaPodesavanja
         Dim ds As New DSOsnovnaPodesavanja
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.OsnovnaPodesavanja", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds, ds.OsnovnaPodesavanja.TableName)
-        End Using
+        Napuni(ds.OsnovnaPodesavanja, "SELECT * FROM dbo.OsnovnaPodesavanja")
         Return ds
     End Function
 
@@ -101,21 +96,12 @@ Public Class clsPodesavanjeData
 
     Public Function UcitajUpdateLog() As DataTable
         Dim dt As New DataTable("UpdateLog")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT Oznaka, Opis FROM dbo.UpdateLog ORDER BY UpdateLogID", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT Oznaka, Opis FROM dbo.UpdateLog ORDER BY UpdateLogID")
         Return dt
     End Function
 
     Public Function UcitajVerzijuSQL() As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT @@VERSION", cn)
-            Return CStr(cmd.ExecuteScalar())
-        End Using
+        Return CStr(Vrednost("SELECT @@VERSION"))
     End Function
 
     ''' <summary>
@@ -123,12 +109,7 @@ Public Class clsPodesavanjeData
     ''' not registered.
     ''' </summary>
     Public Function ProveriRBKlijenta(RB As String) As Byte()
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.RBKlijent WHERE RB = @RB", cn)
-            cmd.Parameters.AddWithValue("@RB", RB)
-            Return CType(cmd.ExecuteScalar(), Byte())
-        End Using
+        Return CType(Vrednost("SELECT Izmena FROM dbo.RBKlijent WHERE RB = @RB", "@RB", RB), Byte())
     End Function
 
     ''' <summary>
@@ -156,12 +137,7 @@ Public Class clsPodesavanjeData
     End Function
 
     Public Sub ObrisiRedniBrojKlijenta(RB As String)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.RBKlijent WHERE RB = @RB", cn)
-            cmd.Parameters.AddWithValue("@RB", RB)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.RBKlijent WHERE RB = @RB", "@RB", RB)
     End Sub
 
 End Class

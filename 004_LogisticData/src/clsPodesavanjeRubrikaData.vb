@@ -8,13 +8,8 @@ Public Class clsPodesavanjeRubrikaData
 
     Public Function UcitajPodesavanjeRubrika(PostupakID As Integer) As DSPodesavanjeRubrika
         Dim ds As New DSPodesavanjeRubrika
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT PostupakID, Rubrika, Obavezna, Vidljiva, PodrazumevanaVrednost FROM dbo.PodesavanjeRubrika WHERE PostupakID = @PostupakID ORDER BY Rubrika", cn)
-            cmd.Parameters.AddWithValue("@PostupakID", PostupakID)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.PodesavanjeRubrika)
-        End Using
+        Napuni(ds.PodesavanjeRubrika, "SELECT PostupakID, Rubrika, Obavezna, Vidljiva, PodrazumevanaVrednost FROM dbo.PodesavanjeRubrika WHERE PostupakID = @PostupakID ORDER BY Rubrika", _
+               "@PostupakID", PostupakID)
         Return ds
     End Function
 
@@ -59,13 +54,8 @@ Public Class clsPodesavanjeRubrikaData
 
     Public Function UcitajDazbineZaPostupak(PostupakID As Integer) As DSPostupakDazbine
         Dim ds As New DSPostupakDazbine
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT PostupakID, Dazbina, NacinPlacanja FROM dbo.PostupakDazbine WHERE PostupakID = @PostupakID ORDER BY Dazbina", cn)
-            cmd.Parameters.AddWithValue("@PostupakID", PostupakID)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.PostupakDazbine)
-        End Using
+        Napuni(ds.PostupakDazbine, "SELECT PostupakID, Dazbina, NacinPlacanja FROM dbo.PostupakDazbine WHERE PostupakID = @PostupakID ORDER BY Dazbina", _
+               "@PostupakID", PostupakID)
         Return ds
     End Function
 

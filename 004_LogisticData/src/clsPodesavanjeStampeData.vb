@@ -99,25 +99,15 @@ Public Class clsPodesavanjeStampeData
 
     ''' <summary>The form's default layout; 0 when it has none.</summary>
     Public Function UcitajDefaultPodesavanjeID(ObrazacID As Integer) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 PodesavanjeID FROM dbo.PodesavanjeStampa WHERE ObrazacID = @ObrazacID AND Podrazumevano = 1", cn)
-            cmd.Parameters.AddWithValue("@ObrazacID", ObrazacID)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return 0
-            Return CInt(Rezultat)
-        End Using
+        Dim Rezultat As Object = Vrednost("SELECT TOP 1 PodesavanjeID FROM dbo.PodesavanjeStampa WHERE ObrazacID = @ObrazacID AND Podrazumevano = 1", "@ObrazacID", ObrazacID)
+        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return 0
+        Return CInt(Rezultat)
     End Function
 
     Public Function UcitajRubrikeStampa(PodesavanjeID As Integer) As DSRubrikeStampa
         Dim ds As New DSRubrikeStampa
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT " + KoloneRubrika + " FROM dbo.RubrikeStampa WHERE PodesavanjeID = @PodesavanjeID ORDER BY Oznaka", cn)
-            cmd.Parameters.AddWithValue("@PodesavanjeID", PodesavanjeID)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.RubrikeStampa)
-        End Using
+        Napuni(ds.RubrikeStampa, "SELECT " + KoloneRubrika + " FROM dbo.RubrikeStampa WHERE PodesavanjeID = @PodesavanjeID ORDER BY Oznaka", _
+               "@PodesavanjeID", PodesavanjeID)
         Return ds
     End Function
 

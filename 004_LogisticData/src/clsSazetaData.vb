@@ -49,7 +49,7 @@ Public Class clsSazetaData
     Public Function VratiBrojDeklaracija() As Integer
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Return VratiBroj(cn, Nothing)
+            Return VratiBroj(cn, Nothing, "SazetaDeklaracija")
         End Using
     End Function
 
@@ -62,12 +62,12 @@ Public Class clsSazetaData
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
                 Dim Broj As String = Sazeta.BrojDokumenta
-                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, Broj)
-                If Broj = "" Then Broj = NoviBroj(cn, tr)
+                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, "SazetaDeklaracija", Broj)
+                If Broj = "" Then Broj = NoviRedniBroj(cn, tr, "SazetaDeklaracija")
 
                 Dim cmd As SqlCommand
                 If Postojeca Then
-                    ProveriIzmenu(cn, tr, Broj, Sazeta.Izmena)
+                    ProveriIzmenuDeklaracije(cn, tr, "SazetaDeklaracija", Broj, Sazeta.Izmena)
                     cmd = New SqlCommand(SqlUpdateZaglavlje, cn, tr)
                 Else
                     cmd = New SqlCommand(SqlInsertZaglavlje, cn, tr)
@@ -84,7 +84,7 @@ Public Class clsSazetaData
                     UpisiNaimenovanje(cn, tr, Broj, Naim)
                 Next
 
-                Dim Izmena As Byte() = DajIzmenu(cn, tr, Broj)
+                Dim Izmena As Byte() = IzmenaDokumenta(cn, tr, "SazetaDeklaracija", Broj)
                 tr.Commit()
 
                 Sazeta.BrojDokumenta = Broj
@@ -99,11 +99,8 @@ Public Class clsSazetaData
     ''' <summary>The summary declaration with its items.</summary>
     Public Function UcitajSazetuDeklaraciju(ByVal BrojDeklaracije As String) As DSSazetaDeklaracija
         Dim ds As New DSSazetaDeklaracija
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Napuni(cn, "SELECT * FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @Broj", BrojDeklaracije, ds.SazetaDeklaracija)
-            Napuni(cn, "SELECT * FROM dbo.SazetaDeklaracijaNaimenovanje WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", BrojDeklaracije, ds.SazetaDeklaracijaNaimenovanje)
-        End Using
+        Napuni(ds.SazetaDeklaracija, "SELECT * FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @Broj", "@Broj", BrojDeklaracije)
+        Napuni(ds.SazetaDeklaracijaNaimenovanje, "SELECT * FROM dbo.SazetaDeklaracijaNaimenovanje WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", "@Broj", BrojDeklaracije)
         Return ds
     End Function
 
@@ -114,7 +111,7 @@ Public Class clsSazetaData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
-                ProveriIzmenu(cn, tr, Naimenovanje.BrojDeklaracije, izmena)
+                ProveriIzmenuDeklaracije(cn, tr, "SazetaDeklaracija", Naimenovanje.BrojDeklaracije, izmena)
                 UpisiNaimenovanje(cn, tr, Naimenovanje.BrojDeklaracije, Naimenovanje)
                 tr.Commit()
             End Using
@@ -128,7 +125,7 @@ Public Class clsSazetaData
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
-                ProveriIzmenu(cn, tr, Naimenovanje.BrojDeklaracije, Izmena)
+                ProveriIzmenuDeklaracije(cn, tr, "SazetaDeklaracija", Naimenovanje.BrojDeklaracije, Izmena)
                 Dim cmd As New SqlCommand("DELETE FROM dbo.SazetaDeklaracijaNaimenovanje WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn, tr)
                 cmd.Parameters.AddWithValue("@BrojDeklaracije", Naimenovanje.BrojDeklaracije)
                 cmd.Parameters.AddWithValue("@RedniBroj", Naimenovanje.RedniBroj)
@@ -142,16 +139,13 @@ Public Class clsSazetaData
     Public Function ProveriDeklaraciju(ByVal BrojDokumenta As String) As Boolean
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Return Postoji(cn, Nothing, BrojDokumenta)
+            Return Postoji(cn, Nothing, "SazetaDeklaracija", BrojDokumenta)
         End Using
     End Function
 
     Public Function UcitajSpecifikacijuVozila(ByVal BrojDeklaracije As String) As DSSpecifikacijaVozila
         Dim ds As New DSSpecifikacijaVozila
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Napuni(cn, "SELECT * FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", BrojDeklaracije, ds.SpecifikacijaVozila)
-        End Using
+        Napuni(ds.SpecifikacijaVozila, "SELECT * FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @Broj ORDER BY RedniBroj", "@Broj", BrojDeklaracije)
         Return ds
     End Function
 
@@ -160,77 +154,15 @@ Public Class clsSazetaData
     ''' saved is updated, any other is inserted. Rows deleted in the data set are skipped.
     ''' </summary>
     Public Sub SnimiSpecifikacijuVozila(ByVal BrojDeklaracije As String, ByVal objDSSepcifikacija As DSSpecifikacijaVozila)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Using tr As SqlTransaction = cn.BeginTransaction()
-                For Each Red As DSSpecifikacijaVozila.SpecifikacijaVozilaRow In objDSSepcifikacija.SpecifikacijaVozila
-                    If Red.RowState = DataRowState.Deleted Then Continue For
-                    Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-                    cmd.Parameters.AddWithValue("@RedniBroj", Red.RedniBroj)
-                    If CInt(cmd.ExecuteScalar()) > 0 Then
-                        cmd = New SqlCommand("UPDATE dbo.SpecifikacijaVozilaSD SET RegBroj = @RegBroj, RegBrojPrikolice = @RegBrojPrikolice, Zemlja = @Zemlja WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn, tr)
-                    Else
-                        cmd = New SqlCommand("INSERT INTO dbo.SpecifikacijaVozilaSD (BrojDeklaracije, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja) VALUES (@BrojDeklaracije, @RedniBroj, @RegBroj, @RegBrojPrikolice, @Zemlja)", cn, tr)
-                    End If
-                    cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-                    cmd.Parameters.AddWithValue("@RedniBroj", Red.RedniBroj)
-                    Parametar(cmd, "@RegBroj", Red("RegBroj"))
-                    Parametar(cmd, "@RegBrojPrikolice", Red("RegBrojPrikolice"))
-                    Parametar(cmd, "@Zemlja", Red("Zemlja"))
-                    cmd.ExecuteNonQuery()
-                Next
-                tr.Commit()
-            End Using
-        End Using
+        SnimiVozila("SpecifikacijaVozilaSD", BrojDeklaracije, objDSSepcifikacija)
     End Sub
 
     Public Sub ObrisiStavkuSpecifikacijeVozila(ByVal BrojDeklaracije As String, ByVal RedniBroj As Integer)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("DELETE FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@RedniBroj", RedniBroj)
-            cmd.ExecuteNonQuery()
-        End Using
+        Izvrsi("DELETE FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @BrojDeklaracije AND RedniBroj = @RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@RedniBroj", RedniBroj)
     End Sub
 
 #Region "Pomocne"
-
-    Private Shared Function VratiBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As Integer
-        Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.SazetaDeklaracija", cn, tr)
-        Return CInt(cmd.ExecuteScalar()) + 1
-    End Function
-
-    ''' <summary>The next free number: the next ordinal, moved on while that number is taken.</summary>
-    Private Shared Function NoviBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction) As String
-        Dim Redni As Integer = VratiBroj(cn, tr)
-        Do While Postoji(cn, tr, Redni.ToString("000000"))
-            Redni += 1
-        Loop
-        Return Redni.ToString("000000")
-    End Function
-
-    Private Shared Function Postoji(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String) As Boolean
-        Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        Return CInt(cmd.ExecuteScalar()) > 0
-    End Function
-
-    Private Shared Function DajIzmenu(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String) As Byte()
-        Dim cmd As New SqlCommand("SELECT Izmena FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        Dim Rezultat As Object = cmd.ExecuteScalar()
-        If Rezultat Is Nothing OrElse Rezultat Is DBNull.Value Then Return Nothing
-        Return CType(Rezultat, Byte())
-    End Function
-
-    ''' <summary>Refuses a summary declaration that is not saved or whose stored Izmena differs from the one handed in.</summary>
-    Private Shared Sub ProveriIzmenu(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal BrojDokumenta As String, ByVal Izmena As Byte())
-        Dim Sacuvana As Byte() = DajIzmenu(cn, tr, BrojDokumenta)
-        If Sacuvana Is Nothing Then Throw New Exception("Deklaracija " & BrojDokumenta & " ne postoji!")
-        If Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then Throw New Exception("Deklaraciju je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite je ponovo.")
-    End Sub
 
     Private Shared Sub UpisiNaimenovanje(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Broj As String, ByVal Naim As clsSazetaNaimenovanje)
         Dim cmd As New SqlCommand(SqlInsertNaimenovanje, cn, tr)
@@ -296,18 +228,6 @@ Public Class clsSazetaData
         Parametar(cmd, "@RUBAP1", Sazeta.RUBAP1)
         Parametar(cmd, "@RUBAP2", Sazeta.RUBAP2)
         Parametar(cmd, "@RUBCP1", Sazeta.RUBCP1)
-    End Sub
-
-    Private Shared Sub Napuni(ByVal cn As SqlConnection, ByVal Sql As String, ByVal Broj As String, ByVal Tabela As DataTable)
-        Dim cmd As New SqlCommand(Sql, cn)
-        cmd.Parameters.AddWithValue("@Broj", Broj)
-        Dim da As New SqlDataAdapter(cmd)
-        da.Fill(Tabela)
-    End Sub
-
-    ''' <summary>Adds a parameter; Nothing goes in as DBNull.</summary>
-    Private Shared Sub Parametar(ByVal cmd As SqlCommand, ByVal Naziv As String, ByVal Vrednost As Object)
-        cmd.Parameters.AddWithValue(Naziv, If(Vrednost Is Nothing, DBNull.Value, Vrednost))
     End Sub
 
 #End Region

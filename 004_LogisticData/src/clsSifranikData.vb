@@ -142,16 +142,12 @@ Public Class clsSifranikData
     ''' The kind of job (PosaoVrstaID) whose sub-kind holds the procedure; 0 when none does.
     ''' </summary>
     Public Function VratiPosaoZaPostupak(PostupakID As Integer) As Integer
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 pv.PosaoVrstaID FROM dbo.PosaoPostupak pp " +
+        Dim Rezultat As Object = Vrednost("SELECT TOP 1 pv.PosaoVrstaID FROM dbo.PosaoPostupak pp " +
                                       "INNER JOIN dbo.PosaoPodvrsta pv ON pv.PodvrstaID = pp.PodvrstaID " +
-                                      "WHERE pp.PostupakID = @PostupakID ORDER BY pv.PosaoVrstaID", cn)
-            cmd.Parameters.AddWithValue("@PostupakID", PostupakID)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return 0
-            Return CInt(Rezultat)
-        End Using
+                                      "WHERE pp.PostupakID = @PostupakID ORDER BY pv.PosaoVrstaID", _
+         "@PostupakID", PostupakID)
+        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return 0
+        Return CInt(Rezultat)
     End Function
 
     Public Function UcitajPPDazbine() As DSPPDazbinePregled
@@ -216,13 +212,9 @@ Public Class clsSifranikData
     End Sub
 
     Private Function Datum(Upit As String) As Date
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            Dim Rezultat As Object = cmd.ExecuteScalar()
-            If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return Nothing
-            Return CDate(Rezultat)
-        End Using
+        Dim Rezultat As Object = Vrednost(Upit)
+        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return Nothing
+        Return CDate(Rezultat)
     End Function
 
 End Class

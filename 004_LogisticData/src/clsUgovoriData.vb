@@ -7,12 +7,7 @@ Public Class clsUgovoriData
 
     Public Function UcitajUgovore() As DataTable
         Dim dt As New DataTable("Ugovor")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.Ugovor ORDER BY BrojUgovora, RBAneks", cn)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT * FROM dbo.Ugovor ORDER BY BrojUgovora, RBAneks")
         Return dt
     End Function
 

@@ -6,27 +6,16 @@ Public Class clsUnetaNaimenovanjaData
     ''' <summary>The items whose description (RUB31P4) contains Filter.</summary>
     Public Function UcitajNaimenovanja(Filter As String) As DataTable
         Dim dt As New DataTable("DeklaracijaNaimenovanje")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT BrojDeklaracije, RedniBroj, RUB31P4, RUB33P1, RUB33P2, RUB34P1, RUB35P1, RUB38P1 FROM dbo.DeklaracijaNaimenovanje " +
-                                      "WHERE RUB31P4 LIKE @Filter ORDER BY BrojDeklaracije, RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@Filter", "%" + Filter + "%")
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT BrojDeklaracije, RedniBroj, RUB31P4, RUB33P1, RUB33P2, RUB34P1, RUB35P1, RUB38P1 FROM dbo.DeklaracijaNaimenovanje " +
+                                      "WHERE RUB31P4 LIKE @Filter ORDER BY BrojDeklaracije, RedniBroj", _
+               "@Filter", "%" + Filter + "%")
         Return dt
     End Function
 
     Public Function UcitajIsprave(BrojDeklaracije As String, NaimenovanjeRBr As Integer) As DataTable
         Dim dt As New DataTable("NaimPrilozeneIsprave")
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRBr = @NaimRBr ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDeklaracije", BrojDeklaracije)
-            cmd.Parameters.AddWithValue("@NaimRBr", NaimenovanjeRBr)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(dt)
-        End Using
+        Napuni(dt, "SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDeklaracije AND NaimRBr = @NaimRBr ORDER BY RedniBroj", _
+               "@BrojDeklaracije", BrojDeklaracije, "@NaimRBr", NaimenovanjeRBr)
         Return dt
     End Function
 
