@@ -63,60 +63,20 @@ Public Class clsEPDData
 
     Public Function UcitajDeklaracijuZaEPD(ByVal BrojDokumenta As String) As DSDeklaracijaEPD
         Dim ds As New DSDeklaracijaEPD
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.Deklaracija)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.DeklaracijaNaimenovanje WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.DeklaracijaNaimenovanje)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.DeklaracijaObracun WHERE BrojDeklaracije = @BrojDokumenta ORDER BY NaimRbr, RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.DeklaracijaObracun)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDokumenta ORDER BY NaimRBr, RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.NaimPrilozeneIsprave)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecifikacijaVozila)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RBNaimenovanje, RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecifikacijaIsprava)
-        End Using
+        Napuni(ds.Deklaracija, "SELECT * FROM dbo.Deklaracija WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.DeklaracijaNaimenovanje, "SELECT * FROM dbo.DeklaracijaNaimenovanje WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.DeklaracijaObracun, "SELECT * FROM dbo.DeklaracijaObracun WHERE BrojDeklaracije = @BrojDokumenta ORDER BY NaimRbr, RedniBroj", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.NaimPrilozeneIsprave, "SELECT * FROM dbo.NaimPrilozeneIsprave WHERE BrojDeklaracije = @BrojDokumenta ORDER BY NaimRBr, RedniBroj", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.SpecifikacijaVozila, "SELECT * FROM dbo.SpecifikacijaVozila WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.SpecifikacijaIsprava, "SELECT * FROM dbo.SpecifikacijaIsprava WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RBNaimenovanje, RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 
     Public Function UcitajSazetuZaEPD(ByVal BrojDokumenta As String) As DSSazetaEPD
         Dim ds As New DSSazetaEPD
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @BrojDokumenta", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.SazetaDeklaracija)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.SazetaDeklaracijaNaimenovanje WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.SazetaDeklaracijaNaimenovanje)
-
-            cmd = New SqlCommand("SELECT * FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            da = New SqlDataAdapter(cmd)
-            da.Fill(ds.SpecifikacijaVozilaSD)
-        End Using
+        Napuni(ds.SazetaDeklaracija, "SELECT * FROM dbo.SazetaDeklaracija WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.SazetaDeklaracijaNaimenovanje, "SELECT * FROM dbo.SazetaDeklaracijaNaimenovanje WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
+        Napuni(ds.SpecifikacijaVozilaSD, "SELECT * FROM dbo.SpecifikacijaVozilaSD WHERE BrojDeklaracije = @BrojDokumenta ORDER BY RedniBroj", "@BrojDokumenta", BrojDokumenta)
         Return ds
     End Function
 

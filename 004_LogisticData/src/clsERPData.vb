@@ -144,13 +144,13 @@ Public Class clsERPData
             cn.Open()
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
-                Dim Sacuvana As Byte() = DajIzmenu(cn, tr, Tabela, BrojDokumenta)
+                Dim Sacuvana As Byte() = IzmenaDokumenta(cn, tr, Tabela, BrojDokumenta)
                 If Sacuvana Is Nothing Then Throw New Exception("Dokument " & BrojDokumenta & " ne postoji!")
                 If Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then
                     Throw New Exception("Dokument je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite ga ponovo.")
                 End If
                 PostaviERPStatus(cn, tr, Tabela, BrojDokumenta)
-                Dim Nova As Byte() = DajIzmenu(cn, tr, Tabela, BrojDokumenta)
+                Dim Nova As Byte() = IzmenaDokumenta(cn, tr, Tabela, BrojDokumenta)
                 tr.Commit()
                 Return Nova
             Catch
@@ -181,18 +181,15 @@ Public Class clsERPData
     Public Sub SnimiPrimaocaZaDokument(ByVal BrojDokumenta As String, ByVal OrgJedID As String, VrstaDokumentaID As Int32)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.ERPPrimalac WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.Parameters.AddWithValue("@OrgJedID", OrgJedID)
+            Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo.ERPPrimalac WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID", cn, Nothing, _
+                                            "@BrojDokumenta", BrojDokumenta, "@OrgJedID", OrgJedID)
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                cmd = New SqlCommand("UPDATE dbo.ERPPrimalac SET VrstaDokumentaID = @VrstaDokumentaID, Status = 0 " & _
-                                     "WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID", cn)
+                cmd.CommandText = "UPDATE dbo.ERPPrimalac SET VrstaDokumentaID = @VrstaDokumentaID, Status = 0 " & _
+                                  "WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID"
             Else
-                cmd = New SqlCommand("INSERT INTO dbo.ERPPrimalac (BrojDokumenta, OrgJedID, VrstaDokumentaID, Status) " & _
-                                     "VALUES (@BrojDokumenta, @OrgJedID, @VrstaDokumentaID, 0)", cn)
+                cmd.CommandText = "INSERT INTO dbo.ERPPrimalac (BrojDokumenta, OrgJedID, VrstaDokumentaID, Status) " & _
+                                  "VALUES (@BrojDokumenta, @OrgJedID, @VrstaDokumentaID, 0)"
             End If
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.Parameters.AddWithValue("@OrgJedID", OrgJedID)
             cmd.Parameters.AddWithValue("@VrstaDokumentaID", VrstaDokumentaID)
             cmd.ExecuteNonQuery()
         End Using
@@ -257,16 +254,13 @@ Public Class clsERPData
     Public Sub SnimiPrimaocaZaNalog(ByVal NalogID As String, ByVal OrgJedID As String)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.ERPPrimalacNalog WHERE NalogID = @NalogID AND OrgJedID = @OrgJedID", cn)
-            cmd.Parameters.AddWithValue("@NalogID", NalogID)
-            cmd.Parameters.AddWithValue("@OrgJedID", OrgJedID)
+            Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo.ERPPrimalacNalog WHERE NalogID = @NalogID AND OrgJedID = @OrgJedID", cn, Nothing, _
+                                            "@NalogID", NalogID, "@OrgJedID", OrgJedID)
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                cmd = New SqlCommand("UPDATE dbo.ERPPrimalacNalog SET Status = 0 WHERE NalogID = @NalogID AND OrgJedID = @OrgJedID", cn)
+                cmd.CommandText = "UPDATE dbo.ERPPrimalacNalog SET Status = 0 WHERE NalogID = @NalogID AND OrgJedID = @OrgJedID"
             Else
-                cmd = New SqlCommand("INSERT INTO dbo.ERPPrimalacNalog (NalogID, OrgJedID, Status) VALUES (@NalogID, @OrgJedID, 0)", cn)
+                cmd.CommandText = "INSERT INTO dbo.ERPPrimalacNalog (NalogID, OrgJedID, Status) VALUES (@NalogID, @OrgJedID, 0)"
             End If
-            cmd.Parameters.AddWithValue("@NalogID", NalogID)
-            cmd.Parameters.AddWithValue("@OrgJedID", OrgJedID)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -514,19 +508,9 @@ Public Class clsERPData
     End Sub
 
     Private Shared Sub PostaviERPStatus(cn As SqlConnection, tr As SqlTransaction, Tabela As String, BrojDokumenta As String)
-        Dim cmd As New SqlCommand("UPDATE dbo." & Tabela & " SET ERPStatus = @ERPStatus WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@ERPStatus", ERPObelezen)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        cmd.ExecuteNonQuery()
+        Komanda("UPDATE dbo." & Tabela & " SET ERPStatus = @ERPStatus WHERE BrojDokumenta = @BrojDokumenta", cn, tr, _
+                "@ERPStatus", ERPObelezen, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
     End Sub
-
-    Private Shared Function DajIzmenu(cn As SqlConnection, tr As SqlTransaction, Tabela As String, BrojDokumenta As String) As Byte()
-        Dim cmd As New SqlCommand("SELECT Izmena FROM dbo." & Tabela & " WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-        cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-        Dim Rezultat As Object = cmd.ExecuteScalar()
-        If Rezultat Is Nothing OrElse IsDBNull(Rezultat) Then Return Nothing
-        Return CType(Rezultat, Byte())
-    End Function
 
     ''' <summary>The document is handed over: ERP status 2, and every recipient has it.</summary>
     Private Shared Sub PotvrdiSlanje(Tabela As String, BrojDokumenta As String)
@@ -534,13 +518,9 @@ Public Class clsERPData
             cn.Open()
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
-                Dim cmd As New SqlCommand("UPDATE dbo." & Tabela & " SET ERPStatus = @ERPStatus WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@ERPStatus", ERPPoslat)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-                cmd.ExecuteNonQuery()
-                cmd = New SqlCommand("UPDATE dbo.ERPPrimalac SET Status = 1 WHERE BrojDokumenta = @BrojDokumenta", cn, tr)
-                cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-                cmd.ExecuteNonQuery()
+                Komanda("UPDATE dbo." & Tabela & " SET ERPStatus = @ERPStatus WHERE BrojDokumenta = @BrojDokumenta", cn, tr, _
+                        "@ERPStatus", ERPPoslat, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
+                Komanda("UPDATE dbo.ERPPrimalac SET Status = 1 WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
                 tr.Commit()
             Catch
                 tr.Rollback()
@@ -587,9 +567,7 @@ Public Class clsERPData
     Private Shared Sub OznaciAzuriranERP(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable)
         For Each red As DataRow In Tabela.Rows
             If red.RowState = DataRowState.Deleted Then Continue For
-            Dim cmd As New SqlCommand("UPDATE dbo.NalogSS SET AzuriranERP = 1 WHERE BrojNaloga = @BrojNaloga", cn, tr)
-            cmd.Parameters.AddWithValue("@BrojNaloga", red("BrojNaloga"))
-            cmd.ExecuteNonQuery()
+            Komanda("UPDATE dbo.NalogSS SET AzuriranERP = 1 WHERE BrojNaloga = @BrojNaloga", cn, tr, "@BrojNaloga", red("BrojNaloga")).ExecuteNonQuery()
         Next
     End Sub
 
@@ -611,17 +589,13 @@ Public Class clsERPData
     ''' <summary>Fills the DataTable with the rows of the database table whose key column has the value.</summary>
     Private Shared Sub Ucitaj(cn As SqlConnection, Tabela As DataTable, NazivUBazi As String, Kljuc As String, Vrednost As Object)
         Dim Kolone As List(Of String) = ZajednickeKolone(cn, Nothing, Tabela, NazivUBazi)
-        Dim cmd As New SqlCommand("SELECT " & String.Join(", ", Kolone.Select(Function(k) "[" & k & "]")) & " FROM dbo." & NazivUBazi & _
-                                  " WHERE [" & Kljuc & "] = @Kljuc", cn)
-        cmd.Parameters.AddWithValue("@Kljuc", Vrednost)
-        Dim da As New SqlDataAdapter(cmd)
+        Dim da As New SqlDataAdapter(Komanda("SELECT " & String.Join(", ", Kolone.Select(Function(k) "[" & k & "]")) & " FROM dbo." & NazivUBazi & _
+                                             " WHERE [" & Kljuc & "] = @Kljuc", cn, Nothing, "@Kljuc", Vrednost))
         da.Fill(Tabela)
     End Sub
 
     Private Shared Sub Obrisi(cn As SqlConnection, tr As SqlTransaction, NazivUBazi As String, Kljuc As String, Vrednost As Object)
-        Dim cmd As New SqlCommand("DELETE FROM dbo." & NazivUBazi & " WHERE [" & Kljuc & "] = @Kljuc", cn, tr)
-        cmd.Parameters.AddWithValue("@Kljuc", Vrednost)
-        cmd.ExecuteNonQuery()
+        Komanda("DELETE FROM dbo." & NazivUBazi & " WHERE [" & Kljuc & "] = @Kljuc", cn, tr, "@Kljuc", Vrednost).ExecuteNonQuery()
     End Sub
 
     Private Shared Sub Upisi(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable, NazivUBazi As String, ByVal ParamArray Kljuc As String())

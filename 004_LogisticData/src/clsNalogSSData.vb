@@ -28,22 +28,9 @@ Public Class clsNalogSSData
 
     Public Function UcitajNalog(BrojNaloga As String) As DSNalogSS
         Dim ds As New DSNalogSS
-
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-
-            Dim cmd As New SqlCommand("SELECT * FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", cn)
-            cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            Dim da As New SqlDataAdapter(cmd)
-            da.Fill(ds.NalogSS)
-
-            Dim cmdIsprave As New SqlCommand("SELECT BrojNaloga, RedniBroj, SifraIsprave, BrojIsprave, Napomena FROM dbo.NalogSSIsprave " & _
-                                             "WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", cn)
-            cmdIsprave.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-            Dim daIsprave As New SqlDataAdapter(cmdIsprave)
-            daIsprave.Fill(ds.NalogSSIsprave)
-        End Using
-
+        Napuni(ds.NalogSS, "SELECT * FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", "@BrojNaloga", BrojNaloga)
+        Napuni(ds.NalogSSIsprave, "SELECT BrojNaloga, RedniBroj, SifraIsprave, BrojIsprave, Napomena FROM dbo.NalogSSIsprave " & _
+                                  "WHERE BrojNaloga = @BrojNaloga ORDER BY RedniBroj", "@BrojNaloga", BrojNaloga)
         Return ds
     End Function
 
@@ -64,10 +51,8 @@ Public Class clsNalogSSData
                 For Each red As DSNalogSS.NalogSSRow In objDSNalog.NalogSS.Rows
                     If red.RowState = DataRowState.Deleted Then Continue For
 
-                    Dim cmdProvera As New SqlCommand("SELECT COUNT(*) FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", cn, tr)
-                    cmdProvera.Parameters.AddWithValue("@BrojNaloga", red.BrojNaloga)
                     Dim cmd As SqlCommand
-                    If CInt(cmdProvera.ExecuteScalar()) > 0 Then
+                    If CInt(Komanda("SELECT COUNT(*) FROM dbo.NalogSS WHERE BrojNaloga = @BrojNaloga", cn, tr, "@BrojNaloga", red.BrojNaloga).ExecuteScalar()) > 0 Then
                         cmd = New SqlCommand(UpitIzmene("NalogSS", KoloneKomercijala, "BrojNaloga = @BrojNaloga"), cn, tr)
                     Else
                         cmd = New SqlCommand("INSERT INTO dbo.NalogSS (BrojNaloga, " & String.Join(", ", KoloneKomercijala) & _
@@ -78,17 +63,14 @@ Public Class clsNalogSSData
                     DodajParametre(cmd, red, KoloneKomercijala)
                     cmd.ExecuteNonQuery()
 
-                    Dim cmdBrisanje As New SqlCommand("DELETE FROM dbo.NalogSSIsprave WHERE BrojNaloga = @BrojNaloga", cn, tr)
-                    cmdBrisanje.Parameters.AddWithValue("@BrojNaloga", red.BrojNaloga)
-                    cmdBrisanje.ExecuteNonQuery()
+                    Komanda("DELETE FROM dbo.NalogSSIsprave WHERE BrojNaloga = @BrojNaloga", cn, tr, "@BrojNaloga", red.BrojNaloga).ExecuteNonQuery()
                 Next
 
                 For Each red As DSNalogSS.NalogSSIspraveRow In objDSNalog.NalogSSIsprave.Rows
                     If red.RowState = DataRowState.Deleted Then Continue For
-                    Dim cmd As New SqlCommand("INSERT INTO dbo.NalogSSIsprave (BrojNaloga, RedniBroj, SifraIsprave, BrojIsprave, Napomena) " & _
-                                              "VALUES (@BrojNaloga, @RedniBroj, @SifraIsprave, @BrojIsprave, @Napomena)", cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojNaloga", red.BrojNaloga)
-                    cmd.Parameters.AddWithValue("@RedniBroj", red.RedniBroj)
+                    Dim cmd As SqlCommand = Komanda("INSERT INTO dbo.NalogSSIsprave (BrojNaloga, RedniBroj, SifraIsprave, BrojIsprave, Napomena) " & _
+                                                    "VALUES (@BrojNaloga, @RedniBroj, @SifraIsprave, @BrojIsprave, @Napomena)", cn, tr, _
+                                                    "@BrojNaloga", red.BrojNaloga, "@RedniBroj", red.RedniBroj)
                     DodajParametre(cmd, red, KoloneIsprave)
                     cmd.ExecuteNonQuery()
                 Next
@@ -126,9 +108,7 @@ Public Class clsNalogSSData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 For Each Tabela As String In New String() {"SpecVozilaNalogSS", "SpecIspravaNalogSS", "NalogSSIsprave", "NalogSS"}
-                    Dim cmd As New SqlCommand("DELETE FROM dbo." & Tabela & " WHERE BrojNaloga = @BrojNaloga", cn, tr)
-                    cmd.Parameters.AddWithValue("@BrojNaloga", BrojNaloga)
-                    cmd.ExecuteNonQuery()
+                    Komanda("DELETE FROM dbo." & Tabela & " WHERE BrojNaloga = @BrojNaloga", cn, tr, "@BrojNaloga", BrojNaloga).ExecuteNonQuery()
                 Next
                 tr.Commit()
             Catch
@@ -220,12 +200,9 @@ Public Class clsNalogSSData
                 For Each red As DataRow In Tabela.Rows
                     If red.RowState = DataRowState.Deleted Then Continue For
 
-                    Dim cmdProvera As New SqlCommand("SELECT COUNT(*) FROM dbo." & Tabela.TableName & _
-                                                     " WHERE BrojNaloga = @BrojNaloga AND RedniBroj = @RedniBroj", cn, tr)
-                    cmdProvera.Parameters.AddWithValue("@BrojNaloga", red("BrojNaloga"))
-                    cmdProvera.Parameters.AddWithValue("@RedniBroj", red("RedniBroj"))
-                    Dim cmd As SqlCommand
-                    If CInt(cmdProvera.ExecuteScalar()) > 0 Then
+                    Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo." & Tabela.TableName & " WHERE BrojNaloga = @BrojNaloga AND RedniBroj = @RedniBroj", _
+                                                    cn, tr, "@BrojNaloga", red("BrojNaloga"), "@RedniBroj", red("RedniBroj"))
+                    If CInt(cmd.ExecuteScalar()) > 0 Then
                         cmd = New SqlCommand(UpitIzmene(Tabela.TableName, Kolone, "BrojNaloga = @BrojNaloga AND RedniBroj = @RedniBroj"), cn, tr)
                     Else
                         cmd = New SqlCommand("INSERT INTO dbo." & Tabela.TableName & " (BrojNaloga, RedniBroj, " & String.Join(", ", Kolone) & _
