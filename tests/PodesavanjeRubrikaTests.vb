@@ -4,38 +4,21 @@
 Public Class PodesavanjeRubrikaTests
 
     Private Shared Sub DodajRubriku(ds As DSPodesavanjeRubrika, PostupakID As Integer, Rubrika As String, Obavezna As Boolean, Vrednost As String)
-        Dim Red = ds.PodesavanjeRubrika.NewPodesavanjeRubrikaRow()
-        Red.PostupakID = PostupakID
-        Red.Rubrika = Rubrika
-        Red.Obavezna = Obavezna
-        Red.Vidljiva = True
-        Red.PodrazumevanaVrednost = Vrednost
-        ds.PodesavanjeRubrika.AddPodesavanjeRubrikaRow(Red)
+        Dim Red = ds.PodesavanjeRubrika.NewRow()
+        Red("PostupakID") = PostupakID
+        Red("Rubrika") = Rubrika
+        Red("Obavezna") = Obavezna
+        Red("Vidljiva") = True
+        Red("PodrazumevanaVrednost") = Vrednost
+        ds.PodesavanjeRubrika.Rows.Add(Red)
     End Sub
 
     Private Shared Sub DodajDazbinu(ds As DSPostupakDazbine, PostupakID As Integer, Dazbina As String, NacinPlacanja As String)
-        Dim Red = ds.PostupakDazbine.NewPostupakDazbineRow()
-        Red.PostupakID = PostupakID
-        Red.Dazbina = Dazbina
-        Red.NacinPlacanja = NacinPlacanja
-        ds.PostupakDazbine.AddPostupakDazbineRow(Red)
-    End Sub
-
-    <Fact>
-    Public Sub SnimiPodesavanjeRubrika_UcitajPodesavanjeRubrika_VracaRubrikePostupka()
-        Dim Folder = TestBaza.NovaBaza()
-        Dim Podesavanje As New clsPodesavanjeRubrikaUser
-        Dim ds As New DSPodesavanjeRubrika
-        DodajRubriku(ds, 4000, "RUB37", True, "4000")
-        DodajRubriku(ds, 4000, "RUB20", False, "FCA")
-        DodajRubriku(ds, 1000, "RUB37", True, "1000")
-
-        Podesavanje.SnimiPodesavanjeRubrika(ds)
-
-        Dim Ucitano = Podesavanje.UcitajPodesavanjeRubrika(4000)
-        Assert.Equal(New String() {"RUB20", "RUB37"}, Ucitano.PodesavanjeRubrika.Select(Function(r) r.Rubrika).ToArray())
-        Assert.True(Ucitano.PodesavanjeRubrika(1).Obavezna)
-        Assert.Equal("4000", Ucitano.PodesavanjeRubrika(1).PodrazumevanaVrednost)
+        Dim Red = ds.PostupakDazbine.NewRow()
+        Red("PostupakID") = PostupakID
+        Red("Dazbina") = Dazbina
+        Red("NacinPlacanja") = NacinPlacanja
+        ds.PostupakDazbine.Rows.Add(Red)
     End Sub
 
     <Fact>
@@ -43,18 +26,22 @@ Public Class PodesavanjeRubrikaTests
         Dim Folder = TestBaza.NovaBaza()
         Dim Podesavanje As New clsPodesavanjeRubrikaUser
         Dim ds As New DSPodesavanjeRubrika
-        DodajRubriku(ds, 4000, "RUB20", False, "FCA")
         DodajRubriku(ds, 4000, "RUB37", True, "4000")
+        DodajRubriku(ds, 4000, "RUB20", False, "FCA")
+        DodajRubriku(ds, 1000, "RUB37", True, "1000")
         Podesavanje.SnimiPodesavanjeRubrika(ds)
         Dim Ucitano = Podesavanje.UcitajPodesavanjeRubrika(4000)
-        Ucitano.PodesavanjeRubrika(0).Delete()
-        Ucitano.PodesavanjeRubrika(1).PodrazumevanaVrednost = "4071"
+        Assert.Equal(New String() {"RUB20", "RUB37"}, Ucitano.PodesavanjeRubrika.Select(Function(r) CStr(r("Rubrika"))).ToArray())
+        Assert.True(CBool(Ucitano.PodesavanjeRubrika.Rows(1)("Obavezna")))
+        Assert.Equal("4000", CStr(Ucitano.PodesavanjeRubrika.Rows(1)("PodrazumevanaVrednost")))
+        Ucitano.PodesavanjeRubrika.Rows(0).Delete()
+        Ucitano.PodesavanjeRubrika.Rows(1)("PodrazumevanaVrednost") = "4071"
 
         Podesavanje.SnimiPodesavanjeRubrika(Ucitano)
 
         Dim Red = Assert.Single(Podesavanje.UcitajPodesavanjeRubrika(4000).PodesavanjeRubrika)
-        Assert.Equal("RUB37", Red.Rubrika)
-        Assert.Equal("4071", Red.PodrazumevanaVrednost)
+        Assert.Equal("RUB37", CStr(Red("Rubrika")))
+        Assert.Equal("4071", CStr(Red("PodrazumevanaVrednost")))
     End Sub
 
     <Fact>
@@ -68,14 +55,14 @@ Public Class PodesavanjeRubrikaTests
         Podesavanje.SnimiPostupakDazbine(ds)
 
         Dim Ucitano = Podesavanje.UcitajDazbineZaPostupak(4000)
-        Assert.Equal(New String() {"1010", "1110"}, Ucitano.PostupakDazbine.Select(Function(r) r.Dazbina).ToArray())
-        Ucitano.PostupakDazbine(0).NacinPlacanja = "A"
-        Ucitano.PostupakDazbine(1).Delete()
+        Assert.Equal(New String() {"1010", "1110"}, Ucitano.PostupakDazbine.Select(Function(r) CStr(r("Dazbina"))).ToArray())
+        Ucitano.PostupakDazbine.Rows(0)("NacinPlacanja") = "A"
+        Ucitano.PostupakDazbine.Rows(1).Delete()
         Podesavanje.SnimiPostupakDazbine(Ucitano)
 
         Dim Red = Assert.Single(Podesavanje.UcitajDazbineZaPostupak(4000).PostupakDazbine)
-        Assert.Equal("A", Red.NacinPlacanja)
-        Assert.Equal("G", Assert.Single(Podesavanje.UcitajDazbineZaPostupak(5100).PostupakDazbine).NacinPlacanja)
+        Assert.Equal("A", CStr(Red("NacinPlacanja")))
+        Assert.Equal("G", CStr(Assert.Single(Podesavanje.UcitajDazbineZaPostupak(5100).PostupakDazbine)("NacinPlacanja")))
     End Sub
 
 End Class

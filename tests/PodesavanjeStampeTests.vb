@@ -29,7 +29,7 @@ Public Class PodesavanjeStampeTests
     ''' <summary>Adds a layout for the form and returns its PodesavanjeID.</summary>
     Private Shared Function Dodaj(Stampa As clsPodesavanjeStampeUser, ObrazacID As Integer, Naziv As String, ParamArray Oznake() As String) As Integer
         Stampa.DodajNovoPodesavanjeStampe(ObrazacID, Naziv, "Laserski", "pera", Rubrike(Oznake))
-        Return Stampa.UcitajPodesavanjaStampe(ObrazacID).PodesavanjeStampa.Single(Function(r) r.Naziv = Naziv).PodesavanjeID
+        Return CInt(Stampa.UcitajPodesavanjaStampe(ObrazacID).PodesavanjeStampa.Single(Function(r) CStr(r("Naziv")) = Naziv)("PodesavanjeID"))
     End Function
 
     <Fact>
@@ -40,11 +40,11 @@ Public Class PodesavanjeStampeTests
         Stampa.DodajNovoPodesavanjeStampe(1, "JCI A4", "Laserski", "pera", Rubrike("RUB1", "RUB2"))
 
         Dim Podesavanje = Assert.Single(Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa)
-        Assert.Equal("Laserski", Podesavanje.Stampac)
-        Assert.Equal("pera", Podesavanje.Korisnik)
-        Dim Ucitano = Stampa.UcitajRubrikeStampa(Podesavanje.PodesavanjeID)
+        Assert.Equal("Laserski", CStr(Podesavanje("Stampac")))
+        Assert.Equal("pera", CStr(Podesavanje("Korisnik")))
+        Dim Ucitano = Stampa.UcitajRubrikeStampa(CInt(Podesavanje("PodesavanjeID")))
         Assert.Equal(New String() {"RUB1", "RUB2"}, Ucitano.RubrikeStampa.Select(Function(r) r.Oznaka).ToArray())
-        Assert.All(Ucitano.RubrikeStampa, Sub(r) Assert.Equal(Podesavanje.PodesavanjeID, r.PodesavanjeID))
+        Assert.All(Ucitano.RubrikeStampa, Sub(r) Assert.Equal(CInt(Podesavanje("PodesavanjeID")), r.PodesavanjeID))
         Assert.Equal(20, Ucitano.RubrikeStampa(1).PozicijaX)
     End Sub
 
@@ -58,9 +58,9 @@ Public Class PodesavanjeStampeTests
         Stampa.SnimiPodesavanjaStampe(Rubrike("RUB3"), PodesavanjeID, "Matricni", "mika")
 
         Assert.Equal("RUB3", Assert.Single(Stampa.UcitajRubrikeStampa(PodesavanjeID).RubrikeStampa).Oznaka)
-        Dim Podesavanje = Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa.Single(Function(r) r.PodesavanjeID = PodesavanjeID)
-        Assert.Equal("Matricni", Podesavanje.Stampac)
-        Assert.Equal("mika", Podesavanje.Korisnik)
+        Dim Podesavanje = Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa.Single(Function(r) CInt(r("PodesavanjeID")) = PodesavanjeID)
+        Assert.Equal("Matricni", CStr(Podesavanje("Stampac")))
+        Assert.Equal("mika", CStr(Podesavanje("Korisnik")))
         Assert.Single(Stampa.UcitajRubrikeStampa(Drugo).RubrikeStampa)
     End Sub
 
@@ -73,7 +73,7 @@ Public Class PodesavanjeStampeTests
 
         Dim ds = Stampa.UcitajPodesavanjeZaStampu()
 
-        Assert.Equal(New Integer() {1, 2}, ds.PodesavanjeStampa.Select(Function(r) r.ObrazacID).ToArray())
+        Assert.Equal(New Integer() {1, 2}, ds.PodesavanjeStampa.Select(Function(r) CInt(r("ObrazacID"))).ToArray())
         Assert.Single(Stampa.UcitajPodesavanjaStampe(2).PodesavanjeStampa)
     End Sub
 
@@ -86,7 +86,7 @@ Public Class PodesavanjeStampeTests
 
         Stampa.ObrisiPodesavanje(PodesavanjeID)
 
-        Assert.Equal(Drugo, Assert.Single(Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa).PodesavanjeID)
+        Assert.Equal(Drugo, CInt(Assert.Single(Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa)("PodesavanjeID")))
         Assert.Empty(Stampa.UcitajRubrikeStampa(PodesavanjeID).RubrikeStampa)
     End Sub
 
@@ -108,7 +108,7 @@ Public Class PodesavanjeStampeTests
         ' A new default replaces the old one of the same form only.
         Stampa.PodesiDefaultPodesavanjeID(1, Drugo)
         Assert.Equal(Drugo, Stampa.UcitajDefaultPodesavanjeID(1))
-        Assert.Equal(1, Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa.Count(Function(r) r.Podrazumevano))
+        Assert.Equal(1, Stampa.UcitajPodesavanjaStampe(1).PodesavanjeStampa.Count(Function(r) CBool(r("Podrazumevano"))))
         Assert.Equal(Cmr, Stampa.UcitajDefaultPodesavanjeID(2))
 
         ' Deleting the default layout leaves the form without one.

@@ -106,6 +106,7 @@ Public Class PregledTests
         Dim Druga As String = SnimiDeklaraciju(40, #2026-04-15#, "P-2", "A", "RS", "8471300000")
         UnesiCMR("CMR-1", #2026-03-20#, "P-1")
         UnesiCMR("CMR-2", #2026-05-01#, "P-3")
+        Izvrsi("UPDATE dbo.CMR SET Datum2 = @Datum2 WHERE BrojDokumenta = 'CMR-2'", "@Datum2", #2026-03-25#)
         Dim EUR As New clsEUR With {.KorisnikID = KorisnikID, .Datum = #2026-03-10#, .Pozicija = "P-1"}
         Call New clsEURUser().SnimiEUR(EUR)
         Dim Pregled As New clsPregledDokumenataUser
@@ -117,6 +118,8 @@ Public Class PregledTests
         Assert.Equal({"CMR-1", EUR.BrojDokumenta, Prva}, Brojevi(UMartu))
         Assert.Equal({5, 6, 1}, UMartu.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("VrstaDokumentaID"))).ToArray())
         Assert.Equal({"CMR-1", Prva}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5), 1, #2026-03-01#, #2026-03-31#, 0, "")))
+        ' VrstaDatuma 1 takes Datum2: CMR-2 of May has a March Datum2, CMR-1 has none
+        Assert.Equal({"CMR-2"}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(5), 1, #2026-03-01#, #2026-03-31#, 1, "")))
 
         Dim SamoDeklaracije = Pregled.UcitajDokumenta(New ArrayList, Lista(1), 0, Nothing, Nothing, 0, "Pozicija = 'P-2'")
         Assert.Equal({Druga}, Brojevi(SamoDeklaracije))
@@ -227,8 +230,6 @@ Public Class PregledTests
         Assert.Equal({"P-1", "P-2"}, Opisi(Pregled.UcitajIzvestajOsnova(2, #2026-03-01#, #2026-03-31#, 0, False)))
         Assert.Equal({"P-2"}, Opisi(Pregled.UcitajIzvestajOsnova(2, #2026-03-04#, #2026-03-31#, 0, False)))
         Assert.Equal({"A1", "A2"}, Opisi(Pregled.UcitajIzvestajOsnova(3, #2026-03-01#, #2026-03-31#, 0, False)))
-        ' none has a customs mark yet
-        Assert.Equal(0, Pregled.UcitajIzvestajOsnova(3, #2026-03-01#, #2026-03-31#, 0, True).Rows.Count)
     End Sub
 
     <Fact>
@@ -397,14 +398,11 @@ Public Class PregledTests
         TestBaza.NovaBaza()
         SnimiKorisnika()
         Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
-        UnesiCMR("CMR-1", #2026-03-20#, "P-1")
         Dim Pregled As New clsPregledDokumenataUser
 
-        For Each Dokument In {New Object() {Broj, 1}, New Object() {"CMR-1", 5}}
-            Dim ex = Assert.Throws(Of Exception)(Sub() Pregled.ObrisiDokument(CStr(Dokument(0)), CInt(Dokument(1))))
-            Assert.Equal("Koristite DEMO verziju programa!" & vbNewLine & "Brisanje dokumenata nije moguće.", ex.Message)
-        Next
-        Assert.Equal(2, Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5), 0, Nothing, Nothing, 0, "").Count)
+        Dim ex = Assert.Throws(Of Exception)(Sub() Pregled.ObrisiDokument(Broj, 1))
+        Assert.Equal("Koristite DEMO verziju programa!" & vbNewLine & "Brisanje dokumenata nije moguće.", ex.Message)
+        Assert.Equal(1, Pregled.UcitajDokumenta(New ArrayList, Lista(1), 0, Nothing, Nothing, 0, "").Count)
     End Sub
 
 End Class

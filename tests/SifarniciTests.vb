@@ -35,9 +35,9 @@ Public Class SifarniciTests
 
         Dim ds As DSPosao = New clsSifarnikUser().PopuniVrsteDokumenata()
 
-        Assert.Equal(New String() {"Uvoz", "Izvoz"}, ds.PosaoVrsta.Select(Function(r) r.Naziv).ToArray())
-        Assert.Equal(2, ds.PosaoPodvrsta.Single(Function(r) r.PodvrstaID = 1).PosaoVrstaID)
-        Assert.Equal(New Integer() {1000, 4000}, ds.PosaoPostupak.Select(Function(r) r.PostupakID).ToArray())
+        Assert.Equal(New String() {"Uvoz", "Izvoz"}, ds.PosaoVrsta.Select(Function(r) CStr(r("Naziv"))).ToArray())
+        Assert.Equal(2, CInt(ds.PosaoPodvrsta.Single(Function(r) CInt(r("PodvrstaID")) = 1)("PosaoVrstaID")))
+        Assert.Equal(New Integer() {1000, 4000}, ds.PosaoPostupak.Select(Function(r) CInt(r("PostupakID"))).ToArray())
     End Sub
 
     <Fact>
@@ -108,11 +108,11 @@ Public Class SifarniciTests
 
         Dim ds As DSSifarnik = New clsSifarnikUser().PopuniSifarnik()
 
-        Assert.Equal("Srbija", ds.Zemlje(0).Naziv)
-        Assert.Equal("Evro", ds.Valute(0).Naziv)
-        Assert.Equal("Beograd", ds.Carinarnice(0).Naziv)
-        Assert.Equal("Kilogram", ds.JediniceMere(0).Naziv)
-        Assert.Equal("Karton", ds.VrstePakovanja(0).Naziv)
+        Assert.Equal("Srbija", CStr(ds.Zemlje.Rows(0)("Naziv")))
+        Assert.Equal("Evro", CStr(ds.Valute.Rows(0)("Naziv")))
+        Assert.Equal("Beograd", CStr(ds.Carinarnice.Rows(0)("Naziv")))
+        Assert.Equal("Kilogram", CStr(ds.JediniceMere.Rows(0)("Naziv")))
+        Assert.Equal("Karton", CStr(ds.VrstePakovanja.Rows(0)("Naziv")))
     End Sub
 
     <Fact>
@@ -122,8 +122,8 @@ Public Class SifarniciTests
 
         Dim ds As DSAdresar = New clsSifarnikUser().PopuniAdresar()
 
-        Assert.Equal("Primalac d.o.o.", Assert.Single(ds.Adresar).Naziv)
-        Assert.Equal("100000001", ds.Adresar(0).PIB)
+        Assert.Equal("Primalac d.o.o.", CStr(Assert.Single(ds.Adresar)("Naziv")))
+        Assert.Equal("100000001", CStr(ds.Adresar.Rows(0)("PIB")))
     End Sub
 
     <Fact>
@@ -133,7 +133,7 @@ Public Class SifarniciTests
 
         Dim ds As DSKoletarnaTaksa = New clsSifarnikUser().PopuniKoletarnuTaksu()
 
-        Assert.Equal(150.5D, Assert.Single(ds.KoletarnaTaksa).Iznos)
+        Assert.Equal(150.5D, CDec(Assert.Single(ds.KoletarnaTaksa)("Iznos")))
     End Sub
 
     <Fact>
@@ -143,8 +143,8 @@ Public Class SifarniciTests
 
         Dim ds As DSTroskoviR44 = New clsSifarnikUser().PopuniTroskoveR44()
 
-        Assert.Equal("Prevoz", Assert.Single(ds.TroskoviR44).Naziv)
-        Assert.Equal(2, ds.TroskoviR44(0).TipTroska)
+        Assert.Equal("Prevoz", CStr(Assert.Single(ds.TroskoviR44)("Naziv")))
+        Assert.Equal(2, CInt(ds.TroskoviR44.Rows(0)("TipTroska")))
     End Sub
 
     <Fact>
@@ -154,8 +154,8 @@ Public Class SifarniciTests
         Unesi("INSERT INTO dbo.PovlasticeEU (Sifra, Naziv) VALUES (@p0, @p1)", "300", "Povlastica EU")
         Dim Sifarnik As New clsSifarnikUser
 
-        Assert.Equal("Bez povlastice", Assert.Single(Sifarnik.PopuniPovlastice().Povlastice).Naziv)
-        Assert.Equal("Povlastica EU", Assert.Single(Sifarnik.PopuniPovlasticeEU().Povlastice).Naziv)
+        Assert.Equal("Bez povlastice", CStr(Assert.Single(Sifarnik.PopuniPovlastice().Povlastice)("Naziv")))
+        Assert.Equal("Povlastica EU", CStr(Assert.Single(Sifarnik.PopuniPovlasticeEU().Povlastice)("Naziv")))
     End Sub
 
     <Fact>
@@ -165,7 +165,7 @@ Public Class SifarniciTests
 
         Dim ds As DSPorezi = New clsSifarnikUser().PopuniPoreze()
 
-        Assert.Equal(20D, Assert.Single(ds.Porezi).IznosPorez)
+        Assert.Equal(20D, CDec(Assert.Single(ds.Porezi)("IznosPorez")))
     End Sub
 
     <Fact>
@@ -175,8 +175,8 @@ Public Class SifarniciTests
 
         Dim ds As DSAkcize = New clsSifarnikUser().PopuniAkcize()
 
-        Assert.Equal(84.25D, Assert.Single(ds.Akcize).AkcizaIznos)
-        Assert.Equal("KOM", ds.Akcize(0).AkcizaJM)
+        Assert.Equal(84.25D, CDec(Assert.Single(ds.Akcize)("AkcizaIznos")))
+        Assert.Equal("KOM", CStr(ds.Akcize.Rows(0)("AkcizaJM")))
     End Sub
 
     <Fact>
@@ -186,7 +186,7 @@ Public Class SifarniciTests
 
         Dim ds As DSPPDazbine = New clsSifarnikUser().PopuniPPDazbine()
 
-        Assert.Equal(12.5D, Assert.Single(ds.PPDazbine).PPDazbina)
+        Assert.Equal(12.5D, CDec(Assert.Single(ds.PPDazbine)("PPDazbina")))
     End Sub
 
     <Fact>
@@ -196,8 +196,8 @@ Public Class SifarniciTests
 
         Dim ds As DSSezonskeStope = New clsSifarnikUser().PopuniSezonskeStope()
 
-        Assert.Equal(30D, Assert.Single(ds.SezonskeStope).SezonskaStopa)
-        Assert.Equal("30.09.", ds.SezonskeStope(0).SStpDatumDO)
+        Assert.Equal(30D, CDec(Assert.Single(ds.SezonskeStope)("SezonskaStopa")))
+        Assert.Equal("30.09.", CStr(ds.SezonskeStope.Rows(0)("SStpDatumDO")))
     End Sub
 
     <Fact>
@@ -207,7 +207,7 @@ Public Class SifarniciTests
 
         Dim ds As DSPovlasticaStopa = New clsSifarnikUser().PopuniPovlasticeStope()
 
-        Assert.Equal("MK", Assert.Single(ds.PovlasticaStopa).Zemlja)
+        Assert.Equal("MK", CStr(Assert.Single(ds.PovlasticaStopa)("Zemlja")))
     End Sub
 
     <Fact>
@@ -217,8 +217,8 @@ Public Class SifarniciTests
 
         Dim ds As DSKvote = New clsSifarnikUser().PopuniKvote()
 
-        Assert.Equal("Šećer", Assert.Single(ds.Kvote).Opis)
-        Assert.Equal(New Date(2024, 12, 31), ds.Kvote(0).DatumDO)
+        Assert.Equal("Šećer", CStr(Assert.Single(ds.Kvote)("Opis")))
+        Assert.Equal(New Date(2024, 12, 31), CDate(ds.Kvote.Rows(0)("DatumDO")))
     End Sub
 
     <Fact>
@@ -228,7 +228,7 @@ Public Class SifarniciTests
 
         Dim ds As DSCTPosebneOznake = New clsSifarnikUser().PopuniCTPosebneOznake()
 
-        Assert.Equal("AK", Assert.Single(ds.CTPosebneOznake).Oznaka)
+        Assert.Equal("AK", CStr(Assert.Single(ds.CTPosebneOznake)("Oznaka")))
     End Sub
 
     <Fact>
@@ -239,9 +239,9 @@ Public Class SifarniciTests
         Unesi("INSERT INTO dbo.NaknadaEkoTaksa (TarifnaOznaka, Iznos, JM) VALUES (@p0, @p1, @p2)", "4011100000", 3.5D, "KGM")
         Dim Sifarnik As New clsSifarnikUser
 
-        Assert.Equal(1.5D, Assert.Single(Sifarnik.PopuniNaknadaRezerve().NaknadaRezerve).Iznos)
-        Assert.Equal(2.5D, Assert.Single(Sifarnik.PopuniNaknadaEE().NaknadaEE).Iznos)
-        Assert.Equal(3.5D, Assert.Single(Sifarnik.PopuniNaknadaEkoTaksa().NaknadaEkoTaksa).Iznos)
+        Assert.Equal(1.5D, CDec(Assert.Single(Sifarnik.PopuniNaknadaRezerve().NaknadaRezerve)("Iznos")))
+        Assert.Equal(2.5D, CDec(Assert.Single(Sifarnik.PopuniNaknadaEE().NaknadaEE)("Iznos")))
+        Assert.Equal(3.5D, CDec(Assert.Single(Sifarnik.PopuniNaknadaEkoTaksa().NaknadaEkoTaksa)("Iznos")))
     End Sub
 
     <Fact>
@@ -251,28 +251,28 @@ Public Class SifarniciTests
 
         Dim ds As DSKodeksSifara = New clsSifarnikUser().UcitajKodeksSifara()
 
-        Assert.Equal("Franko fabrika", Assert.Single(ds.KodeksSifara).Naziv)
+        Assert.Equal("Franko fabrika", CStr(Assert.Single(ds.KodeksSifara)("Naziv")))
     End Sub
 
     <Fact>
     Public Sub UcitajPregledeStopa_DodajuNaimenovanjeIzTarife()
         Dim Folder = TestBaza.NovaBaza()
-        Unesi("INSERT INTO dbo.CarinskaTarifa (CTID, TarifnaOznaka, Naimenovanje, SifraAkciza) VALUES (@p0, @p1, @p2, @p3)", 1, "2402209000", "Cigarete", "A1")
-        Unesi("INSERT INTO dbo.CarinskaTarifa (CTID, TarifnaOznaka, Naimenovanje) VALUES (@p0, @p1, @p2)", 2, "0702000000", "Paradajz")
+        Unesi("INSERT INTO dbo.CarinskaTarifa (TarifnaOznaka, Naimenovanje, SifraAkciza) VALUES (@p0, @p1, @p2)", "2402209000", "Cigarete", "A1")
+        Unesi("INSERT INTO dbo.CarinskaTarifa (TarifnaOznaka, Naimenovanje) VALUES (@p0, @p1)", "0702000000", "Paradajz")
         Unesi("INSERT INTO dbo.Akcize (SifraAkciza, Naziv, AkcizaIznos, AkcizaJM, AkcizaProcenat) VALUES (@p0, @p1, @p2, @p3, @p4)", "A1", "Cigarete", 84.25D, "KOM", 33D)
         Unesi("INSERT INTO dbo.PPDazbine (TarifnaOznaka, PPDazbina, PPJM) VALUES (@p0, @p1, @p2)", "0702000000", 12.5D, "KGM")
         Unesi("INSERT INTO dbo.SezonskeStope (TarifnaOznaka, SezonskaStopa, SStpDatumOD, SStpDatumDO) VALUES (@p0, @p1, @p2, @p3)", "0702000000", 30D, "01.06.", "30.09.")
         Dim Sifarnik As New clsSifarnikUser
 
         Dim PP = Assert.Single(Sifarnik.UcitajPPDazbine().PPDazbinePregled)
-        Assert.Equal("Paradajz", PP.Naimenovanje)
-        Assert.Equal(12.5D, PP.PPDazbina)
+        Assert.Equal("Paradajz", CStr(PP("Naimenovanje")))
+        Assert.Equal(12.5D, CDec(PP("PPDazbina")))
         Dim Sezonska = Assert.Single(Sifarnik.UcitajSezonskeStope().SezonskeStopePregled)
-        Assert.Equal("Paradajz", Sezonska.Naimenovanje)
-        Assert.Equal(30D, Sezonska.SezonskaStopa)
+        Assert.Equal("Paradajz", CStr(Sezonska("Naimenovanje")))
+        Assert.Equal(30D, CDec(Sezonska("SezonskaStopa")))
         Dim Akciza = Assert.Single(Sifarnik.UcitajAkcize().AkcizePregled)
-        Assert.Equal("2402209000", Akciza.TarifnaOznaka)
-        Assert.Equal(84.25D, Akciza.AkcizaIznos)
+        Assert.Equal("2402209000", CStr(Akciza("TarifnaOznaka")))
+        Assert.Equal(84.25D, CDec(Akciza("AkcizaIznos")))
     End Sub
 
     <Fact>
@@ -282,7 +282,7 @@ Public Class SifarniciTests
 
         Dim ds As DSOtrovi = New clsSifarnikUser().UcitajOtrove()
 
-        Assert.Equal("Arsen", Assert.Single(ds.Otrovi).Naziv)
+        Assert.Equal("Arsen", CStr(Assert.Single(ds.Otrovi)("Naziv")))
     End Sub
 
     <Fact>
@@ -292,8 +292,8 @@ Public Class SifarniciTests
         Unesi("INSERT INTO dbo.ZemljeEAEU (Sifra, Naziv) VALUES (@p0, @p1)", "KZ", "Kazahstan")
         Dim Sifarnik As New clsSifarnikUser
 
-        Assert.Equal("Austrija", Assert.Single(Sifarnik.UcitajZemljeEU().ZemljeEU).Naziv)
-        Assert.Equal("Kazahstan", Assert.Single(Sifarnik.UcitajZemljeEAEU().ZemljeEAEU).Naziv)
+        Assert.Equal("Austrija", CStr(Assert.Single(Sifarnik.UcitajZemljeEU().ZemljeEU)("Naziv")))
+        Assert.Equal("Kazahstan", CStr(Assert.Single(Sifarnik.UcitajZemljeEAEU().ZemljeEAEU)("Naziv")))
     End Sub
 
     <Fact>
@@ -304,7 +304,7 @@ Public Class SifarniciTests
 
         Dim ds As DSEUPovlastica = New clsSifarnikUser().UcitajEUPovlastice("310")
 
-        Assert.Equal(2D, Assert.Single(ds.EUPovlastica).EUStopa)
+        Assert.Equal(2D, CDec(Assert.Single(ds.EUPovlastica)("EUStopa")))
     End Sub
 
     <Fact>

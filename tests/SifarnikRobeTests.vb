@@ -4,21 +4,21 @@
 Public Class SifarnikRobeTests
 
     Private Shared Function NovaRoba(PIB As String, Sifra As String, Naziv As String, TarifnaOznaka As String) As DSSifarnikRobeKomintent.SifarnikRobeRow
-        Dim Red = New DSSifarnikRobeKomintent().SifarnikRobe.NewSifarnikRobeRow()
-        Red.PIB = PIB
-        Red.Sifra = Sifra
-        Red.Naziv = Naziv
-        Red.TarifnaOznaka = TarifnaOznaka
+        Dim Red = CType(New DSSifarnikRobeKomintent().SifarnikRobe.NewRow(), DSSifarnikRobeKomintent.SifarnikRobeRow)
+        Red("PIB") = PIB
+        Red("Sifra") = Sifra
+        Red("Naziv") = Naziv
+        Red("TarifnaOznaka") = TarifnaOznaka
         Return Red
     End Function
 
     Private Shared Function NovaRobaKC(PIB As String, Postupak As String, Sifra As String, Naziv As String) As DSSifarnikKC.SifarnikKCRow
-        Dim Red = New DSSifarnikKC().SifarnikKC.NewSifarnikKCRow()
-        Red.PIB = PIB
-        Red.Postupak = Postupak
-        Red.Sifra = Sifra
-        Red.Naziv = Naziv
-        Red.TarifnaOznaka = "8471300000"
+        Dim Red = CType(New DSSifarnikKC().SifarnikKC.NewRow(), DSSifarnikKC.SifarnikKCRow)
+        Red("PIB") = PIB
+        Red("Postupak") = Postupak
+        Red("Sifra") = Sifra
+        Red("Naziv") = Naziv
+        Red("TarifnaOznaka") = "8471300000"
         Return Red
     End Function
 
@@ -34,8 +34,8 @@ Public Class SifarnikRobeTests
 
         Dim Red = Assert.Single(ds.SifarnikRobe)
         Assert.Equal(Roba.RobaID, Red.RobaID)
-        Assert.Equal("Laptop", Red.Naziv)
-        Assert.Equal("8471300000", Red.TarifnaOznaka)
+        Assert.Equal("Laptop", CStr(Red("Naziv")))
+        Assert.Equal("8471300000", CStr(Red("TarifnaOznaka")))
     End Sub
 
     <Fact>
@@ -48,7 +48,7 @@ Public Class SifarnikRobeTests
 
         Sifarnik.ObrisiRobaKomintent(Roba.RobaID)
 
-        Assert.Equal("A-2", Assert.Single(Sifarnik.UcitajSifarnik("100000001").SifarnikRobe).Sifra)
+        Assert.Equal("A-2", CStr(Assert.Single(Sifarnik.UcitajSifarnik("100000001").SifarnikRobe)("Sifra")))
     End Sub
 
     <Fact>
@@ -58,20 +58,20 @@ Public Class SifarnikRobeTests
         Sifarnik.InsertRobaKomintent(NovaRoba("100000001", "A-1", "Laptop", "8471300000"))
         Sifarnik.InsertRobaKomintent(NovaRoba("100000001", "A-2", "Miš", "8471607000"))
         Dim ds = Sifarnik.UcitajSifarnik("100000001")
-        ds.SifarnikRobe(0).Naziv = "Prenosni računar"
-        ds.SifarnikRobe(1).Delete()
-        Dim Nova = ds.SifarnikRobe.NewSifarnikRobeRow()
-        Nova.PIB = "100000001"
-        Nova.Sifra = "A-3"
-        Nova.Naziv = "Tastatura"
-        Nova.TarifnaOznaka = "8471606000"
-        ds.SifarnikRobe.AddSifarnikRobeRow(Nova)
+        ds.SifarnikRobe.Rows(0)("Naziv") = "Prenosni računar"
+        ds.SifarnikRobe.Rows(1).Delete()
+        Dim Nova = ds.SifarnikRobe.NewRow()
+        Nova("PIB") = "100000001"
+        Nova("Sifra") = "A-3"
+        Nova("Naziv") = "Tastatura"
+        Nova("TarifnaOznaka") = "8471606000"
+        ds.SifarnikRobe.Rows.Add(Nova)
 
         Sifarnik.UpdateRobaKomintent(ds)
 
         Assert.False(ds.HasChanges())
         Dim Ucitano = Sifarnik.UcitajSifarnik("100000001")
-        Assert.Equal(New String() {"Prenosni računar", "Tastatura"}, Ucitano.SifarnikRobe.Select(Function(r) r.Naziv).ToArray())
+        Assert.Equal(New String() {"Prenosni računar", "Tastatura"}, Ucitano.SifarnikRobe.Select(Function(r) CStr(r("Naziv"))).ToArray())
     End Sub
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class SifarnikRobeTests
         Dim Red = Assert.Single(Sifarnik.UcitajSifarnik("100000001", "4000").SifarnikKC)
 
         Assert.Equal(Roba.RobaID, Red.RobaID)
-        Assert.Equal("Laptop", Red.Naziv)
+        Assert.Equal("Laptop", CStr(Red("Naziv")))
     End Sub
 
     <Fact>
@@ -131,12 +131,12 @@ Public Class SifarnikRobeTests
         Sifarnik.InsertRobaKomintent(NovaRobaKC("100000001", "4000", "K-1", "Laptop"))
         Sifarnik.InsertRobaKomintent(NovaRobaKC("100000001", "4000", "K-2", "Monitor"))
         Dim ds = Sifarnik.UcitajSifarnik("100000001", "4000")
-        ds.SifarnikKC(0).Naziv = "Prenosni računar"
-        ds.SifarnikKC(1).Delete()
+        ds.SifarnikKC.Rows(0)("Naziv") = "Prenosni računar"
+        ds.SifarnikKC.Rows(1).Delete()
 
         Sifarnik.UpdateSifarnikKC(ds)
 
-        Assert.Equal("Prenosni računar", Assert.Single(Sifarnik.UcitajSifarnik("100000001", "4000").SifarnikKC).Naziv)
+        Assert.Equal("Prenosni računar", CStr(Assert.Single(Sifarnik.UcitajSifarnik("100000001", "4000").SifarnikKC)("Naziv")))
     End Sub
 
 End Class

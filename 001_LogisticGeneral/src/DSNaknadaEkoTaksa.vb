@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The eco fee per tariff number (table NaknadaEkoTaksa). Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSNaknadaEkoTaksa
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSNaknadaEkoTaksa
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSNaknadaEkoTaksa"
-        Me.tableNaknadaEkoTaksa = New NaknadaEkoTaksaDataTable()
-        MyBase.Tables.Add(Me.tableNaknadaEkoTaksa)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property NaknadaEkoTaksa() As NaknadaEkoTaksaDataTable
@@ -22,52 +22,22 @@ Partial Public Class DSNaknadaEkoTaksa
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSNaknadaEkoTaksa"
+        Me.tableNaknadaEkoTaksa = New NaknadaEkoTaksaDataTable()
+        MyBase.Tables.Add(Me.tableNaknadaEkoTaksa)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class NaknadaEkoTaksaDataTable
         Inherits Global.System.Data.TypedTableBase(Of NaknadaEkoTaksaRow)
 
-        Private columnTarifnaOznaka As Global.System.Data.DataColumn
-
-        Private columnIznos As Global.System.Data.DataColumn
-
-        Private columnJM As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "NaknadaEkoTaksa"
-            Me.columnTarifnaOznaka = New Global.System.Data.DataColumn("TarifnaOznaka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTarifnaOznaka)
-            Me.columnIznos = New Global.System.Data.DataColumn("Iznos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIznos)
-            Me.columnJM = New Global.System.Data.DataColumn("JM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnJM)
         End Sub
-
-        Public ReadOnly Property TarifnaOznakaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTarifnaOznaka
-            End Get
-        End Property
-
-        Public ReadOnly Property IznosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIznos
-            End Get
-        End Property
-
-        Public ReadOnly Property JMColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJM
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As NaknadaEkoTaksaRow
-            Get
-                Return CType(Me.Rows(index),NaknadaEkoTaksaRow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New NaknadaEkoTaksaDataTable()
@@ -88,40 +58,9 @@ Partial Public Class DSNaknadaEkoTaksa
     Partial Public Class NaknadaEkoTaksaRow
         Inherits Global.System.Data.DataRow
 
-        Private tableNaknadaEkoTaksa As NaknadaEkoTaksaDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableNaknadaEkoTaksa = CType(Me.Table,NaknadaEkoTaksaDataTable)
         End Sub
-
-        Public Property TarifnaOznaka() As String
-            Get
-                Return CType(Me(Me.tableNaknadaEkoTaksa.TarifnaOznakaColumn),String)
-            End Get
-            Set
-                Me(Me.tableNaknadaEkoTaksa.TarifnaOznakaColumn) = value
-            End Set
-        End Property
-
-        Public Property Iznos() As Decimal
-            Get
-                Return CType(Me(Me.tableNaknadaEkoTaksa.IznosColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableNaknadaEkoTaksa.IznosColumn) = value
-            End Set
-        End Property
-
-        Public Property JM() As String
-            Get
-                Return CType(Me(Me.tableNaknadaEkoTaksa.JMColumn),String)
-            End Get
-            Set
-                Me(Me.tableNaknadaEkoTaksa.JMColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The poisons (table Otrovi). Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSOtrovi
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSOtrovi
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSOtrovi"
-        Me.tableOtrovi = New OtroviDataTable()
-        MyBase.Tables.Add(Me.tableOtrovi)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property Otrovi() As OtroviDataTable
@@ -22,52 +22,22 @@ Partial Public Class DSOtrovi
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSOtrovi"
+        Me.tableOtrovi = New OtroviDataTable()
+        MyBase.Tables.Add(Me.tableOtrovi)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class OtroviDataTable
         Inherits Global.System.Data.TypedTableBase(Of OtroviRow)
 
-        Private columnSifra As Global.System.Data.DataColumn
-
-        Private columnNaziv As Global.System.Data.DataColumn
-
-        Private columnTarifnaOznaka As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "Otrovi"
-            Me.columnSifra = New Global.System.Data.DataColumn("Sifra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSifra)
-            Me.columnNaziv = New Global.System.Data.DataColumn("Naziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNaziv)
-            Me.columnTarifnaOznaka = New Global.System.Data.DataColumn("TarifnaOznaka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTarifnaOznaka)
         End Sub
-
-        Public ReadOnly Property SifraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSifra
-            End Get
-        End Property
-
-        Public ReadOnly Property NazivColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNaziv
-            End Get
-        End Property
-
-        Public ReadOnly Property TarifnaOznakaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTarifnaOznaka
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As OtroviRow
-            Get
-                Return CType(Me.Rows(index),OtroviRow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New OtroviDataTable()
@@ -88,40 +58,9 @@ Partial Public Class DSOtrovi
     Partial Public Class OtroviRow
         Inherits Global.System.Data.DataRow
 
-        Private tableOtrovi As OtroviDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableOtrovi = CType(Me.Table,OtroviDataTable)
         End Sub
-
-        Public Property Sifra() As String
-            Get
-                Return CType(Me(Me.tableOtrovi.SifraColumn),String)
-            End Get
-            Set
-                Me(Me.tableOtrovi.SifraColumn) = value
-            End Set
-        End Property
-
-        Public Property Naziv() As String
-            Get
-                Return CType(Me(Me.tableOtrovi.NazivColumn),String)
-            End Get
-            Set
-                Me(Me.tableOtrovi.NazivColumn) = value
-            End Set
-        End Property
-
-        Public Property TarifnaOznaka() As String
-            Get
-                Return CType(Me(Me.tableOtrovi.TarifnaOznakaColumn),String)
-            End Get
-            Set
-                Me(Me.tableOtrovi.TarifnaOznakaColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The agricultural duties with the tariff line name. Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSPPDazbinePregled
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSPPDazbinePregled
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSPPDazbinePregled"
-        Me.tablePPDazbinePregled = New PPDazbinePregledDataTable()
-        MyBase.Tables.Add(Me.tablePPDazbinePregled)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property PPDazbinePregled() As PPDazbinePregledDataTable
@@ -22,62 +22,22 @@ Partial Public Class DSPPDazbinePregled
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSPPDazbinePregled"
+        Me.tablePPDazbinePregled = New PPDazbinePregledDataTable()
+        MyBase.Tables.Add(Me.tablePPDazbinePregled)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class PPDazbinePregledDataTable
         Inherits Global.System.Data.TypedTableBase(Of PPDazbinePregledRow)
 
-        Private columnTarifnaOznaka As Global.System.Data.DataColumn
-
-        Private columnNaimenovanje As Global.System.Data.DataColumn
-
-        Private columnPPDazbina As Global.System.Data.DataColumn
-
-        Private columnPPJM As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "PPDazbinePregled"
-            Me.columnTarifnaOznaka = New Global.System.Data.DataColumn("TarifnaOznaka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTarifnaOznaka)
-            Me.columnNaimenovanje = New Global.System.Data.DataColumn("Naimenovanje", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNaimenovanje)
-            Me.columnPPDazbina = New Global.System.Data.DataColumn("PPDazbina", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPPDazbina)
-            Me.columnPPJM = New Global.System.Data.DataColumn("PPJM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPPJM)
         End Sub
-
-        Public ReadOnly Property TarifnaOznakaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTarifnaOznaka
-            End Get
-        End Property
-
-        Public ReadOnly Property NaimenovanjeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNaimenovanje
-            End Get
-        End Property
-
-        Public ReadOnly Property PPDazbinaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPPDazbina
-            End Get
-        End Property
-
-        Public ReadOnly Property PPJMColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPPJM
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PPDazbinePregledRow
-            Get
-                Return CType(Me.Rows(index),PPDazbinePregledRow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New PPDazbinePregledDataTable()
@@ -98,49 +58,9 @@ Partial Public Class DSPPDazbinePregled
     Partial Public Class PPDazbinePregledRow
         Inherits Global.System.Data.DataRow
 
-        Private tablePPDazbinePregled As PPDazbinePregledDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tablePPDazbinePregled = CType(Me.Table,PPDazbinePregledDataTable)
         End Sub
-
-        Public Property TarifnaOznaka() As String
-            Get
-                Return CType(Me(Me.tablePPDazbinePregled.TarifnaOznakaColumn),String)
-            End Get
-            Set
-                Me(Me.tablePPDazbinePregled.TarifnaOznakaColumn) = value
-            End Set
-        End Property
-
-        Public Property Naimenovanje() As String
-            Get
-                Return CType(Me(Me.tablePPDazbinePregled.NaimenovanjeColumn),String)
-            End Get
-            Set
-                Me(Me.tablePPDazbinePregled.NaimenovanjeColumn) = value
-            End Set
-        End Property
-
-        Public Property PPDazbina() As Decimal
-            Get
-                Return CType(Me(Me.tablePPDazbinePregled.PPDazbinaColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tablePPDazbinePregled.PPDazbinaColumn) = value
-            End Set
-        End Property
-
-        Public Property PPJM() As String
-            Get
-                Return CType(Me(Me.tablePPDazbinePregled.PPJMColumn),String)
-            End Get
-            Set
-                Me(Me.tablePPDazbinePregled.PPJMColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

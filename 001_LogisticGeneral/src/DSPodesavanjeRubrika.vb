@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The field settings of a procedure (table PodesavanjeRubrika). A save reads these columns, so they are declared.
 '''</summary>
 Partial Public Class DSPodesavanjeRubrika
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSPodesavanjeRubrika
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSPodesavanjeRubrika"
-        Me.tablePodesavanjeRubrika = New PodesavanjeRubrikaDataTable()
-        MyBase.Tables.Add(Me.tablePodesavanjeRubrika)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property PodesavanjeRubrika() As PodesavanjeRubrikaDataTable
@@ -22,79 +22,26 @@ Partial Public Class DSPodesavanjeRubrika
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSPodesavanjeRubrika"
+        Me.tablePodesavanjeRubrika = New PodesavanjeRubrikaDataTable()
+        MyBase.Tables.Add(Me.tablePodesavanjeRubrika)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class PodesavanjeRubrikaDataTable
         Inherits Global.System.Data.TypedTableBase(Of PodesavanjeRubrikaRow)
 
-        Private columnPostupakID As Global.System.Data.DataColumn
-
-        Private columnRubrika As Global.System.Data.DataColumn
-
-        Private columnObavezna As Global.System.Data.DataColumn
-
-        Private columnVidljiva As Global.System.Data.DataColumn
-
-        Private columnPodrazumevanaVrednost As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "PodesavanjeRubrika"
-            Me.columnPostupakID = New Global.System.Data.DataColumn("PostupakID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPostupakID)
-            Me.columnRubrika = New Global.System.Data.DataColumn("Rubrika", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRubrika)
-            Me.columnObavezna = New Global.System.Data.DataColumn("Obavezna", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnObavezna)
-            Me.columnVidljiva = New Global.System.Data.DataColumn("Vidljiva", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnVidljiva)
-            Me.columnPodrazumevanaVrednost = New Global.System.Data.DataColumn("PodrazumevanaVrednost", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPodrazumevanaVrednost)
-        End Sub
-
-        Public ReadOnly Property PostupakIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPostupakID
-            End Get
-        End Property
-
-        Public ReadOnly Property RubrikaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRubrika
-            End Get
-        End Property
-
-        Public ReadOnly Property ObaveznaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnObavezna
-            End Get
-        End Property
-
-        Public ReadOnly Property VidljivaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVidljiva
-            End Get
-        End Property
-
-        Public ReadOnly Property PodrazumevanaVrednostColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPodrazumevanaVrednost
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PodesavanjeRubrikaRow
-            Get
-                Return CType(Me.Rows(index),PodesavanjeRubrikaRow)
-            End Get
-        End Property
-
-        Public Function NewPodesavanjeRubrikaRow() As PodesavanjeRubrikaRow
-            Return CType(Me.NewRow,PodesavanjeRubrikaRow)
-        End Function
-
-        Public Sub AddPodesavanjeRubrikaRow(ByVal row As PodesavanjeRubrikaRow)
-            Me.Rows.Add(row)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("PostupakID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Rubrika", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Obavezna", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Vidljiva", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("PodrazumevanaVrednost", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
@@ -116,58 +63,9 @@ Partial Public Class DSPodesavanjeRubrika
     Partial Public Class PodesavanjeRubrikaRow
         Inherits Global.System.Data.DataRow
 
-        Private tablePodesavanjeRubrika As PodesavanjeRubrikaDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tablePodesavanjeRubrika = CType(Me.Table,PodesavanjeRubrikaDataTable)
         End Sub
-
-        Public Property PostupakID() As Integer
-            Get
-                Return CType(Me(Me.tablePodesavanjeRubrika.PostupakIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tablePodesavanjeRubrika.PostupakIDColumn) = value
-            End Set
-        End Property
-
-        Public Property Rubrika() As String
-            Get
-                Return CType(Me(Me.tablePodesavanjeRubrika.RubrikaColumn),String)
-            End Get
-            Set
-                Me(Me.tablePodesavanjeRubrika.RubrikaColumn) = value
-            End Set
-        End Property
-
-        Public Property Obavezna() As Boolean
-            Get
-                Return CType(Me(Me.tablePodesavanjeRubrika.ObaveznaColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tablePodesavanjeRubrika.ObaveznaColumn) = value
-            End Set
-        End Property
-
-        Public Property Vidljiva() As Boolean
-            Get
-                Return CType(Me(Me.tablePodesavanjeRubrika.VidljivaColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tablePodesavanjeRubrika.VidljivaColumn) = value
-            End Set
-        End Property
-
-        Public Property PodrazumevanaVrednost() As String
-            Get
-                Return CType(Me(Me.tablePodesavanjeRubrika.PodrazumevanaVrednostColumn),String)
-            End Get
-            Set
-                Me(Me.tablePodesavanjeRubrika.PodrazumevanaVrednostColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

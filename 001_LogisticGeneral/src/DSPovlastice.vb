@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The preferences (table Povlastice or PovlasticeEU). Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSPovlastice
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSPovlastice
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSPovlastice"
-        Me.tablePovlastice = New PovlasticeDataTable()
-        MyBase.Tables.Add(Me.tablePovlastice)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property Povlastice() As PovlasticeDataTable
@@ -22,42 +22,22 @@ Partial Public Class DSPovlastice
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSPovlastice"
+        Me.tablePovlastice = New PovlasticeDataTable()
+        MyBase.Tables.Add(Me.tablePovlastice)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class PovlasticeDataTable
         Inherits Global.System.Data.TypedTableBase(Of PovlasticeRow)
 
-        Private columnSifra As Global.System.Data.DataColumn
-
-        Private columnNaziv As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "Povlastice"
-            Me.columnSifra = New Global.System.Data.DataColumn("Sifra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSifra)
-            Me.columnNaziv = New Global.System.Data.DataColumn("Naziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNaziv)
         End Sub
-
-        Public ReadOnly Property SifraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSifra
-            End Get
-        End Property
-
-        Public ReadOnly Property NazivColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNaziv
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PovlasticeRow
-            Get
-                Return CType(Me.Rows(index),PovlasticeRow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New PovlasticeDataTable()
@@ -78,31 +58,9 @@ Partial Public Class DSPovlastice
     Partial Public Class PovlasticeRow
         Inherits Global.System.Data.DataRow
 
-        Private tablePovlastice As PovlasticeDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tablePovlastice = CType(Me.Table,PovlasticeDataTable)
         End Sub
-
-        Public Property Sifra() As String
-            Get
-                Return CType(Me(Me.tablePovlastice.SifraColumn),String)
-            End Get
-            Set
-                Me(Me.tablePovlastice.SifraColumn) = value
-            End Set
-        End Property
-
-        Public Property Naziv() As String
-            Get
-                Return CType(Me(Me.tablePovlastice.NazivColumn),String)
-            End Get
-            Set
-                Me(Me.tablePovlastice.NazivColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

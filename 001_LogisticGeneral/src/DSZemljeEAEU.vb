@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The EAEU countries (table ZemljeEAEU). Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSZemljeEAEU
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSZemljeEAEU
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSZemljeEAEU"
-        Me.tableZemljeEAEU = New ZemljeEAEUDataTable()
-        MyBase.Tables.Add(Me.tableZemljeEAEU)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property ZemljeEAEU() As ZemljeEAEUDataTable
@@ -22,42 +22,22 @@ Partial Public Class DSZemljeEAEU
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSZemljeEAEU"
+        Me.tableZemljeEAEU = New ZemljeEAEUDataTable()
+        MyBase.Tables.Add(Me.tableZemljeEAEU)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class ZemljeEAEUDataTable
         Inherits Global.System.Data.TypedTableBase(Of ZemljeEAEURow)
 
-        Private columnSifra As Global.System.Data.DataColumn
-
-        Private columnNaziv As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "ZemljeEAEU"
-            Me.columnSifra = New Global.System.Data.DataColumn("Sifra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSifra)
-            Me.columnNaziv = New Global.System.Data.DataColumn("Naziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNaziv)
         End Sub
-
-        Public ReadOnly Property SifraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSifra
-            End Get
-        End Property
-
-        Public ReadOnly Property NazivColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNaziv
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ZemljeEAEURow
-            Get
-                Return CType(Me.Rows(index),ZemljeEAEURow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New ZemljeEAEUDataTable()
@@ -78,31 +58,9 @@ Partial Public Class DSZemljeEAEU
     Partial Public Class ZemljeEAEURow
         Inherits Global.System.Data.DataRow
 
-        Private tableZemljeEAEU As ZemljeEAEUDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableZemljeEAEU = CType(Me.Table,ZemljeEAEUDataTable)
         End Sub
-
-        Public Property Sifra() As String
-            Get
-                Return CType(Me(Me.tableZemljeEAEU.SifraColumn),String)
-            End Get
-            Set
-                Me(Me.tableZemljeEAEU.SifraColumn) = value
-            End Set
-        End Property
-
-        Public Property Naziv() As String
-            Get
-                Return CType(Me(Me.tableZemljeEAEU.NazivColumn),String)
-            End Get
-            Set
-                Me(Me.tableZemljeEAEU.NazivColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''Represents a strongly typed in-memory cache of data.
+'''The EU countries (table ZemljeEU). Fill adds the columns that the SELECT returns.
 '''</summary>
 Partial Public Class DSZemljeEU
     Inherits Global.System.Data.DataSet
@@ -11,9 +11,9 @@ Partial Public Class DSZemljeEU
 
     Public Sub New()
         MyBase.New
-        Me.DataSetName = "DSZemljeEU"
-        Me.tableZemljeEU = New ZemljeEUDataTable()
-        MyBase.Tables.Add(Me.tableZemljeEU)
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
     End Sub
 
     Public ReadOnly Property ZemljeEU() As ZemljeEUDataTable
@@ -22,42 +22,22 @@ Partial Public Class DSZemljeEU
         End Get
     End Property
 
+    Private Sub InitClass()
+        Me.DataSetName = "DSZemljeEU"
+        Me.tableZemljeEU = New ZemljeEUDataTable()
+        MyBase.Tables.Add(Me.tableZemljeEU)
+    End Sub
+
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class ZemljeEUDataTable
         Inherits Global.System.Data.TypedTableBase(Of ZemljeEURow)
 
-        Private columnSifra As Global.System.Data.DataColumn
-
-        Private columnNaziv As Global.System.Data.DataColumn
-
         Public Sub New()
             MyBase.New
             Me.TableName = "ZemljeEU"
-            Me.columnSifra = New Global.System.Data.DataColumn("Sifra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSifra)
-            Me.columnNaziv = New Global.System.Data.DataColumn("Naziv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNaziv)
         End Sub
-
-        Public ReadOnly Property SifraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSifra
-            End Get
-        End Property
-
-        Public ReadOnly Property NazivColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNaziv
-            End Get
-        End Property
-
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ZemljeEURow
-            Get
-                Return CType(Me.Rows(index),ZemljeEURow)
-            End Get
-        End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New ZemljeEUDataTable()
@@ -78,31 +58,9 @@ Partial Public Class DSZemljeEU
     Partial Public Class ZemljeEURow
         Inherits Global.System.Data.DataRow
 
-        Private tableZemljeEU As ZemljeEUDataTable
-
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableZemljeEU = CType(Me.Table,ZemljeEUDataTable)
         End Sub
-
-        Public Property Sifra() As String
-            Get
-                Return CType(Me(Me.tableZemljeEU.SifraColumn),String)
-            End Get
-            Set
-                Me(Me.tableZemljeEU.SifraColumn) = value
-            End Set
-        End Property
-
-        Public Property Naziv() As String
-            Get
-                Return CType(Me(Me.tableZemljeEU.NazivColumn),String)
-            End Get
-            Set
-                Me(Me.tableZemljeEU.NazivColumn) = value
-            End Set
-        End Property
-
     End Class
 
 End Class

@@ -46,12 +46,8 @@ CREATE TABLE dbo.Glava (
 GO
 
 CREATE TABLE dbo.CarinskaTarifa (
-    CTID int NOT NULL PRIMARY KEY,
-    GlavaID int NULL,
     TarifnaOznaka nvarchar(20) NOT NULL,
     Naimenovanje nvarchar(max) NULL,
-    JM nvarchar(10) NULL,
-    Stopa decimal(18,4) NULL,
     SifraAkciza nvarchar(10) NULL
 )
 GO
