@@ -15,10 +15,6 @@ Namespace System.Data.SqlClient
         Public Sub New()
         End Sub
 
-        Public Sub New(cmdText As String)
-            _tekst = cmdText
-        End Sub
-
         Public Sub New(cmdText As String, connection As SqlConnection)
             _tekst = cmdText : _veza = connection
         End Sub
@@ -116,7 +112,7 @@ Namespace System.Data.SqlClient
             End If
             If CommandType <> CommandType.Text Then Throw New NotSupportedException("The stand-in runs only CommandType.Text.")
             Dim l = TSql.Znacajni(TSql.Rastavi(_tekst))
-            If l.Count >= 2 AndAlso l(0).Je("CREATE", "ALTER") AndAlso l(1).Je("FUNCTION") Then
+            If l.Count >= 2 AndAlso l(0).Je("CREATE") AndAlso l(1).Je("FUNCTION") Then
                 _veza.DodajFunkciju(_tekst)
                 Return Nothing
             End If
@@ -152,14 +148,10 @@ Namespace System.Data.SqlClient
             Return ExecuteReader(behavior)
         End Function
 
-        ''' <summary>Rows affected; a "SET @x = expression" gives its value to the output parameter @x.</summary>
+        ''' <summary>Rows affected.</summary>
         Public Overrides Function ExecuteNonQuery() As Integer
             Using r = ExecuteReader()
-                Do
-                    If r.FieldCount = 1 AndAlso r.GetName(0).StartsWith("§") Then
-                        If r.Read() Then _parametri(r.GetName(0).Substring(1)).Value = r.GetValue(0)
-                    End If
-                Loop While r.NextResult()
+                While r.NextResult() : End While
                 Return r.RecordsAffected
             End Using
         End Function

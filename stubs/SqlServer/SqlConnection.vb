@@ -32,13 +32,9 @@ Namespace System.Data.SqlClient
             Set(value As String)
                 _connectionString = If(value, "")
                 Dim b As New DbConnectionStringBuilder With {.ConnectionString = _connectionString}
-                For Each k In New String() {"Data Source", "Server", "Address"}
-                    If b.ContainsKey(k) Then _folder = CStr(b(k))
-                Next
+                _folder = If(b.ContainsKey("Data Source"), CStr(b("Data Source")), "")
                 _baza = "master"
-                For Each k In New String() {"Initial Catalog", "Database"}
-                    If b.ContainsKey(k) AndAlso CStr(b(k)) <> "" Then _baza = CStr(b(k))
-                Next
+                If b.ContainsKey("Initial Catalog") AndAlso CStr(b("Initial Catalog")) <> "" Then _baza = CStr(b("Initial Catalog"))
             End Set
         End Property
 

@@ -14,14 +14,6 @@ Namespace System.Data.SqlClient
             Me.SelectCommand = selectCommand
         End Sub
 
-        Public Sub New(selectCommandText As String, selectConnection As SqlConnection)
-            Me.SelectCommand = New SqlCommand(selectCommandText, selectConnection)
-        End Sub
-
-        Public Sub New(selectCommandText As String, selectConnectionString As String)
-            Me.SelectCommand = New SqlCommand(selectCommandText, New SqlConnection(selectConnectionString))
-        End Sub
-
         Public Shadows Property SelectCommand As SqlCommand
             Get
                 Return CType(MyBase.SelectCommand, SqlCommand)

@@ -51,16 +51,16 @@ Namespace System.Data.SqlClient
             If t.Contains("(") Then t = t.Substring(0, t.IndexOf("("c))
             t = t.Trim()
             Select Case t
-                Case "rowversion", "timestamp", "varbinary", "binary", "image" : Return GetType(Byte())
-                Case "datetime", "date", "datetime2", "smalldatetime" : Return GetType(DateTime)
+                Case "rowversion", "varbinary" : Return GetType(Byte())
+                Case "datetime", "date" : Return GetType(DateTime)
                 Case "bit" : Return GetType(Boolean)
-                Case "decimal", "numeric", "money", "smallmoney" : Return GetType(Decimal)
+                Case "decimal" : Return GetType(Decimal)
                 Case "tinyint" : Return GetType(Byte)
                 Case "smallint" : Return GetType(Short)
                 Case "bigint" : Return GetType(Long)
                 Case "int", "integer" : Return GetType(Integer)
                 Case "float" : Return GetType(Double)
-                Case "char", "nchar", "varchar", "nvarchar", "ntext" : Return GetType(String)
+                Case "char", "nvarchar" : Return GetType(String)
             End Select
             Return Nothing
         End Function
@@ -68,10 +68,6 @@ Namespace System.Data.SqlClient
         Friend Shared Function JeDatum(s As String) As Boolean
             Return s.Length >= 19 AndAlso s.Length <= 23 AndAlso s(4) = "-"c AndAlso s(7) = "-"c AndAlso s(10) = " "c AndAlso s(13) = ":"c AndAlso
                 DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, Nothing)
-        End Function
-
-        Friend Shared Function Datum(s As String) As DateTime
-            Return DateTime.Parse(s, CultureInfo.InvariantCulture)
         End Function
 
         Public Overrides Function GetFieldType(ordinal As Integer) As Type

@@ -7,7 +7,6 @@ Namespace System.Data.SqlClient
         Inherits DbParameter
 
         Private _ime As String = ""
-        Private _tip As SqlDbType = SqlDbType.NVarChar
         Private _vrednost As Object
 
         Public Sub New()
@@ -16,23 +15,6 @@ Namespace System.Data.SqlClient
         Public Sub New(parameterName As String, value As Object)
             _ime = parameterName : _vrednost = value
         End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType)
-            _ime = parameterName : _tip = dbType
-        End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer)
-            _ime = parameterName : _tip = dbType : Me.Size = size
-        End Sub
-
-        Public Property SqlDbType As SqlDbType
-            Get
-                Return _tip
-            End Get
-            Set(value As SqlDbType)
-                _tip = value
-            End Set
-        End Property
 
         Public Overrides Property DbType As DbType = DbType.String
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
@@ -71,9 +53,6 @@ Namespace System.Data.SqlClient
             If TypeOf v Is Decimal Then Return CDbl(v)
             If TypeOf v Is [Enum] Then Return Convert.ToInt64(v)
             If TypeOf v Is Char Then Return v.ToString()
-            If TypeOf v Is String AndAlso (_tip = SqlDbType.DateTime OrElse _tip = SqlDbType.Date OrElse _tip = SqlDbType.SmallDateTime) Then
-                Return CDate(v).ToString(TSql.FormatDatuma, Globalization.CultureInfo.InvariantCulture)
-            End If
             Return v
         End Function
 
@@ -87,14 +66,6 @@ Namespace System.Data.SqlClient
         Public Overloads Function Add(value As SqlParameter) As SqlParameter
             _lista.Add(value)
             Return value
-        End Function
-
-        Public Overloads Function Add(parameterName As String, sqlDbType As SqlDbType) As SqlParameter
-            Return Add(New SqlParameter(parameterName, sqlDbType))
-        End Function
-
-        Public Overloads Function Add(parameterName As String, sqlDbType As SqlDbType, size As Integer) As SqlParameter
-            Return Add(New SqlParameter(parameterName, sqlDbType, size))
         End Function
 
         Public Function AddWithValue(parameterName As String, value As Object) As SqlParameter

@@ -187,11 +187,6 @@ Namespace System.Data.SqlClient
                     sb.Append(KreirajTabelu(n))
                 ElseIf z.Count >= 4 AndAlso z(0).Je("ALTER") AndAlso z(1).Je("TABLE") AndAlso z(3).Je("ADD") Then
                     sb.Append(DodajKolonu(n))
-                ElseIf z.Count >= 2 AndAlso z(0).Je("SET") AndAlso z(1).Vrsta = Vrsta.Parametar Then
-                    ' SET @x = expression: its value goes to the output parameter @x.
-                    Dim i As Integer = n.IndexOf(z(1))
-                    Dim jed As Integer = Sledeci(n, i)
-                    sb.Append("SELECT " & Spoji(n.Skip(jed + 1)) & " AS ""§" & z(1).Tekst & """;" & vbLf)
                 Else
                     sb.Append(Spoji(n) & ";" & vbLf)
                 End If
@@ -361,8 +356,6 @@ Namespace System.Data.SqlClient
                     Continue For
                 ElseIf poziv AndAlso t.Je("ISNULL") Then
                     t.Tekst = "IFNULL"
-                ElseIf poziv AndAlso t.Je("LEN") Then
-                    t.Tekst = "length"
                 ElseIf poziv AndAlso t.Je("GETDATE", "SCOPE_IDENTITY", "DB_NAME", "SERVERPROPERTY") Then
                     Dim z As Integer = Zatvara(l, s)
                     Dim zamena As String
@@ -408,10 +401,8 @@ Namespace System.Data.SqlClient
                         Dim nova As Boolean = False
                         If t.Je("INSERT", "UPDATE", "DELETE") AndAlso Not l(pp).Je("ON", "FOR", "AFTER", "BEFORE", "OF") Then
                             nova = True
-                        ElseIf t.Je("SET") AndAlso Sledeci(l, i) > 0 AndAlso l(Sledeci(l, i)).Vrsta = Vrsta.Parametar Then
-                            nova = True
                         ElseIf t.Je("SELECT") AndAlso Not l(pp).Je("UNION", "ALL", "EXCEPT", "INTERSECT", "AS", "(") Then
-                            nova = prva.Je("UPDATE", "DELETE", "SET", "SELECT") OrElse (prva.Je("INSERT") AndAlso values)
+                            nova = prva.Je("UPDATE", "DELETE", "SELECT") OrElse (prva.Je("INSERT") AndAlso values)
                         End If
                         If t.Je("VALUES") Then values = True
                         If nova Then
@@ -450,10 +441,10 @@ Namespace System.Data.SqlClient
             For Each deo In delovi
                 Dim dz = Znacajni(deo)
                 If dz.Count = 0 Then Continue For
-                If dz(0).Je("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK") Then
-                    kolone.Add(Spoji(deo.Where(Function(t) Not t.Je("CLUSTERED", "NONCLUSTERED"))))
+                If dz(0).Je("CONSTRAINT", "PRIMARY") Then
+                    kolone.Add(Spoji(deo))
                 Else
-                    Dim kol As String = Kolona(deo, tabela, rowversion)
+                    Dim kol As String = Kolona(deo, rowversion)
                     If kol.Contains("AUTOINCREMENT") Then identity = dz(0).Naziv
                     kolone.Add(kol)
                 End If
@@ -483,31 +474,15 @@ Namespace System.Data.SqlClient
 
         Private Function DodajKolonu(n As List(Of Token)) As String
             Dim z = Znacajni(n)
-            Dim tabela As String = z(2).Tekst
-            Dim a As Integer = n.IndexOf(z(3))
-            Dim rowversion As New List(Of String)
-            Dim def As List(Of Token) = n.Skip(a + 1).ToList()
-            Dim dz = Znacajni(def)
-            If dz(0).Je("COLUMN") Then def = def.Skip(def.IndexOf(dz(0)) + 1).ToList()
-            Dim kol As String = Kolona(def, tabela, rowversion)
-            ' SQLite adds a NOT NULL column only with a default; the script runs on empty tables.
-            If Not kol.ToUpperInvariant().Contains("DEFAULT") Then
-                kol = System.Text.RegularExpressions.Regex.Replace(kol, "NOT\s+NULL", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-            End If
-            Dim sb As New StringBuilder
-            sb.Append("ALTER TABLE " & tabela & " ADD COLUMN " & kol & ";" & vbLf)
-            For Each rv In rowversion
-                sb.Append(Okidaci(tabela, rv))
-                sb.Append("UPDATE " & tabela & " SET """ & rv & """ = randomblob(8);" & vbLf)
-            Next
-            Return sb.ToString()
+            Dim def As List(Of Token) = n.Skip(n.IndexOf(z(3)) + 1).ToList()
+            Return "ALTER TABLE " & z(2).Tekst & " ADD COLUMN " & Kolona(def, New List(Of String)) & ";" & vbLf
         End Function
 
-        ''' <summary>One column definition: IDENTITY, rowversion/timestamp, (max), case-insensitive text, DEFAULT GETDATE().</summary>
-        Private Function Kolona(deo As List(Of Token), tabela As String, rowversion As List(Of String)) As String
+        ''' <summary>One column definition: IDENTITY, rowversion, (max), case-insensitive text.</summary>
+        Private Function Kolona(deo As List(Of Token), rowversion As List(Of String)) As String
             Dim dz = Znacajni(deo)
             Dim ime As String = dz(0).Naziv
-            If dz.Count > 1 AndAlso dz(1).Je("rowversion", "timestamp") Then
+            If dz.Count > 1 AndAlso dz(1).Je("rowversion") Then
                 rowversion.Add(ime)
                 Return """" & ime & """ rowversion"
             End If
@@ -520,15 +495,6 @@ Namespace System.Data.SqlClient
             If identity > 0 Then
                 Return """" & ime & """ INTEGER PRIMARY KEY AUTOINCREMENT"
             End If
-            ' DEFAULT f() needs parentheses in SQLite
-            Dim df As Integer = l.FindIndex(Function(t) t.Je("DEFAULT"))
-            If df > 0 AndAlso df + 2 < l.Count AndAlso l(df + 1).Vrsta = Vrsta.Rec AndAlso l(df + 2).Je("(") Then
-                Dim z As Integer = Zatvara(l, df + 2)
-                l.Insert(z + 1, New Token(Vrsta.Znak, ")"))
-                l.Insert(df + 1, New Token(Vrsta.Znak, "("))
-            End If
-            Dim c As Integer = l.FindIndex(Function(t) t.Je("COLLATE"))
-            If c > 0 Then l.RemoveRange(c, 2)
             Dim tip As String = If(l.Count > 1, l(1).Tekst.ToLowerInvariant(), "")
             Dim s As String = String.Join(" ", l.Select(Function(t) t.Tekst))
             If tip.Contains("char") OrElse tip.Contains("text") Then s &= " COLLATE NOCASE"
