@@ -18,12 +18,7 @@ Public Class clsDBAdminData
     Private Sub IzvrsiNaMasteru(ByVal Sql As String, ByVal ParamArray Parametri() As Object)
         Using cn As New SqlConnection(clsKonekcija.MasterConnectionString())
             cn.Open()
-            Using cmd As New SqlCommand(Sql, cn)
-                For i As Integer = 0 To Parametri.Length - 1 Step 2
-                    cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
+            Komanda(Sql, cn, Nothing, Parametri).ExecuteNonQuery()
         End Using
     End Sub
 
