@@ -6,18 +6,6 @@ Imports Logistic.Data
 ''' <summary>Database administration (clsDBAdminUser) and maintenance (clsOdrzavanjeUser).</summary>
 Public Class DBAdminTests
 
-    Private Shared Sub Izvrsi(ByVal Konekcija As String, ByVal Sql As String, ByVal ParamArray Parametri() As Object)
-        Using cn As New SqlConnection(Konekcija)
-            cn.Open()
-            Using cmd As New SqlCommand(Sql, cn)
-                For i As Integer = 0 To Parametri.Length - 1 Step 2
-                    cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Shared Function Nazivi(ByVal Konekcija As String) As List(Of String)
         Dim Lista As New List(Of String)
         Using cn As New SqlConnection(Konekcija)
@@ -38,8 +26,8 @@ Public Class DBAdminTests
     End Function
 
     Private Shared Sub ProbnaTabela(ByVal Naziv As String)
-        Izvrsi(clsKonekcija.ConnectionString, "CREATE TABLE dbo.ProbaBaze (Naziv nvarchar(50) NOT NULL)")
-        Izvrsi(clsKonekcija.ConnectionString, "INSERT INTO dbo.ProbaBaze (Naziv) VALUES (@Naziv)", "@Naziv", Naziv)
+        Unesi("CREATE TABLE dbo.ProbaBaze (Naziv nvarchar(50) NOT NULL)")
+        Unesi("INSERT INTO dbo.ProbaBaze (Naziv) VALUES (@p0)", Naziv)
     End Sub
 
     <Fact>
@@ -95,7 +83,7 @@ Public Class DBAdminTests
         ProbnaTabela("pre bekapa")
         Dim Admin As New clsDBAdminUser
         Admin.BackUpBazePodataka("Logistic", Path.Combine(Folder, "Logistic.bak"))
-        Izvrsi(clsKonekcija.ConnectionString, "INSERT INTO dbo.ProbaBaze (Naziv) VALUES (@Naziv)", "@Naziv", "posle bekapa")
+        Unesi("INSERT INTO dbo.ProbaBaze (Naziv) VALUES (@p0)", "posle bekapa")
 
         Admin.RestoreBazePodataka("Vracena", Path.Combine(Folder, "Logistic.bak"), Path.Combine(Folder, "Vracena.mdf"), Path.Combine(Folder, "Vracena_log.ldf"))
 

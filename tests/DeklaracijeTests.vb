@@ -8,18 +8,6 @@ Public Class DeklaracijeTests
 
     Private Const KorisnikID As String = "1234567890123"
 
-    Private Shared Sub SnimiKorisnika()
-        Dim Korisnik As New clsKorisnik
-        Korisnik.Ime = "Petar"
-        Korisnik.Prezime = "Petrović"
-        Korisnik.KorisnikID = KorisnikID
-        Korisnik.KorisnickoIme = "petar"
-        Korisnik.Lozinka = "lozinka"
-        Korisnik.OrgJedID = "01"
-        Dim KorisnikUser As New clsKorisnikUser
-        KorisnikUser.SnimiKorisnika(Korisnik)
-    End Sub
-
     ''' <summary>A new declaration with one item, one of its duties and one attached document.</summary>
     Private Shared Function NovaDeklaracija() As clsDeklaracija
         Dim Deklaracija As New clsDeklaracija(40, True)
@@ -45,7 +33,7 @@ Public Class DeklaracijeTests
     End Function
 
     Private Shared Function SnimljenaDeklaracija() As clsDeklaracija
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Deklaracija As clsDeklaracija = NovaDeklaracija()
         Call New clsJCIUser().SnimiDeklaraciju(Deklaracija)
         Return Deklaracija
@@ -56,7 +44,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub SnimiDeklaraciju_NovaDobijaBrojIOtvaraSeSaNaimenovanjem()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Deklaracija As New clsDeklaracija(40, True)
         Popuni(Deklaracija, {"BrojDokumenta"})
         Deklaracija.KorisnikID = KorisnikID
@@ -125,7 +113,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub SnimiDeklaraciju_BezNaimenovanjaSeOdbija()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Deklaracija As New clsDeklaracija()
         Deklaracija.KorisnikID = KorisnikID
         Dim ex = Assert.Throws(Of Exception)(Sub() Call New clsJCIUser().SnimiDeklaraciju(Deklaracija))
@@ -135,7 +123,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub SnimiDeklaraciju_DemoOdbijaSestuNovu()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim JCI As New clsJCIUser
         For i As Integer = 1 To 5
             JCI.SnimiDeklaraciju(NovaDeklaracija())
@@ -206,7 +194,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub DajEPDStatusDeklaracije()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Deklaracija As clsDeklaracija = NovaDeklaracija()
         Deklaracija.EPDstatus = 11
         Dim JCI As New clsJCIUser
@@ -294,7 +282,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub UsitajListuDeklaracijaZaglavlje()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim JCI As New clsJCIUser
         For i As Integer = 1 To 3
             JCI.SnimiDeklaraciju(NovaDeklaracija())
@@ -335,7 +323,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub SnimiSazetuDeklaraciju_NovaDobijaBrojIUcitavaSe()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim SD As New clsSazetaUser
         Dim Sazeta As New clsSazetaDeklaracija(True)
         Popuni(Sazeta, {"BrojDokumenta"})
@@ -367,7 +355,7 @@ Public Class DeklaracijeTests
         Dim ex = Assert.Throws(Of Exception)(Sub() SD.SnimiSazetuDeklaraciju(NovaSazeta()))
         Assert.Equal("Korisnik nema pravo da menja dokument!", ex.Message)
 
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         For i As Integer = 1 To 5
             SD.SnimiSazetuDeklaraciju(NovaSazeta())
         Next
@@ -379,7 +367,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub Sazeta_DodajIObrisiNaimenovanje()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim SD As New clsSazetaUser
         Dim Sazeta As clsSazetaDeklaracija = NovaSazeta()
         SD.SnimiSazetuDeklaraciju(Sazeta)
@@ -400,7 +388,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub Sazeta_SpecifikacijaVozila()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim SD As New clsSazetaUser
         Dim Sazeta As clsSazetaDeklaracija = NovaSazeta()
         SD.SnimiSazetuDeklaraciju(Sazeta)
@@ -422,7 +410,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub Sazeta_ProveriDeklaraciju()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim SD As New clsSazetaUser
         Dim Sazeta As clsSazetaDeklaracija = NovaSazeta()
         SD.SnimiSazetuDeklaraciju(Sazeta)
@@ -448,7 +436,7 @@ Public Class DeklaracijeTests
     <Fact>
     Public Sub KC_DostavljenINijeDostavljen()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Deklaracija As clsDeklaracija = NovaDeklaracija()
         Deklaracija.KCDatum = New Date(2026, 12, 10)
         Dim JCI As New clsJCIUser

@@ -11,17 +11,6 @@ Public Class DokumentiPart4Tests
     ' Header properties the User layer does not carry through a save and a load.
     Private Shared ReadOnly Nesnimljeno As String() = {"BrojDokumenta", "EPDstatus", "Posao", "Ucitavanje"}
 
-    Private Shared Sub SnimiKorisnika()
-        Dim K As New clsKorisnik
-        K.Ime = "Petar"
-        K.Prezime = "Petrović"
-        K.KorisnikID = KorisnikID
-        K.KorisnickoIme = "petar"
-        K.Lozinka = "lozinka"
-        Dim KU As New clsKorisnikUser
-        KU.SnimiKorisnika(K)
-    End Sub
-
     Private Shared Sub PopuniZaglavlje(ByVal Dok As iDokument)
         Popuni(Dok, Nesnimljeno)
         Dok.KorisnikID = KorisnikID
@@ -44,7 +33,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub CT2_SnimaSeIUcitavaSaSvimPoljima()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim U As New clsCT2User
         Dim CT2 = NoviCT2()
 
@@ -62,7 +51,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub CT2_IzmenaSnimaNovoStanjeAStaruIzmenuOdbija()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim U As New clsCT2User
         U.SnimiCT2(NoviCT2())
         Dim Prvi = U.UcitajCT2("1")
@@ -103,7 +92,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub EUR_SnimaSeIUcitavaSaDodatnimRedovima()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim U As New clsEURUser
         Dim EUR As New clsEUR
         PopuniZaglavlje(EUR)
@@ -123,7 +112,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub EURCN_SnimaSeIUcitava()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim U As New clsEURCNUser
         Dim EURCN As New clsEURCN
         PopuniZaglavlje(EURCN)
@@ -137,7 +126,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub FBL_SnimaSeIUcitava()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim U As New clsFBLUser
         Dim FBL As New clsFBL
         PopuniZaglavlje(FBL)
@@ -150,7 +139,7 @@ Public Class DokumentiPart4Tests
     <Fact>
     Public Sub BrojZaDeklaraciju_NalaziDokumentNapravljenZaDeklaraciju()
         Dim Folder = TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID)
         Dim CT2 As New clsCT2 With {.BrojOriginalDokumenta = "D-7", .KorisnikID = KorisnikID, .Datum = Today}
         Dim DCV As New clsDCV With {.BrojOriginalDokumenta = "D-7", .KorisnikID = KorisnikID, .Datum = Today}
         Dim EUR As New clsEUR With {.BrojOriginalDokumenta = "D-7", .KorisnikID = KorisnikID, .Datum = Today}

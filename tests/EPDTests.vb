@@ -8,18 +8,6 @@ Public Class EPDTests
 
     Private Const KORISNIK As String = "0101990710011"
 
-    Private Sub SnimiKorisnika()
-        Dim k As New clsKorisnik
-        k.Ime = "Petar"
-        k.Prezime = "Petrović"
-        k.KorisnikID = KORISNIK
-        k.KorisnickoIme = "petar"
-        k.Lozinka = "lozinka"
-        k.OrgJedID = "1"
-        Dim KorisnikUser As New Logistic.User.clsKorisnikUser
-        KorisnikUser.SnimiKorisnika(k)
-    End Sub
-
     ''' <summary>Saves a declaration with one item and returns its number.</summary>
     Private Function SnimiDeklaraciju() As String
         Dim d As New clsDeklaracija(4000, True)
@@ -67,7 +55,7 @@ Public Class EPDTests
     <Fact>
     Public Sub ObeleziZaEPD_bez_agenta_daje_standardnu_listu()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim Sazeta = SnimiSazetu()
         Dim EPD As New Logistic.User.clsEPDUser
@@ -85,7 +73,7 @@ Public Class EPDTests
     <Fact>
     Public Sub ObeleziZaEPD_sa_agentom_daje_cert_listu()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim EPD As New Logistic.User.clsEPDUser
 
@@ -99,7 +87,7 @@ Public Class EPDTests
     <Fact>
     Public Sub ObeleziEPDPoslat_prosledjuje_dokument()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim EPD As New Logistic.User.clsEPDUser
         EPD.ObeleziZaEPD(Broj, 1, 12)
@@ -115,7 +103,7 @@ Public Class EPDTests
     <Fact>
     Public Sub UcitajDeklaracijuZaEPD_daje_deklaraciju_sa_naimenovanjima()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim EPD As New Logistic.User.clsEPDUser
 
@@ -131,7 +119,7 @@ Public Class EPDTests
     <Fact>
     Public Sub UcitajSazetuZaEPD_daje_sazetu_sa_naimenovanjima()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiSazetu()
         Dim EPD As New Logistic.User.clsEPDUser
 
@@ -145,7 +133,7 @@ Public Class EPDTests
     <Fact>
     Public Sub ObeleziJCIAutorizovan_belezi_autorizaciju()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Prva = SnimiDeklaraciju()
         Dim Druga = SnimiDeklaraciju()
 
@@ -163,7 +151,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ObeleziZaEPD_11_daje_KONT()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
 
@@ -179,7 +167,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ObeleziZaEPD_12_daje_PROS_i_cuva_scenario_i_paket()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
 
@@ -199,7 +187,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ObeleziZaEPD_odbija()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Redovan = SnimiDeklaraciju()
         Dim Prosledjen = SnimiDeklaraciju()
         Dim Poslat = SnimiDeklaraciju()
@@ -243,7 +231,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ResetujStatusNAP_vraca_dokument()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         NAP.ObeleziZaEPD(Broj, 1, 11, "")
@@ -258,7 +246,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ResetujStatusNAP_odbija()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Redovan = SnimiDeklaraciju()
         Dim Prosledjen = SnimiDeklaraciju()
         Dim Poslat = SnimiDeklaraciju()
@@ -298,7 +286,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_SnimiStatusDeklaracije_i_proveru_statusa()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         NAP.ObeleziZaEPD(Broj, 1, 12, "")
@@ -317,7 +305,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_SnimiNAPPorukuZaDeklaraciju_menja_samo_poruku()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         NAP.ObeleziZaEPD(Broj, 1, 11, "")
@@ -331,7 +319,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_SnimiStatusnuPoruku_i_ucitava_poruke()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         Dim p = Poruka(Broj, "msg-1", "STATUS", "Prihvaćeno")
@@ -369,7 +357,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_potvrda_polling_poruka()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         Dim p = Poruka(Broj, "poll-1", "STATUS", "Stanje")
@@ -388,7 +376,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_DajPoslednjuACKPorukuZaDeklaraciju()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         Assert.Equal("", NAP.DajPoslednjuACKPorukuZaDeklaraciju(Broj))
@@ -403,7 +391,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_ProeriPorukuZaID()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         NAP.SnimiStatusnuPoruku(Poruka(Broj, "msg-1", "STATUS", "Status"))
@@ -416,7 +404,7 @@ Public Class EPDTests
     <Fact>
     Public Sub NAP_UcitajCarinskiRacun_i_JCI()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KORISNIK, "1")
         Dim Broj = SnimiDeklaraciju()
         Dim NAP As New Logistic.User.clsEPDNAPUser
         Dim CR = Poruka(Broj, "cr-1", "CR", "Carinski račun")

@@ -1,21 +1,9 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
 ''' Clients and the black list, exchange rates, guarantees, the internal code list and contracts.
 ''' </summary>
 Public Class KomintentiTests
-
-    Private Shared Sub Izvrsi(Sql As String, ParamArray Vrednosti() As Object)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Sql, cn)
-            For i As Integer = 0 To Vrednosti.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, Vrednosti(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     Private Shared Function Komintent(PIB As String, Naziv As String) As clsKomintent
         Dim K As New clsKomintent
@@ -154,13 +142,13 @@ Public Class KomintentiTests
     <Fact>
     Public Sub UcitajUgovore_DodajeTipSK_DajUgovorDajeUgovorSaStavkama()
         TestBaza.NovaBaza()
-        Izvrsi("INSERT INTO dbo.Ugovor (UgovorID, BrojUgovora, PIB, KomintentNaziv, TipNaziv, OrgJedID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+        Unesi("INSERT INTO dbo.Ugovor (UgovorID, BrojUgovora, PIB, KomintentNaziv, TipNaziv, OrgJedID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                5, "U-5/2026", "100200300", "Alfa", "Zastupanje", "BG1")
-        Izvrsi("INSERT INTO dbo.Ugovor (UgovorID, BrojUgovora, TipNaziv) VALUES (@p0, @p1, @p2)", 6, "U-6/2026", "Finansiranje")
-        Izvrsi("INSERT INTO dbo.Ugovor_OrgJed (UgovorID, OrgJedID, NazivOrgJed, NosilacPosla) VALUES (@p0, @p1, @p2, @p3)", 5, "BG1", "Centrala", True)
-        Izvrsi("INSERT INTO dbo.Ugovor_VrstaUsluge (UgovorID, VrstaUslugeID, VrstaUslugeNaziv) VALUES (@p0, @p1, @p2)", 5, "CAR", "Carinjenje")
-        Izvrsi("INSERT INTO dbo.UgovorCene (UgovorID, SifraUsluge, NazivUsluge, Iznos) VALUES (@p0, @p1, @p2, @p3)", 5, "CAR", "Carinjenje", 1500D)
-        Izvrsi("INSERT INTO dbo.UgovorenaKamata (UgovorID, RedniBroj, [OD], [DO], Iznos) VALUES (@p0, @p1, @p2, @p3, @p4)", 5, 1, 0, 30, 0.5D)
+        Unesi("INSERT INTO dbo.Ugovor (UgovorID, BrojUgovora, TipNaziv) VALUES (@p0, @p1, @p2)", 6, "U-6/2026", "Finansiranje")
+        Unesi("INSERT INTO dbo.Ugovor_OrgJed (UgovorID, OrgJedID, NazivOrgJed, NosilacPosla) VALUES (@p0, @p1, @p2, @p3)", 5, "BG1", "Centrala", True)
+        Unesi("INSERT INTO dbo.Ugovor_VrstaUsluge (UgovorID, VrstaUslugeID, VrstaUslugeNaziv) VALUES (@p0, @p1, @p2)", 5, "CAR", "Carinjenje")
+        Unesi("INSERT INTO dbo.UgovorCene (UgovorID, SifraUsluge, NazivUsluge, Iznos) VALUES (@p0, @p1, @p2, @p3)", 5, "CAR", "Carinjenje", 1500D)
+        Unesi("INSERT INTO dbo.UgovorenaKamata (UgovorID, RedniBroj, [OD], [DO], Iznos) VALUES (@p0, @p1, @p2, @p3, @p4)", 5, 1, 0, 30, 0.5D)
 
         Dim User As New clsUgovoriUser
         Dim dt = User.UcitajUgovore()

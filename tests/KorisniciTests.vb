@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -38,17 +37,6 @@ Public Class KorisniciTests
         P.SnimanjeInterval = 30
         Return P
     End Function
-
-    Private Shared Sub Izvrsi(Sql As String, ParamArray Vrednosti() As Object)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Sql, cn)
-            For i As Integer = 0 To Vrednosti.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, Vrednosti(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     <Fact>
     Public Sub SnimiKorisnika_UpisujeIMenjaKorisnika_IDajePravoNaSnimanje()
@@ -216,8 +204,8 @@ Public Class KorisniciTests
         Assert.Equal("", U.NazivPreduzeca)
         Assert.Equal("", U.PIBPreduzeca)
 
-        Izvrsi("INSERT INTO dbo.OsnovnaPodesavanja (NazivPreduzeca) VALUES (@p0)", "A")
-        Izvrsi("INSERT INTO dbo.OsnovnaPodesavanja (NazivPreduzeca) VALUES (@p0)", "B")
+        Unesi("INSERT INTO dbo.OsnovnaPodesavanja (NazivPreduzeca) VALUES (@p0)", "A")
+        Unesi("INSERT INTO dbo.OsnovnaPodesavanja (NazivPreduzeca) VALUES (@p0)", "B")
         Dim ex = Assert.Throws(Of Exception)(Sub() User.UcitajOsnovnaPodesavanja())
         Assert.Equal("Problem sa učitavanjem osnovnih podešavanja!", ex.Message)
     End Sub
@@ -292,8 +280,8 @@ Public Class KorisniciTests
         TestBaza.NovaBaza()
         Dim User As New clsPodesavanjeUser
         Assert.Equal("", User.UcitajUpdateLog())
-        Izvrsi("INSERT INTO dbo.UpdateLog (Oznaka, Opis) VALUES (@p0, @p1)", "1.0", "Prva")
-        Izvrsi("INSERT INTO dbo.UpdateLog (Oznaka, Opis) VALUES (@p0, @p1)", "1.1", "Druga")
+        Unesi("INSERT INTO dbo.UpdateLog (Oznaka, Opis) VALUES (@p0, @p1)", "1.0", "Prva")
+        Unesi("INSERT INTO dbo.UpdateLog (Oznaka, Opis) VALUES (@p0, @p1)", "1.1", "Druga")
         Assert.Equal("    1.0" & vbTab & vbTab & "Prva" & vbNewLine & "    1.1" & vbTab & vbTab & "Druga" & vbNewLine, User.UcitajUpdateLog())
     End Sub
 
@@ -310,7 +298,7 @@ Public Class KorisniciTests
         ' Client numbers are registered outside the program: one that is not is refused.
         Assert.Throws(Of NullReferenceException)(Sub() User.ProveriRBKlijenta("K1", New Byte() {}))
 
-        Izvrsi("INSERT INTO dbo.RBKlijent (RB) VALUES (@p0)", "K1")
+        Unesi("INSERT INTO dbo.RBKlijent (RB) VALUES (@p0)", "K1")
         Dim Pecat0 As Byte() = New clsPodesavanjeData().ProveriRBKlijenta("K1")
         Dim Pecat1 = User.ProveriRBKlijenta("K1", Pecat0)
         Assert.NotEqual(Pecat0, Pecat1)

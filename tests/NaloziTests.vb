@@ -1,21 +1,9 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
 ''' Clearance orders, shipping (SS) orders with their specifications, and both order overviews.
 ''' </summary>
 Public Class NaloziTests
-
-    Private Shared Sub Izvrsi(Upit As String, ParamArray Parametri As Object())
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To Parametri.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     Private Shared Function NoviNalog(NalogID As String, Datum As Date, VrstaNalogaID As Integer, ParamArray Tarife As String()) As DSNalogCarinjenje
         Dim ds As New DSNalogCarinjenje
@@ -223,7 +211,7 @@ Public Class NaloziTests
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-1"), "OJ1")
         NalogSS.SnimiSpecifikacijuVozila("SS-1", SpecVozila("SS-1", 1, "BG-001"))
         NalogSS.SnimiSpecifikacijuIsprava("SS-1", SpecIsprava("SS-1", 1, "T-1"))
-        Izvrsi("UPDATE NalogSS SET StatusNaloga = @S WHERE BrojNaloga = @B", "@S", 1, "@B", "SS-1")
+        Unesi("UPDATE NalogSS SET StatusNaloga = @p0 WHERE BrojNaloga = @p1", 1, "SS-1")
 
         Dim Snimanje = "Ne možete snimati nalog sa datim statusom!"
         Assert.Equal(Snimanje, Assert.Throws(Of DataValidationException)(Sub() NalogSS.SnimiNalogSS(NoviNalogSS("SS-1"), "OJ1")).Message)
@@ -246,7 +234,7 @@ Public Class NaloziTests
         Dim NalogSS As New clsNalogSSUser
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-ERP", 2), "OJ1")
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-POSLAT"), "OJ1")
-        Izvrsi("UPDATE NalogSS SET ERPStatus = @E WHERE BrojNaloga = @B", "@E", 1, "@B", "SS-POSLAT")
+        Unesi("UPDATE NalogSS SET ERPStatus = @p0 WHERE BrojNaloga = @p1", 1, "SS-POSLAT")
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-1"), "OJ1")
         NalogSS.SnimiSpecifikacijuVozila("SS-1", SpecVozila("SS-1", 1, "BG-001"))
         NalogSS.SnimiSpecifikacijuIsprava("SS-1", SpecIsprava("SS-1", 1, "T-1"))
@@ -304,7 +292,7 @@ Public Class NaloziTests
         Dim NalogSS As New clsNalogSSUser
         NalogSS.SnimiNalogSS(NoviNalogSS("SS-1"), "OJ1")
         Assert.Equal(0, NalogSS.DajStatusERP("SS-1"))
-        Izvrsi("UPDATE NalogSS SET ERPStatus = @E, StatusNaloga = @S WHERE BrojNaloga = @B", "@E", 2, "@S", 1, "@B", "SS-1")
+        Unesi("UPDATE NalogSS SET ERPStatus = @p0, StatusNaloga = @p1 WHERE BrojNaloga = @p2", 2, 1, "SS-1")
 
         NalogSS.SnimiBrojJCI("SS-1", "C-999")
 
@@ -321,8 +309,7 @@ Public Class NaloziTests
             New Object() {3, "NaloziSS", "Nalozi SS", DBNull.Value, 0, DBNull.Value, 1},
             New Object() {4, "Dokumenti", "Deklaracije", DBNull.Value, 1, 1, 1}}
         For Each g In Grupe
-            Izvrsi("INSERT INTO Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@G, @P, @N, @NG, @T, @V, @R)",
-                   "@G", g(0), "@P", g(1), "@N", g(2), "@NG", g(3), "@T", g(4), "@V", g(5), "@R", g(6))
+            Unesi("INSERT INTO Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)", g)
         Next
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -8,28 +7,6 @@ Imports Logistic.Data
 Public Class PregledTests
 
     Private Const KorisnikID As String = "1234567890123"
-
-    Private Shared Sub Izvrsi(Upit As String, ParamArray Parametri As Object())
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To Parametri.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Sub SnimiKorisnika()
-        Dim Korisnik As New clsKorisnik
-        Korisnik.Ime = "Petar"
-        Korisnik.Prezime = "Petrović"
-        Korisnik.KorisnikID = KorisnikID
-        Korisnik.KorisnickoIme = "petar"
-        Korisnik.Lozinka = "lozinka"
-        Korisnik.OrgJedID = "01"
-        Call New clsKorisnikUser().SnimiKorisnika(Korisnik)
-    End Sub
 
     ''' <summary>
     ''' A declaration of the procedure, dated, at the position, with one item per tariff number (8 digits
@@ -74,18 +51,17 @@ Public Class PregledTests
 
     ''' <summary>A CMR, which no job of the program writes.</summary>
     Private Shared Sub UnesiCMR(BrojDokumenta As String, Datum As Date, Pozicija As String)
-        Izvrsi("INSERT INTO dbo.CMR (BrojDokumenta, KorisnikID, TipDokumenta, VrstaDokumentaID, Datum, Pozicija, Napomena) " & _
-               "VALUES (@BrojDokumenta, @KorisnikID, 1, 5, @Datum, @Pozicija, NULL)", _
-               "@BrojDokumenta", BrojDokumenta, "@KorisnikID", KorisnikID, "@Datum", Datum, "@Pozicija", Pozicija)
+        Unesi("INSERT INTO dbo.CMR (BrojDokumenta, KorisnikID, TipDokumenta, VrstaDokumentaID, Datum, Pozicija, Napomena) " & _
+               "VALUES (@p0, @p1, 1, 5, @p2, @p3, NULL)", BrojDokumenta, KorisnikID, Datum, Pozicija)
     End Sub
 
     ''' <summary>Procedures 40 and 42 are of subkind 1 of job 7; procedure 10 of subkind 2 of job 8.</summary>
     Private Shared Sub UnesiPoslove()
-        Izvrsi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (1, 7, 'Uvoz')")
-        Izvrsi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (2, 8, 'Izvoz')")
-        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (40, 1)")
-        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (42, 1)")
-        Izvrsi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (10, 2)")
+        Unesi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (1, 7, 'Uvoz')")
+        Unesi("INSERT INTO dbo.PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES (2, 8, 'Izvoz')")
+        Unesi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (40, 1)")
+        Unesi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (42, 1)")
+        Unesi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (10, 2)")
     End Sub
 
     Private Shared Function Lista(ParamArray Vrednosti As Integer()) As ArrayList
@@ -101,12 +77,12 @@ Public Class PregledTests
     <Fact>
     Public Sub UcitajDokumenta_PoVrstamaDatumuIFilteru()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Prva As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
         Dim Druga As String = SnimiDeklaraciju(40, #2026-04-15#, "P-2", "A", "RS", "8471300000")
         UnesiCMR("CMR-1", #2026-03-20#, "P-1")
         UnesiCMR("CMR-2", #2026-05-01#, "P-3")
-        Izvrsi("UPDATE dbo.CMR SET Datum2 = @Datum2 WHERE BrojDokumenta = 'CMR-2'", "@Datum2", #2026-03-25#)
+        Unesi("UPDATE dbo.CMR SET Datum2 = @p0 WHERE BrojDokumenta = 'CMR-2'", #2026-03-25#)
         Dim EUR As New clsEUR With {.KorisnikID = KorisnikID, .Datum = #2026-03-10#, .Pozicija = "P-1"}
         Call New clsEURUser().SnimiEUR(EUR)
         Dim Pregled As New clsPregledDokumenataUser
@@ -148,7 +124,7 @@ Public Class PregledTests
     <Fact>
     Public Sub UcitajDeklaracijeNAP_PoDatumuIStatusu()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Prva As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
         SnimiDeklaraciju(40, #2026-04-15#, "P-2", "A", "RS", "8471300000")
         UnesiCMR("CMR-1", #2026-03-20#, "P-1")
@@ -167,8 +143,8 @@ Public Class PregledTests
     <Fact>
     Public Sub DajVrsteDokumenata()
         TestBaza.NovaBaza()
-        Izvrsi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (5, 'CMR')")
-        Izvrsi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (1, 'Deklaracija')")
+        Unesi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (5, 'CMR')")
+        Unesi("INSERT INTO dbo.VrstaDokumenta (VrstaDokumentaID, Naziv) VALUES (1, 'Deklaracija')")
         Dim Vrste = New clsPregledDokumenataUser().DajVrsteDokumenata()
         Assert.Equal({"Deklaracija", "CMR"}, Vrste.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray())
     End Sub
@@ -181,8 +157,8 @@ Public Class PregledTests
                      New Object() {4, "Formulari", "Obrasci", 0, 1},
                      New Object() {5, "Nalozi", "Nalozi", 0, Nothing}}
         For Each g In Grupe
-            Izvrsi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@GrupaID, @Pregled, @Naziv, NULL, @TipGrupe, @VrstaID, @GrupaID)", _
-                   "@GrupaID", g(0), "@Pregled", g(1), "@Naziv", g(2), "@TipGrupe", g(3), "@VrstaID", If(g(4), DBNull.Value))
+            Unesi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@p0, @p1, @p2, NULL, @p3, @p4, @p0)", _
+                   g(0), g(1), g(2), g(3), If(g(4), DBNull.Value))
         Next
     End Sub
 
@@ -204,7 +180,7 @@ Public Class PregledTests
     ''' one item, RUB16P1 empty), 000003 (42, P-2, three items); and one CMR. The user is Petar Petrović.
     ''' </summary>
     Private Shared Sub SnimiDeklaracijeZaIzvestaje()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         UnesiPoslove()
         SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A1", "RS", "847130000012", "847130000012")
         SnimiDeklaraciju(40, #2026-03-05#, "P-2", "A1", "", "940360000000")
@@ -311,7 +287,7 @@ Public Class PregledTests
     <Fact>
     Public Sub SnimiNapomenuZaDokument_IUcitajNapomenu()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
         UnesiCMR("CMR-1", #2026-03-20#, "P-1")
         Dim Pregled As New clsPregledDokumenataUser
@@ -338,7 +314,7 @@ Public Class PregledTests
     <Fact>
     Public Sub SnimiDatumZaKC()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
         Dim Pregled As New clsPregledDokumenataUser
 
@@ -396,7 +372,7 @@ Public Class PregledTests
     <Fact>
     Public Sub ObrisiDokument_DemoOdbija()
         TestBaza.NovaBaza()
-        SnimiKorisnika()
+        SnimiKorisnika(KorisnikID, "01")
         Dim Broj As String = SnimiDeklaraciju(40, #2026-03-02#, "P-1", "A", "RS", "8471300000")
         Dim Pregled As New clsPregledDokumenataUser
 

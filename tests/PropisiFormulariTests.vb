@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -6,25 +5,13 @@ Imports Logistic.Data
 ''' </summary>
 Public Class PropisiFormulariTests
 
-    Private Shared Sub Izvrsi(Upit As String, ParamArray Parametri As Object())
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To Parametri.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(Parametri(i)), Parametri(i + 1))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>A group of each library and one of the documents' overview.</summary>
     Private Shared Sub UnesiGrupe()
         Dim Grupe = {New Object() {1, "Dokumenta", "Sva dokumenta"},
                      New Object() {2, "Propisi", "Zakoni"},
                      New Object() {3, "Formulari", "Obrasci"}}
         For Each g In Grupe
-            Izvrsi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@GrupaID, @Pregled, @Naziv, NULL, 0, 1, @GrupaID)", _
-                   "@GrupaID", g(0), "@Pregled", g(1), "@Naziv", g(2))
+            Unesi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@p0, @p1, @p2, NULL, 0, 1, @p0)", g)
         Next
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Logistic.Data
 
 ''' <summary>
@@ -6,18 +5,6 @@ Imports Logistic.Data
 ''' so each test puts its rows in with its own SQL and reads them through the job.
 ''' </summary>
 Public Class SifarniciTests
-
-    ''' <summary>Runs one statement whose values are @p0, @p1, … in the given order.</summary>
-    Friend Shared Sub Unesi(Upit As String, ParamArray Vrednosti() As Object)
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand(Upit, cn)
-            For i As Integer = 0 To Vrednosti.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, Vrednosti(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     Private Shared Sub UnesiPoslove()
         Unesi("INSERT INTO dbo.PosaoVrsta (PosaoVrstaID, Naziv) VALUES (@p0, @p1)", 1, "Uvoz")

@@ -5,16 +5,9 @@ Public Class UnetaNaimenovanjaTests
 
     ''' <summary>Saves a declaration with one item ("Vijci") that has one attached document.</summary>
     Private Shared Function SnimiDeklaraciju() As String
-        Dim Korisnik As New clsKorisnik
-        Korisnik.Ime = "Petar"
-        Korisnik.Prezime = "Petrović"
-        Korisnik.KorisnikID = "1234567890123"
-        Korisnik.KorisnickoIme = "petar"
-        Korisnik.Lozinka = "lozinka"
-        Korisnik.OrgJedID = "01"
-        Call New clsKorisnikUser().SnimiKorisnika(Korisnik)
+        SnimiKorisnika("1234567890123", "01")
         Dim Deklaracija As New clsDeklaracija(40, True)
-        Deklaracija.KorisnikID = Korisnik.KorisnikID
+        Deklaracija.KorisnikID = "1234567890123"
         Deklaracija.OrgJedID = "01"
         Deklaracija.Datum = New Date(2026, 12, 14)
         Deklaracija.TipDokumenta = TipDokumenta.Lokalni
