@@ -64,10 +64,6 @@ Public Class PregledTests
         Unesi("INSERT INTO dbo.PosaoPostupak (PostupakID, PodvrstaID) VALUES (10, 2)")
     End Sub
 
-    Private Shared Function Lista(ParamArray Vrednosti As Integer()) As ArrayList
-        Return New ArrayList(Vrednosti)
-    End Function
-
     Private Shared Function Brojevi(t As DataTable) As String()
         Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("BrojDokumenta"))).ToArray()
     End Function
@@ -148,23 +144,6 @@ Public Class PregledTests
         Dim Vrste = New clsPregledDokumenataUser().DajVrsteDokumenata()
         Assert.Equal({"Deklaracija", "CMR"}, Vrste.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray())
     End Sub
-
-    ''' <summary>Groups of the three overviews and of the orders' one, each listed by its own overview.</summary>
-    Private Shared Sub UnesiGrupe()
-        Dim Grupe = {New Object() {1, "Dokumenta", "Sva dokumenta", 0, Nothing},
-                     New Object() {2, "Dokumenta", "CMR", 1, 5},
-                     New Object() {3, "Propisi", "Zakoni", 0, 1},
-                     New Object() {4, "Formulari", "Obrasci", 0, 1},
-                     New Object() {5, "Nalozi", "Nalozi", 0, Nothing}}
-        For Each g In Grupe
-            Unesi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@p0, @p1, @p2, NULL, @p3, @p4, @p0)", _
-                   g(0), g(1), g(2), g(3), If(g(4), DBNull.Value))
-        Next
-    End Sub
-
-    Private Shared Function Nazivi(t As DataTable) As String()
-        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray()
-    End Function
 
     <Fact>
     Public Sub DajGrupeDokumenata()

@@ -5,24 +5,6 @@ Imports Logistic.Data
 ''' </summary>
 Public Class PropisiFormulariTests
 
-    ''' <summary>A group of each library and one of the documents' overview.</summary>
-    Private Shared Sub UnesiGrupe()
-        Dim Grupe = {New Object() {1, "Dokumenta", "Sva dokumenta"},
-                     New Object() {2, "Propisi", "Zakoni"},
-                     New Object() {3, "Formulari", "Obrasci"}}
-        For Each g In Grupe
-            Unesi("INSERT INTO dbo.Grupe (GrupaID, Pregled, Naziv, NadGrupaID, TipGrupe, VrstaID, Redosled) VALUES (@p0, @p1, @p2, NULL, 0, 1, @p0)", g)
-        Next
-    End Sub
-
-    Private Shared Function Lista(ParamArray Vrednosti As Integer()) As ArrayList
-        Return New ArrayList(Vrednosti)
-    End Function
-
-    Private Shared Function Nazivi(t As DataTable) As String()
-        Return t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Naziv"))).ToArray()
-    End Function
-
     <Fact>
     Public Sub DajGrupePropisa()
         TestBaza.NovaBaza()
