@@ -148,6 +148,24 @@ Namespace System.Data.SqlClient
             Return l.Where(Function(t) t.Vrsta <> Vrsta.Razmak).ToList()
         End Function
 
+        ''' <summary>What stands between the parentheses at p and z, split on the commas at depth 1.</summary>
+        Public Function Zarezi(l As List(Of Token), p As Integer, z As Integer) As List(Of List(Of Token))
+            Dim r As New List(Of List(Of Token))
+            Dim tek As New List(Of Token)
+            Dim d As Integer = 0
+            For k As Integer = p + 1 To z - 1
+                If l(k).Je("(") Then d += 1
+                If l(k).Je(")") Then d -= 1
+                If d = 0 AndAlso l(k).Je(",") Then
+                    r.Add(tek) : tek = New List(Of Token)
+                Else
+                    tek.Add(l(k))
+                End If
+            Next
+            r.Add(tek)
+            Return r
+        End Function
+
         ''' <summary>Splits on ";" at depth 0.</summary>
         Public Function Naredbe(l As List(Of Token)) As List(Of List(Of Token))
             Dim r As New List(Of List(Of Token))
@@ -222,20 +240,7 @@ Namespace System.Data.SqlClient
                     Dim pp As Integer = Prethodni(l, i)
                     If pp >= 0 AndAlso l(pp).Je("FUNCTION") Then Continue For
                     Dim z As Integer = Zatvara(l, p)
-                    ' arguments split on commas at depth 1
-                    Dim argumenti As New List(Of List(Of Token))
-                    Dim tek As New List(Of Token)
-                    Dim d As Integer = 0
-                    For k As Integer = p + 1 To z - 1
-                        If l(k).Je("(") Then d += 1
-                        If l(k).Je(")") Then d -= 1
-                        If d = 0 AndAlso l(k).Je(",") Then
-                            argumenti.Add(tek) : tek = New List(Of Token)
-                        Else
-                            tek.Add(l(k))
-                        End If
-                    Next
-                    argumenti.Add(tek)
+                    Dim argumenti As List(Of List(Of Token)) = Zarezi(l, p, z)
                     Dim f As Funkcija = funkcije(t.Naziv)
                     Dim telo As List(Of Token) = Rastavi(f.Telo)
                     ObradiImena(telo, New String() {})
@@ -421,20 +426,7 @@ Namespace System.Data.SqlClient
             Dim z = Znacajni(n)
             Dim tabela As String = z(2).Tekst
             Dim p As Integer = n.FindIndex(Function(t) t.Je("("))
-            Dim k As Integer = Zatvara(n, p)
-            Dim delovi As New List(Of List(Of Token))
-            Dim tek As New List(Of Token)
-            Dim d As Integer = 0
-            For j As Integer = p + 1 To k - 1
-                If n(j).Je("(") Then d += 1
-                If n(j).Je(")") Then d -= 1
-                If d = 0 AndAlso n(j).Je(",") Then
-                    delovi.Add(tek) : tek = New List(Of Token)
-                Else
-                    tek.Add(n(j))
-                End If
-            Next
-            delovi.Add(tek)
+            Dim delovi As List(Of List(Of Token)) = Zarezi(n, p, Zatvara(n, p))
             Dim identity As String = Nothing
             Dim rowversion As New List(Of String)
             Dim kolone As New List(Of String)
@@ -516,7 +508,8 @@ Namespace System.Data.SqlClient
         Public Telo As String
 
         Public Shared Function Iz(sql As String) As Funkcija
-            Dim l = Znacajni(Rastavi(sql))
+            Dim tl = Rastavi(sql)
+            Dim l = Znacajni(tl)
             Dim f As New Funkcija
             Dim i As Integer = 2
             If l(i + 1).Je(".") Then i += 2
@@ -525,7 +518,6 @@ Namespace System.Data.SqlClient
             For j As Integer = i + 1 To kraj - 1
                 If l(j).Vrsta = Vrsta.Parametar Then f.Parametri.Add(l(j).Tekst)
             Next
-            Dim tl = Rastavi(sql)
             Dim r As Integer = tl.FindIndex(Function(t) t.Je("RETURN"))
             Dim e As Integer = tl.FindLastIndex(Function(t) t.Je("END"))
             Dim telo = tl.GetRange(r + 1, e - r - 1)
