@@ -427,7 +427,6 @@ Namespace System.Data.SqlClient
             Dim tabela As String = z(2).Tekst
             Dim p As Integer = n.FindIndex(Function(t) t.Je("("))
             Dim delovi As List(Of List(Of Token)) = Zarezi(n, p, Zatvara(n, p))
-            Dim identity As String = Nothing
             Dim rowversion As New List(Of String)
             Dim kolone As New List(Of String)
             For Each deo In delovi
@@ -436,28 +435,11 @@ Namespace System.Data.SqlClient
                 If dz(0).Je("CONSTRAINT", "PRIMARY") Then
                     kolone.Add(Spoji(deo))
                 Else
-                    Dim kol As String = Kolona(deo, rowversion)
-                    If kol.Contains("AUTOINCREMENT") Then identity = dz(0).Naziv
-                    kolone.Add(kol)
+                    kolone.Add(Kolona(deo, rowversion))
                 End If
             Next
-            If identity IsNot Nothing Then
-                ' the IDENTITY column is the key: any other PRIMARY KEY becomes UNIQUE
-                For j As Integer = 0 To kolone.Count - 1
-                    If kolone(j).Contains("AUTOINCREMENT") Then Continue For
-                    Dim kz = Znacajni(Rastavi(kolone(j)))
-                    Dim pk As Integer = kz.FindIndex(Function(t) t.Je("PRIMARY"))
-                    If pk < 0 Then Continue For
-                    Dim uk As Integer = kz.FindIndex(Function(t) t.Je("("))
-                    If uk > pk AndAlso kz.Count = uk + 3 AndAlso kz(uk + 1).Naziv.Equals(identity, StringComparison.OrdinalIgnoreCase) Then
-                        kolone(j) = Nothing
-                    Else
-                        kolone(j) = System.Text.RegularExpressions.Regex.Replace(kolone(j), "PRIMARY\s+KEY", "UNIQUE", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-                    End If
-                Next
-            End If
             Dim sb As New StringBuilder
-            sb.Append(Spoji(n.Take(p)) & " (" & String.Join(", ", kolone.Where(Function(x) x IsNot Nothing)) & ");" & vbLf)
+            sb.Append(Spoji(n.Take(p)) & " (" & String.Join(", ", kolone) & ");" & vbLf)
             For Each rv In rowversion
                 sb.Append(Okidaci(tabela, rv))
             Next
