@@ -62,10 +62,6 @@ Namespace System.Data.SqlClient
                     j = sql.IndexOf(vbLf, i)
                     If j < 0 Then j = n
                     l.Add(New Token(Vrsta.Razmak, " ")) : i = j
-                ElseIf c = "/"c AndAlso i + 1 < n AndAlso sql(i + 1) = "*"c Then
-                    j = sql.IndexOf("*/", i + 2)
-                    j = If(j < 0, n, j + 2)
-                    l.Add(New Token(Vrsta.Razmak, " ")) : i = j
                 ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso i + 1 < n AndAlso sql(i + 1) = "'"c) Then
                     If c <> "'"c Then i += 1
                     j = i + 1
@@ -100,7 +96,7 @@ Namespace System.Data.SqlClient
                     l.Add(New Token(Vrsta.Broj, sql.Substring(i, j - i))) : i = j
                 Else
                     Dim dva As String = If(i + 1 < n, sql.Substring(i, 2), "")
-                    If dva = "<>" OrElse dva = "<=" OrElse dva = ">=" OrElse dva = "!=" OrElse dva = "||" Then
+                    If dva = "<>" OrElse dva = "<=" OrElse dva = ">=" OrElse dva = "!=" Then
                         l.Add(New Token(Vrsta.Znak, dva)) : i += 2
                     Else
                         l.Add(New Token(Vrsta.Znak, c.ToString())) : i += 1
@@ -264,7 +260,7 @@ Namespace System.Data.SqlClient
             If bilo Then RazviFunkcije(l, funkcije, dubina + 1)
         End Sub
 
-        ''' <summary>(SELECT expr [AS [text()]] FROM ... FOR XML PATH('')) becomes a group_concat.</summary>
+        ''' <summary>(SELECT DISTINCT expr [AS [text()]] FROM ... FOR XML PATH('')) becomes a group_concat.</summary>
         Private Sub ObradiForXml(l As List(Of Token))
             For i As Integer = l.Count - 1 To 0 Step -1
                 If Not l(i).Je("FOR") Then Continue For
@@ -300,20 +296,11 @@ Namespace System.Data.SqlClient
                     If zl(zl.Count - 2).Je("AS") Then lista.Remove(zl(zl.Count - 2))
                 End If
                 Dim ostatak As List(Of Token) = l.GetRange(od, i - od)
-                Dim novo As New List(Of Token)
-                zl = Znacajni(lista)
-                If zl.Count > 0 AndAlso zl(0).Je("DISTINCT") Then
-                    novo.AddRange(Rastavi("SELECT group_concat(""§x"", '') FROM (SELECT "))
-                    novo.AddRange(lista)
-                    novo.AddRange(Rastavi(" AS ""§x"" "))
-                    novo.AddRange(ostatak)
-                    novo.Add(New Token(Vrsta.Znak, ")"))
-                Else
-                    novo.AddRange(Rastavi("SELECT group_concat("))
-                    novo.AddRange(lista)
-                    novo.AddRange(Rastavi(", '') "))
-                    novo.AddRange(ostatak)
-                End If
+                Dim novo As List(Of Token) = Rastavi("SELECT group_concat(""§x"", '') FROM (SELECT ")
+                novo.AddRange(lista)
+                novo.AddRange(Rastavi(" AS ""§x"" "))
+                novo.AddRange(ostatak)
+                novo.Add(New Token(Vrsta.Znak, ")"))
                 l.RemoveRange(sel, kraj - sel + 1)
                 l.InsertRange(sel, novo)
                 i = Math.Min(i, l.Count)
@@ -371,8 +358,8 @@ Namespace System.Data.SqlClient
                     ElseIf t.Je("DB_NAME") Then
                         zamena = "'" & baza.Replace("'", "''") & "'"
                     Else
-                        Dim arg = Znacajni(l.GetRange(s + 1, z - s - 1))
-                        zamena = If(arg.Count = 1 AndAlso arg(0).Vrsta = Vrsta.Tekst AndAlso arg(0).Vrednost.Equals("ProductVersion", StringComparison.OrdinalIgnoreCase), "'" & Verzija & "'", "NULL")
+                        ' SERVERPROPERTY('ProductVersion')
+                        zamena = "'" & Verzija & "'"
                     End If
                     l.RemoveRange(i, z - i + 1)
                     l.InsertRange(i, Rastavi(zamena))
@@ -404,7 +391,7 @@ Namespace System.Data.SqlClient
                     Else
                         Dim pp As Integer = Prethodni(l, i)
                         Dim nova As Boolean = False
-                        If t.Je("INSERT", "UPDATE", "DELETE") AndAlso Not l(pp).Je("ON", "FOR", "AFTER", "BEFORE", "OF") Then
+                        If t.Je("INSERT", "UPDATE", "DELETE") Then
                             nova = True
                         ElseIf t.Je("SELECT") AndAlso Not l(pp).Je("UNION", "ALL", "EXCEPT", "INTERSECT", "AS", "(") Then
                             nova = prva.Je("UPDATE", "DELETE", "SELECT") OrElse (prva.Je("INSERT") AndAlso values)
