@@ -68,15 +68,20 @@ Friend Module Baza
     ''' The next number: one past the highest numeric BrojDokumenta in the table.
     ''' </summary>
     Friend Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String) As String
+        Return (NajveciBroj(cn, tr, Tabela, "BrojDokumenta") + 1).ToString()
+    End Function
+
+    ''' <summary>The highest numeric value of the column in the table, 0 when there is none.</summary>
+    Friend Function NajveciBroj(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String, ByVal Kolona As String) As Integer
         Dim tbl As New DataTable
-        Dim da As New SqlDataAdapter(New SqlCommand("SELECT BrojDokumenta FROM dbo." & Tabela, cn, tr))
+        Dim da As New SqlDataAdapter(New SqlCommand("SELECT " & Kolona & " FROM dbo." & Tabela, cn, tr))
         da.Fill(tbl)
         Dim Najveci As Integer = 0
         For Each Red As DataRow In tbl.Rows
             Dim Broj As Integer
-            If Integer.TryParse(CStr(Red("BrojDokumenta")), Broj) AndAlso Broj > Najveci Then Najveci = Broj
+            If Integer.TryParse(CStr(Red(Kolona)), Broj) AndAlso Broj > Najveci Then Najveci = Broj
         Next
-        Return (Najveci + 1).ToString()
+        Return Najveci
     End Function
 
     ''' <summary>

@@ -155,17 +155,8 @@ Public Class clsEPDNAPData
     End Function
 
     Private Function PoslednjaPoruka(ByVal Kolona As String, ByVal TipPoruke As String, ByVal BrojDokumenta As String) As String
-        Using cn As New SqlConnection(clsKonekcija.ConnectionString)
-            cn.Open()
-            Dim cmd As New SqlCommand("SELECT TOP 1 Opis, Prilog FROM dbo.NAPPoruka WHERE BrojDokumenta = @BrojDokumenta AND TipPoruke = @TipPoruke " & _
-                "ORDER BY PorukaID DESC", cn)
-            cmd.Parameters.AddWithValue("@BrojDokumenta", BrojDokumenta)
-            cmd.Parameters.AddWithValue("@TipPoruke", TipPoruke)
-            Using r As SqlDataReader = cmd.ExecuteReader()
-                If Not r.Read() Then Return ""
-                Return Tekst(r(Kolona))
-            End Using
-        End Using
+        Return Tekst(Vrednost("SELECT TOP 1 " & Kolona & " FROM dbo.NAPPoruka WHERE BrojDokumenta = @BrojDokumenta AND TipPoruke = @TipPoruke " & _
+                              "ORDER BY PorukaID DESC", "@BrojDokumenta", BrojDokumenta, "@TipPoruke", TipPoruke))
     End Function
 
     ''' <summary>The declaration that NAP knows under the scenario, "" when none.</summary>

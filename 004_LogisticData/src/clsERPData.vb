@@ -327,18 +327,10 @@ Public Class clsERPData
 
     ''' <summary>The highest numeric SS order number, 0 when there is none.</summary>
     Public Function DajNalogSSMaxBroj() As Int32
-        Dim Max As Int32 = 0
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As New SqlCommand("SELECT BrojNaloga FROM dbo.NalogSS", cn)
-            Using r As SqlDataReader = cmd.ExecuteReader()
-                While r.Read()
-                    Dim Broj As Int32
-                    If Int32.TryParse(r.GetString(0), Broj) AndAlso Broj > Max Then Max = Broj
-                End While
-            End Using
+            Return NajveciBroj(cn, Nothing, "NalogSS", "BrojNaloga")
         End Using
-        Return Max
     End Function
 
     ''' <summary>
