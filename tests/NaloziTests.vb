@@ -318,8 +318,10 @@ Public Class NaloziTests
         TestBaza.NovaBaza()
         UnesiGrupe()
         Dim Nalog As New clsNalogUser
-        Nalog.SnimiNalog(NoviNalog("N-1", #2026-03-01#, 1, "8703", "0101"))
-        Nalog.SnimiNalog(NoviNalog("N-2", #2026-03-15#, 1))
+        Dim N1 = NoviNalog("N-1", #2026-03-01#, 1, "8703", "0101")
+        N1.NalogCarinjenjeStavka(1).BrutoMasa = 2195.4D
+        Nalog.SnimiNalog(N1)
+        Nalog.SnimiNalog(NoviNalog("N-2", #2026-03-15#, 1, "8703"))
         Nalog.SnimiNalog(NoviNalog("N-3", #2026-03-10#, 2))
         Dim Pregled As New clsPregledNalogaUser
 
@@ -328,6 +330,8 @@ Public Class NaloziTests
         Dim Svi = Pregled.UcitajNaloge(New ArrayList({1, 2}), 0, #2026-01-01#, #2026-01-01#, "")
         Assert.Equal({"N-2", "N-3", "N-1"}, Svi.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NalogID"))).ToArray())
         Assert.Equal(2, CInt(Svi.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("NalogID")) = "N-1")("BrojStavki")))
+        ' a whole-number gross mass listed first leaves the next order's fractional one as it is
+        Assert.Equal(2205.4D, CDec(Svi.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("NalogID")) = "N-1")("BrutoMasa")))
 
         Dim Period = Pregled.UcitajNaloge(New ArrayList({1}), 1, #2026-03-01#, #2026-03-10#, "")
         Assert.Equal({"N-1"}, Period.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NalogID"))).ToArray())

@@ -14,9 +14,9 @@ Namespace System.Data.SqlClient
         Private ReadOnly _ponasanje As CommandBehavior
         Private _zatvoren As Boolean
 
-        ' The first row of each result is read ahead, so that an expression's column takes its type from it.
-        Private _imaRed As Boolean
-        Private _unapred As Boolean
+        ' Each result is read ahead, so that an expression's column takes its type from its rows.
+        Private _redovi As List(Of Object())
+        Private _red As Integer
         Private _tipovi() As Type
 
         Friend Sub New(r As SqliteDataReader, komanda As SqlCommand, ponasanje As CommandBehavior)
@@ -26,19 +26,31 @@ Namespace System.Data.SqlClient
 
         Private Sub ProcitajUnapred()
             If _r Is Nothing Then ReDim _tipovi(-1) : Return
-            _imaRed = _r.FieldCount > 0 AndAlso _r.Read()
-            _unapred = True
+            Dim imaRed As Boolean = _r.FieldCount > 0 AndAlso _r.Read()
             ReDim _tipovi(_r.FieldCount - 1)
             For i As Integer = 0 To _r.FieldCount - 1
-                Dim t As Type = TipKolone(_r.GetDataTypeName(i))
+                _tipovi(i) = TipKolone(_r.GetDataTypeName(i))
+            Next
+            _redovi = New List(Of Object()) : _red = -1
+            While imaRed
+                Dim vrednosti(_r.FieldCount - 1) As Object
+                _r.GetValues(vrednosti)
+                _redovi.Add(vrednosti)
+                imaRed = _r.Read()
+            End While
+            For i As Integer = 0 To _r.FieldCount - 1
+                Dim t As Type = _tipovi(i)
                 If t Is Nothing Then
                     ' an expression: SQL Server's int, decimal and datetime for SQLite's integer, real and datetime text
-                    Dim v As Object = If(_imaRed, _r.GetValue(i), DBNull.Value)
+                    Dim v As Object = If(_redovi.Count > 0, _redovi(0)(i), DBNull.Value)
                     t = If(v Is DBNull.Value, GetType(Object), v.GetType())
                     If t Is GetType(Long) AndAlso CLng(v) <= Integer.MaxValue AndAlso CLng(v) >= Integer.MinValue Then t = GetType(Integer)
                     If t Is GetType(Double) Then t = GetType(Decimal)
                     If TypeOf v Is String AndAlso JeDatum(CStr(v)) Then t = GetType(DateTime)
                 End If
+                ' a column of numbers is not an integer column when any of its rows is not whole
+                Dim k As Integer = i
+                If (t Is GetType(Integer) OrElse t Is GetType(Long)) AndAlso _redovi.Exists(Function(red) TypeOf red(k) Is Double) Then t = GetType(Decimal)
                 _tipovi(i) = t
             Next
         End Sub
@@ -75,7 +87,7 @@ Namespace System.Data.SqlClient
         End Function
 
         Public Overrides Function GetValue(ordinal As Integer) As Object
-            Dim v As Object = _r.GetValue(ordinal)
+            Dim v As Object = _redovi(_red)(ordinal)
             If v Is DBNull.Value Then Return v
             Dim t As Type = GetFieldType(ordinal)
             If v.GetType() Is t Then Return v
@@ -152,11 +164,8 @@ Namespace System.Data.SqlClient
 
         Public Overrides Function Read() As Boolean
             If _r Is Nothing Then Return False
-            If _unapred Then
-                _unapred = False
-                Return _imaRed
-            End If
-            Return _r.Read()
+            _red += 1
+            Return _red < _redovi.Count
         End Function
 
         Public Overrides Function NextResult() As Boolean
@@ -197,7 +206,7 @@ Namespace System.Data.SqlClient
         End Function
 
         Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
-            Return _r.IsDBNull(ordinal)
+            Return GetValue(ordinal) Is DBNull.Value
         End Function
 
         Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
@@ -209,15 +218,22 @@ Namespace System.Data.SqlClient
         End Function
 
         Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
-            Return _r.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+            Return Kopiraj(CType(GetValue(ordinal), Byte()), dataOffset, buffer, bufferOffset, length)
         End Function
 
         Public Overrides Function GetChar(ordinal As Integer) As Char
-            Return _r.GetChar(ordinal)
+            Return Convert.ToChar(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
-            Return _r.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+            Return Kopiraj(GetString(ordinal).ToCharArray(), dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Private Shared Function Kopiraj(Of T)(izvor() As T, dataOffset As Long, buffer() As T, bufferOffset As Integer, length As Integer) As Long
+            If buffer Is Nothing Then Return izvor.Length
+            Dim n As Integer = CInt(Math.Max(0, Math.Min(length, izvor.Length - dataOffset)))
+            Array.Copy(izvor, dataOffset, buffer, bufferOffset, n)
+            Return n
         End Function
 
         Public Overrides Function GetDateTime(ordinal As Integer) As DateTime
@@ -237,7 +253,8 @@ Namespace System.Data.SqlClient
         End Function
 
         Public Overrides Function GetGuid(ordinal As Integer) As Guid
-            Return _r.GetGuid(ordinal)
+            Dim v As Object = GetValue(ordinal)
+            Return If(TypeOf v Is Byte(), New Guid(CType(v, Byte())), Guid.Parse(CStr(v)))
         End Function
 
         Public Overrides Function GetInt16(ordinal As Integer) As Short
