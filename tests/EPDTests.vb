@@ -185,6 +185,21 @@ Public Class EPDTests
     End Sub
 
     <Fact>
+    Public Sub NAP_ObeleziZaEPD_i_ResetujStatusNAP_druge_vrste_ne_diraju_deklaraciju()
+        TestBaza.NovaBaza()
+        SnimiKorisnika(KORISNIK, "1")
+        Dim Broj = SnimiDeklaraciju()
+        Dim NAP As New Logistic.User.clsEPDNAPUser
+
+        NAP.ObeleziZaEPD(Broj, 2, 11, "AG-9")
+        Assert.Equal("", NAP.DajTrenutniNAPStatus(Broj))
+
+        NAP.ObeleziZaEPD(Broj, 1, 11, "AG-9")
+        NAP.ResetujStatusNAP(Broj, 2)
+        Assert.Equal("KONT", NAP.DajTrenutniNAPStatus(Broj))
+    End Sub
+
+    <Fact>
     Public Sub NAP_ObeleziZaEPD_odbija()
         TestBaza.NovaBaza()
         SnimiKorisnika(KORISNIK, "1")

@@ -163,6 +163,21 @@ Public Class KorisniciTests
     End Sub
 
     <Fact>
+    Public Sub AzurirajOrgJed_SnimiOrgJed_NePomerajuLokalnuJedinicu()
+        TestBaza.NovaBaza()
+        Dim User As New clsOrgJedUser
+        User.SnimiDefaultOrgJed(OrgJed("SU2", "Subotica"))
+        User.AzurirajOrgJed(OrgJed("SU2", "Subotica 2"))
+        Dim Druga = OrgJed("NS1", "Novi Sad")
+        Druga.IsCurrent = True
+        User.SnimiOrgJed(Druga)
+
+        Dim O = User.UcitajDefaultOrgJedinicu()
+        Assert.Equal("SU2", O.OrgJedID)
+        Assert.Equal("Subotica 2", O.Naziv)
+    End Sub
+
+    <Fact>
     Public Sub SnimiOsnovnaPodesavanja_UcitajOsnovnaPodesavanja()
         TestBaza.NovaBaza()
         Dim User As New clsPodesavanjeUser

@@ -45,6 +45,23 @@ Public Class PodesavanjeRubrikaTests
     End Sub
 
     <Fact>
+    Public Sub SnimiPodesavanjeRubrika_OdbijaDrugiRedIstogPostupkaIRubrike()
+        TestBaza.NovaBaza()
+        Dim Podesavanje As New clsPodesavanjeRubrikaUser
+        Dim ds As New DSPodesavanjeRubrika
+        DodajRubriku(ds, 40, "RUB14P1", True, "A")
+        Podesavanje.SnimiPodesavanjeRubrika(ds)
+        Dim Drugi As New DSPodesavanjeRubrika
+        DodajRubriku(Drugi, 40, "RUB20", False, "FCA")
+        DodajRubriku(Drugi, 40, "RUB14P1", False, "B")
+
+        Assert.ThrowsAny(Of Exception)(Sub() Podesavanje.SnimiPodesavanjeRubrika(Drugi))
+
+        Dim Red = Assert.Single(Podesavanje.UcitajPodesavanjeRubrika(40).PodesavanjeRubrika)
+        Assert.Equal("A", CStr(Red("PodrazumevanaVrednost")))
+    End Sub
+
+    <Fact>
     Public Sub SnimiPostupakDazbine_UcitajDazbineZaPostupak_VracaDazbinePostupka()
         Dim Folder = TestBaza.NovaBaza()
         Dim Podesavanje As New clsPodesavanjeRubrikaUser

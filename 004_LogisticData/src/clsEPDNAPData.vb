@@ -65,13 +65,15 @@ Public Class clsEPDNAPData
     Public Sub ObeleziZaEPD(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer, ByVal EPDStatus As Integer, ByVal BrojAgenta As String, _
                             ByVal ScenarioID As String, ByVal PackageID As String, ByVal NAPStatus As String)
         Izvrsi("UPDATE dbo.Deklaracija SET EPDStatus = @EPDStatus, BrojAgenta = @BrojAgenta, ScenarioID = @ScenarioID, " & _
-               "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta", _
-               "@EPDStatus", EPDStatus, "@BrojAgenta", ParametarIliNull(BrojAgenta), "@ScenarioID", ScenarioID, "@PackageID", PackageID, "@NAPStatus", NAPStatus, "@BrojDokumenta", BrojDokumenta)
+               "PackageID = @PackageID, NAPStatus = @NAPStatus WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", _
+               "@EPDStatus", EPDStatus, "@BrojAgenta", ParametarIliNull(BrojAgenta), "@ScenarioID", ScenarioID, "@PackageID", PackageID, "@NAPStatus", NAPStatus, "@BrojDokumenta", BrojDokumenta, _
+               "@VrstaDokumentaID", VrstaDokumentaID)
     End Sub
 
     ''' <summary>Takes the declaration out of NAP: no EPD status and no NAP status. Its scenario and package stay.</summary>
     Public Sub ResetujStatusNAP(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer)
-        Izvrsi("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)
+        Izvrsi("UPDATE dbo.Deklaracija SET EPDStatus = 0, NAPStatus = NULL WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", _
+               "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", VrstaDokumentaID)
     End Sub
 
     Public Function UcitajDeklaracijuZaEPD(ByVal BrojDokumenta As String) As DSDeklaracijaEPD

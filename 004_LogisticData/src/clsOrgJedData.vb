@@ -12,12 +12,13 @@ Public Class clsOrgJedData
     End Function
 
     ''' <summary>
-    ''' Updates the unit with this OrgJedID, or inserts a new one when there is none.
+    ''' Updates the unit with this OrgJedID, or inserts a new one when there is none. The local mark stays as it is stored
+    ''' (a new unit comes in not local); only SnimiDefaultOrgJed moves it.
     ''' </summary>
     Public Sub SnimiOrgJed(objOrgJed As clsOrgJed)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            SnimiOrgJed(objOrgJed, objOrgJed.IsCurrent, cn, Nothing)
+            SnimiOrgJed(objOrgJed, False, cn, Nothing)
         End Using
     End Sub
 
@@ -52,7 +53,7 @@ Public Class clsOrgJedData
             cmd = New SqlCommand("INSERT INTO dbo.OrgJed (OrgJedID, Naziv, Mesto, OJNAPID, IsCurrent) " &
                                  "VALUES (@OrgJedID, @Naziv, @Mesto, @OJNAPID, @IsCurrent)", cn, tr)
         Else
-            cmd = New SqlCommand("UPDATE dbo.OrgJed SET Naziv = @Naziv, Mesto = @Mesto, OJNAPID = @OJNAPID, IsCurrent = @IsCurrent " &
+            cmd = New SqlCommand("UPDATE dbo.OrgJed SET Naziv = @Naziv, Mesto = @Mesto, OJNAPID = @OJNAPID" & If(IsCurrent, ", IsCurrent = @IsCurrent ", " ") &
                                  "WHERE OrgJedID = @OrgJedID", cn, tr)
         End If
         cmd.Parameters.AddWithValue("@OrgJedID", objOrgJed.OrgJedID)

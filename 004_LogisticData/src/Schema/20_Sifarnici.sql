@@ -256,14 +256,16 @@ CREATE TABLE dbo.PodesavanjeRubrika (
     Rubrika nvarchar(20) NOT NULL,
     Obavezna bit NULL,
     Vidljiva bit NULL,
-    PodrazumevanaVrednost nvarchar(200) NULL
+    PodrazumevanaVrednost nvarchar(200) NULL,
+    CONSTRAINT PK_PodesavanjeRubrika PRIMARY KEY (PostupakID, Rubrika)
 )
 GO
 
 CREATE TABLE dbo.PostupakDazbine (
     PostupakID int NOT NULL,
     Dazbina nvarchar(10) NOT NULL,
-    NacinPlacanja nvarchar(2) NULL
+    NacinPlacanja nvarchar(2) NULL,
+    CONSTRAINT PK_PostupakDazbine PRIMARY KEY (PostupakID, Dazbina)
 )
 GO
 
