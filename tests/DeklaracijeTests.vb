@@ -128,6 +128,11 @@ Public Class DeklaracijeTests
         For i As Integer = 1 To 5
             JCI.SnimiDeklaraciju(NovaDeklaracija())
         Next
+        ' A number that isn't stored is no new document: refused, nothing inserted
+        Dim Izmisljena As clsDeklaracija = NovaDeklaracija()
+        Izmisljena.BrojDokumenta = "000777"
+        Assert.Contains("izmenio drugi korisnik", Assert.Throws(Of Exception)(Sub() JCI.SnimiDeklaraciju(Izmisljena)).Message)
+        Assert.False(JCI.ProveriDeklaraciju("000777"))
         Dim ex = Assert.Throws(Of Exception)(Sub() JCI.SnimiDeklaraciju(NovaDeklaracija()))
         Assert.StartsWith("Koristite DEMO verziju programa!", ex.Message)
         Assert.False(JCI.ProveriDeklaraciju("000006"))
@@ -359,6 +364,10 @@ Public Class DeklaracijeTests
         For i As Integer = 1 To 5
             SD.SnimiSazetuDeklaraciju(NovaSazeta())
         Next
+        Dim Izmisljena As clsSazetaDeklaracija = NovaSazeta()
+        Izmisljena.BrojDokumenta = "000777"
+        Assert.Contains("izmenio drugi korisnik", Assert.Throws(Of Exception)(Sub() SD.SnimiSazetuDeklaraciju(Izmisljena)).Message)
+        Assert.False(SD.ProveriDeklaraciju("000777"))
         ex = Assert.Throws(Of Exception)(Sub() SD.SnimiSazetuDeklaraciju(NovaSazeta()))
         Assert.StartsWith("Koristite DEMO verziju programa!", ex.Message)
         Assert.False(SD.ProveriDeklaraciju("000006"))

@@ -92,6 +92,8 @@ Public Class PregledTests
         Assert.Equal({"CMR-1", Prva}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(1, 5), 1, #2026-03-01#, #2026-03-31#, 0, "")))
         ' VrstaDatuma 1 takes Datum2: CMR-2 of May has a March Datum2, CMR-1 has none
         Assert.Equal({"CMR-2"}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(5), 1, #2026-03-01#, #2026-03-31#, 1, "")))
+        ' a declaration's Datum2 is the day it was saved
+        Assert.Equal({Druga, Prva}, Brojevi(Pregled.UcitajDokumenta(New ArrayList, Lista(1), 1, Today, Today, 1, "")))
 
         Dim SamoDeklaracije = Pregled.UcitajDokumenta(New ArrayList, Lista(1), 0, Nothing, Nothing, 0, "Pozicija = 'P-2'")
         Assert.Equal({Druga}, Brojevi(SamoDeklaracije))

@@ -223,8 +223,7 @@ Friend Module Baza
     ''' <summary>Refuses a declaration (of the table) that is not saved or whose stored Izmena differs from the one handed in.</summary>
     Friend Sub ProveriIzmenuDeklaracije(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String, ByVal BrojDokumenta As String, ByVal Izmena As Byte())
         Dim Sacuvana As Byte() = IzmenaDokumenta(cn, tr, Tabela, BrojDokumenta)
-        If Sacuvana Is Nothing Then Throw New Exception("Deklaracija " & BrojDokumenta & " ne postoji!")
-        If Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then Throw New Exception("Deklaraciju je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite je ponovo.")
+        If Sacuvana Is Nothing OrElse Izmena Is Nothing OrElse Not Sacuvana.SequenceEqual(Izmena) Then Throw New Exception("Deklaraciju je u međuvremenu izmenio drugi korisnik!" & vbCrLf & "Otvorite je ponovo.")
     End Sub
 
     ''' <summary>

@@ -25,7 +25,7 @@ Public Class clsJCIData
         "RUB51P4, RUB51P5, RUB51P6, RUB52P1, RUB52P2, RUB52P3, RUB52P4, RUB53P1, " &
         "RUB54P1, RUB54P2, RUB54P3, RUB54P4, RUB54P5, RUB54P6, RUBAP1, RUBAP2, " &
         "RUBAP3, RUBCP1, RUBCP2, RUBCP3, RUBDJP1, RUBDJP2, RUBDJP3, RUBDJP4, " &
-        "RUBDJP5, RUBBP1, PosaoVrstaID, RUB50P6, KCDatum, KCStatus, NAPBrojKontrolnik, EPDUpdate" &
+        "RUBDJP5, RUBBP1, PosaoVrstaID, RUB50P6, KCDatum, KCStatus, NAPBrojKontrolnik, EPDUpdate, Datum2" &
         ") VALUES (" &
         "@BrojDokumenta, @BrojOriginalDokumenta, @OrgJedID, @KorisnikID, @TipDokumenta, @EPDStatus, @VrstaDokumentaID, @Datum, " &
         "@Pozicija, @Opis, @Postupak, @SpecifikacijaVozila, @SpisakPosiljke, @Napomena, @RUB1P1, @RUB1P2, " &
@@ -42,7 +42,7 @@ Public Class clsJCIData
         "@RUB51P4, @RUB51P5, @RUB51P6, @RUB52P1, @RUB52P2, @RUB52P3, @RUB52P4, @RUB53P1, " &
         "@RUB54P1, @RUB54P2, @RUB54P3, @RUB54P4, @RUB54P5, @RUB54P6, @RUBAP1, @RUBAP2, " &
         "@RUBAP3, @RUBCP1, @RUBCP2, @RUBCP3, @RUBDJP1, @RUBDJP2, @RUBDJP3, @RUBDJP4, " &
-        "@RUBDJP5, @RUBBP1, @PosaoVrstaID, @RUB50P6, @KCDatum, @KCStatus, @NAPBrojKontrolnik, 0" &
+        "@RUBDJP5, @RUBBP1, @PosaoVrstaID, @RUB50P6, @KCDatum, @KCStatus, @NAPBrojKontrolnik, 0, GETDATE()" &
         ")"
     Private Const SqlUpdateZaglavlje As String = "UPDATE dbo.Deklaracija SET " &
         "BrojOriginalDokumenta = @BrojOriginalDokumenta, OrgJedID = @OrgJedID, KorisnikID = @KorisnikID, TipDokumenta = @TipDokumenta, EPDStatus = @EPDStatus, " &
@@ -70,7 +70,7 @@ Public Class clsJCIData
         "RUBAP2 = @RUBAP2, RUBAP3 = @RUBAP3, RUBCP1 = @RUBCP1, RUBCP2 = @RUBCP2, RUBCP3 = @RUBCP3, " &
         "RUBDJP1 = @RUBDJP1, RUBDJP2 = @RUBDJP2, RUBDJP3 = @RUBDJP3, RUBDJP4 = @RUBDJP4, RUBDJP5 = @RUBDJP5, " &
         "RUBBP1 = @RUBBP1, PosaoVrstaID = @PosaoVrstaID, RUB50P6 = @RUB50P6, KCDatum = @KCDatum, KCStatus = @KCStatus, " &
-        "NAPBrojKontrolnik = @NAPBrojKontrolnik" &
+        "NAPBrojKontrolnik = @NAPBrojKontrolnik, Datum2 = GETDATE()" &
         " WHERE BrojDokumenta = @BrojDokumenta"
     Private Const SqlInsertNaimenovanje As String = "INSERT INTO dbo.DeklaracijaNaimenovanje (" &
         "BrojDeklaracije, RedniBroj, SpecifikacijaIsprava, SpecifikacijaR44, StopaCarine, StopaPoreza, RUB31P1, RUB31P2, " &
@@ -121,7 +121,7 @@ Public Class clsJCIData
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
                 Dim Broj As String = Deklaracija.BrojDokumenta
-                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, "Deklaracija", Broj)
+                Dim Postojeca As Boolean = Broj <> ""
                 If Broj = "" Then Broj = NoviRedniBroj(cn, tr, "Deklaracija")
 
                 Dim cmd As SqlCommand

@@ -14,14 +14,14 @@ Public Class clsSazetaData
         "RUB2P1, RUB2P2, RUB2P3, RUB2P4, RUB2P5, RUB2P6, RUB3P1, RUB3P2, " &
         "RUB3P3, RUB4P1, RUB4P2, RUB5P1, RUB5P2, RUB6P1, RUB6P2, RUB6P3, " &
         "RUB6P4, RUB6P5, RUB12P1, RUB12P2, RUB12P3, RUB12P4, RUBAP1, RUBAP2, " &
-        "RUBCP1, EPDUpdate" &
+        "RUBCP1, EPDUpdate, Datum2" &
         ") VALUES (" &
         "@BrojDokumenta, @BrojOriginalDokumenta, @OrgJedID, @KorisnikID, @TipDokumenta, @EPDStatus, @VrstaDokumentaID, @Datum, " &
         "@Pozicija, @Opis, @Postupak, @SpecifikacijaVozila, @Napomena, @RUB1P1, @RUB1P2, @RUB1P3, " &
         "@RUB2P1, @RUB2P2, @RUB2P3, @RUB2P4, @RUB2P5, @RUB2P6, @RUB3P1, @RUB3P2, " &
         "@RUB3P3, @RUB4P1, @RUB4P2, @RUB5P1, @RUB5P2, @RUB6P1, @RUB6P2, @RUB6P3, " &
         "@RUB6P4, @RUB6P5, @RUB12P1, @RUB12P2, @RUB12P3, @RUB12P4, @RUBAP1, @RUBAP2, " &
-        "@RUBCP1, 0" &
+        "@RUBCP1, 0, GETDATE()" &
         ")"
     Private Const SqlUpdateZaglavlje As String = "UPDATE dbo.SazetaDeklaracija SET " &
         "BrojOriginalDokumenta = @BrojOriginalDokumenta, OrgJedID = @OrgJedID, KorisnikID = @KorisnikID, TipDokumenta = @TipDokumenta, EPDStatus = @EPDStatus, " &
@@ -31,7 +31,7 @@ Public Class clsSazetaData
         "RUB2P6 = @RUB2P6, RUB3P1 = @RUB3P1, RUB3P2 = @RUB3P2, RUB3P3 = @RUB3P3, RUB4P1 = @RUB4P1, " &
         "RUB4P2 = @RUB4P2, RUB5P1 = @RUB5P1, RUB5P2 = @RUB5P2, RUB6P1 = @RUB6P1, RUB6P2 = @RUB6P2, " &
         "RUB6P3 = @RUB6P3, RUB6P4 = @RUB6P4, RUB6P5 = @RUB6P5, RUB12P1 = @RUB12P1, RUB12P2 = @RUB12P2, " &
-        "RUB12P3 = @RUB12P3, RUB12P4 = @RUB12P4, RUBAP1 = @RUBAP1, RUBAP2 = @RUBAP2, RUBCP1 = @RUBCP1" &
+        "RUB12P3 = @RUB12P3, RUB12P4 = @RUB12P4, RUBAP1 = @RUBAP1, RUBAP2 = @RUBAP2, RUBCP1 = @RUBCP1, Datum2 = GETDATE()" &
         " WHERE BrojDokumenta = @BrojDokumenta"
     Private Const SqlInsertNaimenovanje As String = "INSERT INTO dbo.SazetaDeklaracijaNaimenovanje (" &
         "BrojDeklaracije, RedniBroj, SpecifikacijaIsprava, RUB8P1, RUB8P2, RUB9P1, RUB9P2, RUB9P3, " &
@@ -62,7 +62,7 @@ Public Class clsSazetaData
             cn.Open()
             Using tr As SqlTransaction = cn.BeginTransaction()
                 Dim Broj As String = Sazeta.BrojDokumenta
-                Dim Postojeca As Boolean = Broj <> "" AndAlso Postoji(cn, tr, "SazetaDeklaracija", Broj)
+                Dim Postojeca As Boolean = Broj <> ""
                 If Broj = "" Then Broj = NoviRedniBroj(cn, tr, "SazetaDeklaracija")
 
                 Dim cmd As SqlCommand
