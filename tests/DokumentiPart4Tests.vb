@@ -224,6 +224,24 @@ Public Class DokumentiPart4Tests
     End Sub
 
     <Fact>
+    Public Sub Snimanje_BrojKojiNijeSacuvanSeOdbija()
+        Dim Folder = TestBaza.NovaBaza()
+        SnimiKorisnika(KorisnikID)
+        Dim CT2 = NoviCT2(), EUR As New clsEUR, EURCN As New clsEURCN, FBL As New clsFBL
+        For Each Dok As iDokument In {CT2, EUR, EURCN, FBL}
+            PopuniZaglavlje(Dok)
+            Dok.BrojDokumenta = "777"
+        Next
+
+        Assert.Throws(Of DBConcurrencyException)(Sub() Call New clsCT2User().SnimiCT2(CT2))
+        Assert.Throws(Of DBConcurrencyException)(Sub() Call New clsEURUser().SnimiEUR(EUR))
+        Assert.Throws(Of DBConcurrencyException)(Sub() Call New clsEURCNUser().SnimiEURCN(EURCN))
+        Assert.Throws(Of DBConcurrencyException)(Sub() Call New clsFBLUser().SnimiFBL(FBL))
+        Assert.Throws(Of Exception)(Function() New clsCT2User().UcitajCT2("777"))
+        Assert.Throws(Of Exception)(Function() New clsFBLUser().UcitajFBL("777"))
+    End Sub
+
+    <Fact>
     Public Sub Ucitavanje_NepostojeciBrojSeOdbija()
         Dim Folder = TestBaza.NovaBaza()
 

@@ -65,6 +65,17 @@ Friend Module Baza
     End Function
 
     ''' <summary>
+    ''' The Izmena of the document that is saved again, Nothing for a new one (no number yet). A number that is
+    ''' not stored, like a given Izmena that differs from the stored one, is refused.
+    ''' </summary>
+    Friend Function IzmenaZaSnimanje(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String, ByVal Broj As String, ByVal Izmena As Byte()) As Byte()
+        If Broj = "" Then Return Nothing
+        Dim Sacuvana As Byte() = IzmenaDokumenta(cn, tr, Tabela, Broj, Izmena)
+        If Sacuvana Is Nothing Then Throw New DBConcurrencyException("Dokument je u međuvremenu izmenjen! Učitajte ga ponovo.")
+        Return Sacuvana
+    End Function
+
+    ''' <summary>
     ''' The next number: one past the highest numeric BrojDokumenta in the table.
     ''' </summary>
     Friend Function NoviBrojDokumenta(ByVal cn As SqlConnection, ByVal tr As SqlTransaction, ByVal Tabela As String) As String

@@ -60,7 +60,7 @@ Public Class clsCT2Data
                 Dim Broj As String = objCT2.BrojDokumenta
                 If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "CT2")
 
-                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "CT2", Broj, objCT2.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
+                Dim cmd As New SqlCommand(If(IzmenaZaSnimanje(cn, tr, "CT2", objCT2.BrojDokumenta, objCT2.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objCT2, Broj)
                 cmd.ExecuteNonQuery()
 

@@ -57,7 +57,7 @@ Public Class clsEURCNData
                 Dim Broj As String = objEURCN.BrojDokumenta
                 If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "EURCN")
 
-                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "EURCN", Broj, objEURCN.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
+                Dim cmd As New SqlCommand(If(IzmenaZaSnimanje(cn, tr, "EURCN", objEURCN.BrojDokumenta, objEURCN.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objEURCN, Broj)
                 cmd.ExecuteNonQuery()
 

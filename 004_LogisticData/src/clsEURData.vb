@@ -58,7 +58,7 @@ Public Class clsEURData
                 Dim Broj As String = objEUR.BrojDokumenta
                 If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "EUR")
 
-                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "EUR", Broj, objEUR.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
+                Dim cmd As New SqlCommand(If(IzmenaZaSnimanje(cn, tr, "EUR", objEUR.BrojDokumenta, objEUR.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objEUR, Broj)
                 cmd.ExecuteNonQuery()
 

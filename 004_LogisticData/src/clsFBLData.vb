@@ -58,7 +58,7 @@ Public Class clsFBLData
                 Dim Broj As String = objFBL.BrojDokumenta
                 If Broj = "" Then Broj = NoviBrojDokumenta(cn, tr, "FBL")
 
-                Dim cmd As New SqlCommand(If(IzmenaDokumenta(cn, tr, "FBL", Broj, objFBL.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
+                Dim cmd As New SqlCommand(If(IzmenaZaSnimanje(cn, tr, "FBL", objFBL.BrojDokumenta, objFBL.Izmena) Is Nothing, SqlInsert, SqlUpdate), cn, tr)
                 DodajParametre(cmd, objFBL, Broj)
                 cmd.ExecuteNonQuery()
 
