@@ -137,7 +137,35 @@ Public Class ERPTests
         Ponovo.Deklaracija.Rows(0)("Opis") = DBNull.Value
         ERP.SnimiDeklaraciju(Ponovo)
 
-        Assert.DoesNotContain("<Opis>", ERP.DajDeklaraciju("100"))
+        Assert.Contains("<Opis>Uvoz iz ERP-a</Opis>", ERP.DajDeklaraciju("100"))
+    End Sub
+
+    <Fact>
+    Public Sub SnimiDeklaraciju_DCVISpisakPosiljkeSeOtvarajuKrozSvojeKlase()
+        Dim Folder = TestBaza.NovaBaza()
+        Dim ds As DSDeklaracijaERP = DeklaracijaIzERPa("700001")
+        Dim Redovi As DataRow() = {ds.DCV.NewRow(), ds.DCVBIS.NewRow(), ds.SpisakPosiljke.NewRow()}
+        Redovi(0)("BrojDokumenta") = "700002"
+        Redovi(0)("BrojOriginalDokumenta") = "700001"
+        Redovi(1)("BrojDokumenta") = "700002"
+        Redovi(1)("RUBSB2") = "Stavka DCV"
+        Redovi(2)("BrojDokumenta") = "700003"
+        Redovi(2)("BrojOriginalDokumenta") = "700001"
+        Redovi(2)("RUB1P1") = "Posiljka"
+        For Each Red As DataRow In Redovi
+            DopuniPrazne(Red)
+            Red.Table.Rows.Add(Red)
+        Next
+
+        ERP.SnimiDeklaraciju(ds)
+
+        Assert.Equal("700002", New clsDCVUser().UcitajBrojDCVZaDeklaraciju("700001"))
+        Assert.Equal("Stavka DCV", New clsDCVUser().UcitajDCV("700002").DCVBIS(0).RUBSB2)
+        Assert.Equal("700003", New clsSpisakPosiljkeUser().UcitajBrojSPZaDeklaraciju("700001"))
+        Assert.Equal("Posiljka", New clsSpisakPosiljkeUser().UcitajSpisakPosiljke("700003")(0).RUB1P1)
+        Dim Tekst As String = ERP.DajDeklaraciju("700001")
+        Assert.Contains("<RUBSB2>Stavka DCV</RUBSB2>", Tekst)
+        Assert.Contains("<RUB1P1>Posiljka</RUB1P1>", Tekst)
     End Sub
 
     <Fact>
@@ -230,6 +258,19 @@ Public Class ERPTests
         ERP.PotvrdiSlanjeDokumenta("200", 2)
 
         Assert.All(ERP.UcitajPrimaoceZaDokument("200").ERPPrimalac, Sub(r) Assert.True(CBool(r("Status"))))
+    End Sub
+
+    <Fact>
+    Public Sub PrimaociDokumenta_PotvrdaSazeteNeDiraPrimaoceDeklaracije()
+        Dim Folder = TestBaza.NovaBaza()
+        ERP.SnimiPrimaocaZaDokument("000001", "BG3", 1)
+        ERP.SnimiPrimaocaZaDokument("000001", "SU2", 1)
+        ERP.SnimiPrimaocaZaDokument("000001", "BG3", 2)
+
+        ERP.PotvrdiSlanjeDokumenta("000001", 2)
+
+        Assert.Equal({"BG3 1 False", "BG3 2 True", "SU2 1 False"}, ERP.UcitajPrimaoceZaDokument("000001").ERPPrimalac _
+                     .Select(Function(r) r("OrgJedID") & " " & r("VrstaDokumentaID") & " " & CBool(r("Status")).ToString()).OrderBy(Function(t) t).ToArray())
     End Sub
 
     Private Shared Function NalogIzERPa(ByVal NalogID As String) As DSNalogCarinjenjeERP
@@ -350,6 +391,35 @@ Public Class ERPTests
         Assert.Equal("8482", CStr(Nalog("TarifnaOznaka")))
         Assert.Equal("Izvrsilac", CStr(Nalog("IzvrsilacIme")))
         Assert.Equal("Uvoznik doo", CStr(Nalog("UvoznikNaziv")))
+    End Sub
+
+    <Fact>
+    Public Sub PonovnoSlanje_OrgJedINalogaSSCuvaStoERPNijePoslao()
+        Dim Folder = TestBaza.NovaBaza()
+        Dim ds As New DSOrgJed
+        Dim Red As DataRow = ds.OrgJed.NewRow()
+        Red("OrgJedID") = "SU2"
+        Red("Naziv") = "Subotica"
+        ds.OrgJed.Rows.Add(Red)
+        ERP.SnimiOrgJed(ds)
+        Red("Naziv") = "Subotica 2"
+        ERP.SnimiNalogKomercijala(NalogSSIzERPa("201"))
+        Dim NalogSS As New clsNalogSSUser
+        NalogSS.SnimiBrojJCI("201", "J-5")
+        ERP.PotvrdiNalogSS("201")
+        Dim Car As New DSNalogSSCarERP
+        Dim RedCar As DataRow = Car.NalogSS.NewRow()
+        RedCar("BrojNaloga") = "201"
+        RedCar("TarifnaOznaka") = "8482"
+        Car.NalogSS.Rows.Add(RedCar)
+
+        ERP.SnimiOrgJed(ds)
+        ERP.SnimiNalogKomercijala(NalogSSIzERPa("201"))
+        ERP.AzurirajNalogCarinski(Car)
+
+        Assert.Equal("Subotica 2", Assert.Single(ERP.UcitajOrgJedinice().OrgJed).Naziv)
+        Dim Nalog = NalogSS.UcitajNalogSS("201").NalogSS(0)
+        Assert.Equal({"1", "J-5", "8482"}, {CStr(Nalog("StatusNaloga")), CStr(Nalog("BrojJCI")), CStr(Nalog("TarifnaOznaka"))})
     End Sub
 
     <Fact>

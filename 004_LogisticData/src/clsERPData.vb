@@ -4,7 +4,8 @@ Imports Logistic.General
 ''' The exchange with the ERP: documents and orders marked for the ERP are listed, handed over as
 ''' the XML of their ERP DataSet and confirmed; declarations, summaries, orders, SS orders,
 ''' contracts, org units, users and the black list received from the ERP are saved. A received
-''' table is written with the columns that both its DataTable and the database table have.
+''' table is written with the columns that both its DataTable and the database table have and its
+''' row holds a value for. Recipients of documents are kept per number, kind and org unit.
 ''' </summary>
 Public Class clsERPData
 
@@ -35,6 +36,9 @@ Public Class clsERPData
         "SELECT BrojDokumenta, 2 AS VrstaDokumentaID, BrojOriginalDokumenta, OrgJedID, KorisnikID, TipDokumenta, EPDStatus, " & _
         "Datum, Pozicija, Opis, Napomena FROM dbo.SazetaDeklaracija WHERE ERPStatus = @ERPStatus"
 
+    Private Const SqlPrimaoci As String = "SELECT OrgJedID, BrojDokumenta, Status FROM dbo.ERPPrimalac " & _
+        "WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID ORDER BY OrgJedID"
+
 #Region "Documents"
 
     Public Function DajListuDokumenataERP() As DSDokumentacija
@@ -54,7 +58,13 @@ Public Class clsERPData
                                                                "DeklaracijaNaimenovanje", "SpecifikacijaVozila"}
                         Obrisi(cn, tr, Tabela, "BrojDeklaracije", red("BrojDokumenta"))
                     Next
-                    Obrisi(cn, tr, "ERPPrimalac", "BrojDokumenta", red("BrojDokumenta"))
+                    ObrisiPrimaoce(cn, tr, red("BrojDokumenta"), 1)
+                Next
+                For Each red As DataRow In Deklaracija.DCV.Rows
+                    If red.RowState <> DataRowState.Deleted Then Obrisi(cn, tr, "DCVBIS", "BrojDokumenta", red("BrojDokumenta"))
+                Next
+                For Each red As DataRow In Deklaracija.SpisakPosiljke.Rows
+                    If red.RowState <> DataRowState.Deleted Then Obrisi(cn, tr, "SpisakPosiljke", "BrojDokumenta", red("BrojDokumenta"))
                 Next
                 Upisi(cn, tr, Deklaracija.Deklaracija, "Deklaracija", NovaDeklaracija, "BrojDokumenta")
                 Upisi(cn, tr, Deklaracija.DeklaracijaNaimenovanje, "DeklaracijaNaimenovanje", NovoNaimenovanje, "BrojDeklaracije", "RedniBroj")
@@ -62,7 +72,10 @@ Public Class clsERPData
                 Upisi(cn, tr, Deklaracija.NaimPrilozeneIsprave, "NaimPrilozeneIsprave", "BrojDeklaracije", "NaimRBr", "RedniBroj")
                 Upisi(cn, tr, Deklaracija.SpecifikacijaIsprava, "SpecifikacijaIsprava", "BrojDeklaracije", "RBNaimenovanje", "RedniBroj")
                 Upisi(cn, tr, Deklaracija.SpecifikacijaVozila, "SpecifikacijaVozila", "BrojDeklaracije", "RedniBroj")
-                Upisi(cn, tr, Deklaracija.ERPPrimalac, "ERPPrimalac", "BrojDokumenta", "OrgJedID")
+                Upisi(cn, tr, Deklaracija.DCV, "DCV", "BrojDokumenta")
+                Upisi(cn, tr, Deklaracija.DCVBIS, "DCVBIS", "BrojDokumenta", "RedniBroj")
+                Upisi(cn, tr, Deklaracija.SpisakPosiljke, "SpisakPosiljke", "BrojDokumenta", "RedniBroj")
+                UpisiPrimaoce(cn, tr, Deklaracija.ERPPrimalac, 1)
                 tr.Commit()
             Catch
                 tr.Rollback()
@@ -80,12 +93,12 @@ Public Class clsERPData
                     If red.RowState = DataRowState.Deleted Then Continue For
                     Obrisi(cn, tr, "SazetaDeklaracijaNaimenovanje", "BrojDeklaracije", red("BrojDokumenta"))
                     Obrisi(cn, tr, "SpecifikacijaVozilaSD", "BrojDeklaracije", red("BrojDokumenta"))
-                    Obrisi(cn, tr, "ERPPrimalac", "BrojDokumenta", red("BrojDokumenta"))
+                    ObrisiPrimaoce(cn, tr, red("BrojDokumenta"), 2)
                 Next
                 Upisi(cn, tr, Sazeta.SazetaDeklaracija, "SazetaDeklaracija", NovaSazeta, "BrojDokumenta")
                 Upisi(cn, tr, Sazeta.SazetaDeklaracijaNaimenovanje, "SazetaDeklaracijaNaimenovanje", "BrojDeklaracije", "RedniBroj")
                 Upisi(cn, tr, Sazeta.SpecifikacijaVozilaSD, "SpecifikacijaVozilaSD", "BrojDeklaracije", "RedniBroj")
-                Upisi(cn, tr, Sazeta.ERPPrimalac, "ERPPrimalac", "BrojDokumenta", "OrgJedID")
+                UpisiPrimaoce(cn, tr, Sazeta.ERPPrimalac, 2)
                 tr.Commit()
             Catch
                 tr.Rollback()
@@ -103,12 +116,12 @@ Public Class clsERPData
             Ucitaj(cn, ds.SazetaDeklaracija, "SazetaDeklaracija", "BrojDokumenta", BrojDokumenta)
             Ucitaj(cn, ds.SazetaDeklaracijaNaimenovanje, "SazetaDeklaracijaNaimenovanje", "BrojDeklaracije", BrojDokumenta)
             Ucitaj(cn, ds.SpecifikacijaVozilaSD, "SpecifikacijaVozilaSD", "BrojDeklaracije", BrojDokumenta)
-            Ucitaj(cn, ds.ERPPrimalac, "ERPPrimalac", "BrojDokumenta", BrojDokumenta)
         End Using
+        Napuni(ds.ERPPrimalac, SqlPrimaoci, "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", 2)
         Return ds.GetXml()
     End Function
 
-    ''' <summary>The declaration with its items, duties, attached documents, specifications and recipients, as the XML of DSDeklaracijaERP.</summary>
+    ''' <summary>The declaration with its items, duties, attached documents, specifications, DCV, shipment list and recipients, as the XML of DSDeklaracijaERP.</summary>
     Public Function DajDeklaraciju(ByVal BrojDokumenta As String) As String
         Dim ds As New DSDeklaracijaERP
         ds.EnforceConstraints = False
@@ -120,17 +133,20 @@ Public Class clsERPData
             Ucitaj(cn, ds.NaimPrilozeneIsprave, "NaimPrilozeneIsprave", "BrojDeklaracije", BrojDokumenta)
             Ucitaj(cn, ds.SpecifikacijaIsprava, "SpecifikacijaIsprava", "BrojDeklaracije", BrojDokumenta)
             Ucitaj(cn, ds.SpecifikacijaVozila, "SpecifikacijaVozila", "BrojDeklaracije", BrojDokumenta)
-            Ucitaj(cn, ds.ERPPrimalac, "ERPPrimalac", "BrojDokumenta", BrojDokumenta)
+            Ucitaj(cn, ds.DCV, "DCV", "BrojOriginalDokumenta", BrojDokumenta)
+            Ucitaj(cn, ds.DCVBIS, "DCVBIS", "BrojDokumenta", BrojZaDeklaraciju("DCV", BrojDokumenta))
+            Ucitaj(cn, ds.SpisakPosiljke, "SpisakPosiljke", "BrojOriginalDokumenta", BrojDokumenta)
         End Using
+        Napuni(ds.ERPPrimalac, SqlPrimaoci, "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", 1)
         Return ds.GetXml()
     End Function
 
     Public Sub PotvrdiSlanjeDeklaracije(ByVal BrojDokumenta As String)
-        PotvrdiSlanje("Deklaracija", BrojDokumenta)
+        PotvrdiSlanje(1, BrojDokumenta)
     End Sub
 
     Public Sub PotvrdiSlanjeSazete(ByVal BrojDokumenta As String)
-        PotvrdiSlanje("SazetaDeklaracija", BrojDokumenta)
+        PotvrdiSlanje(2, BrojDokumenta)
     End Sub
 
     ''' <summary>
@@ -177,20 +193,19 @@ Public Class clsERPData
         Return ds
     End Function
 
-    ''' <summary>Adds the org unit as a recipient of the document, or sets it to be handed over again.</summary>
+    ''' <summary>Adds the org unit as a recipient of the document of the kind, or sets it to be handed over again.</summary>
     Public Sub SnimiPrimaocaZaDokument(ByVal BrojDokumenta As String, ByVal OrgJedID As String, VrstaDokumentaID As Int32)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
-            Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo.ERPPrimalac WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID", cn, Nothing, _
-                                            "@BrojDokumenta", BrojDokumenta, "@OrgJedID", OrgJedID)
+            Dim Uslov As String = " WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID AND OrgJedID = @OrgJedID"
+            Dim cmd As SqlCommand = Komanda("SELECT COUNT(*) FROM dbo.ERPPrimalac" & Uslov, cn, Nothing, _
+                                            "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", VrstaDokumentaID, "@OrgJedID", OrgJedID)
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                cmd.CommandText = "UPDATE dbo.ERPPrimalac SET VrstaDokumentaID = @VrstaDokumentaID, Status = 0 " & _
-                                  "WHERE BrojDokumenta = @BrojDokumenta AND OrgJedID = @OrgJedID"
+                cmd.CommandText = "UPDATE dbo.ERPPrimalac SET Status = 0" & Uslov
             Else
                 cmd.CommandText = "INSERT INTO dbo.ERPPrimalac (BrojDokumenta, OrgJedID, VrstaDokumentaID, Status) " & _
                                   "VALUES (@BrojDokumenta, @OrgJedID, @VrstaDokumentaID, 0)"
             End If
-            cmd.Parameters.AddWithValue("@VrstaDokumentaID", VrstaDokumentaID)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -504,15 +519,17 @@ Public Class clsERPData
                 "@ERPStatus", ERPObelezen, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
     End Sub
 
-    ''' <summary>The document is handed over: ERP status 2, and every recipient has it.</summary>
-    Private Shared Sub PotvrdiSlanje(Tabela As String, BrojDokumenta As String)
+    ''' <summary>The document of the kind is handed over: ERP status 2, and every recipient of it has it.</summary>
+    Private Shared Sub PotvrdiSlanje(VrstaDokumentaID As Int32, BrojDokumenta As String)
+        Dim Tabela As String = TabelaDokumenta(VrstaDokumentaID)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Komanda("UPDATE dbo." & Tabela & " SET ERPStatus = @ERPStatus WHERE BrojDokumenta = @BrojDokumenta", cn, tr, _
                         "@ERPStatus", ERPPoslat, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
-                Komanda("UPDATE dbo.ERPPrimalac SET Status = 1 WHERE BrojDokumenta = @BrojDokumenta", cn, tr, "@BrojDokumenta", BrojDokumenta).ExecuteNonQuery()
+                Komanda("UPDATE dbo.ERPPrimalac SET Status = 1 WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", cn, tr, _
+                        "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", VrstaDokumentaID).ExecuteNonQuery()
                 tr.Commit()
             Catch
                 tr.Rollback()
@@ -542,8 +559,10 @@ Public Class clsERPData
                 Kolone.Remove("BrojNaloga")
                 For Each red As DataRow In Tabela.Rows
                     If red.RowState = DataRowState.Deleted Then Continue For
-                    Dim cmd As New SqlCommand(UpitIzmene("NalogSS", Kolone, New String() {"BrojNaloga"}), cn, tr)
-                    DodajParametre(cmd, red, Kolone)
+                    Dim Pune As List(Of String) = Kolone.Where(Function(k) Not IsDBNull(red(k))).ToList()
+                    If Pune.Count = 0 Then Continue For
+                    Dim cmd As New SqlCommand(UpitIzmene("NalogSS", Pune, New String() {"BrojNaloga"}), cn, tr)
+                    DodajParametre(cmd, red, Pune)
                     cmd.Parameters.AddWithValue("@BrojNaloga", red("BrojNaloga"))
                     cmd.ExecuteNonQuery()
                 Next
@@ -590,14 +609,26 @@ Public Class clsERPData
         Komanda("DELETE FROM dbo." & NazivUBazi & " WHERE [" & Kljuc & "] = @Kljuc", cn, tr, "@Kljuc", Vrednost).ExecuteNonQuery()
     End Sub
 
+    Private Shared Sub ObrisiPrimaoce(cn As SqlConnection, tr As SqlTransaction, BrojDokumenta As Object, VrstaDokumentaID As Int32)
+        Komanda("DELETE FROM dbo.ERPPrimalac WHERE BrojDokumenta = @BrojDokumenta AND VrstaDokumentaID = @VrstaDokumentaID", cn, tr, _
+                "@BrojDokumenta", BrojDokumenta, "@VrstaDokumentaID", VrstaDokumentaID).ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>The recipients received with documents of the kind, written under that kind.</summary>
+    Private Shared Sub UpisiPrimaoce(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable, VrstaDokumentaID As Int32)
+        Dim Primaoci As DataTable = Tabela.Copy()
+        Primaoci.Columns.Add("VrstaDokumentaID", GetType(Int32), VrstaDokumentaID.ToString())
+        Upisi(cn, tr, Primaoci, "ERPPrimalac", "BrojDokumenta", "VrstaDokumentaID", "OrgJedID")
+    End Sub
+
     Private Shared Sub Upisi(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable, NazivUBazi As String, ByVal ParamArray Kljuc As String())
         Upisi(cn, tr, Tabela, NazivUBazi, New Dictionary(Of String, Object), Kljuc)
     End Sub
 
     ''' <summary>
-    ''' Updates each row that the database table has under its key with the columns both tables
-    ''' have, and inserts the others with those columns the row holds a value for; NoviRed gives
-    ''' values of columns a new row needs besides.
+    ''' Updates each row that the database table has under its key and inserts the others, with
+    ''' the columns both tables have and the row holds a value for; NoviRed gives values of
+    ''' columns a new row needs besides.
     ''' </summary>
     Private Shared Sub Upisi(cn As SqlConnection, tr As SqlTransaction, Tabela As DataTable, NazivUBazi As String, _
                              NoviRed As Dictionary(Of String, Object), ByVal ParamArray Kljuc As String())
@@ -609,7 +640,7 @@ Public Class clsERPData
             DodajParametre(cmdProvera, red, Kljuc)
             Dim cmd As SqlCommand
             If CInt(cmdProvera.ExecuteScalar()) > 0 Then
-                Dim Ostale As List(Of String) = Kolone.Where(Function(k) Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
+                Dim Ostale As List(Of String) = Pune.Where(Function(k) Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
                 If Ostale.Count = 0 Then Continue For
                 cmd = New SqlCommand(UpitIzmene(NazivUBazi, Ostale, Kljuc), cn, tr)
                 DodajParametre(cmd, red, Ostale)

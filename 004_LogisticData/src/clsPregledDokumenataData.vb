@@ -113,7 +113,7 @@ Public Class clsPregledDokumenataData
         Return tbl
     End Function
 
-    ''' <summary>Deletes, in one transaction, the rows of the tables (in this order) whose column holds the number.</summary>
+    ''' <summary>Deletes, in one transaction, the rows of the tables (in this order) whose column holds the number (a column may come after a further condition: "… AND Kolona").</summary>
     Private Sub Obrisi(ByVal BrojDokumenta As String, ByVal ParamArray TabeleIKolone() As String)
         Using cn As New SqlConnection(clsKonekcija.ConnectionString)
             cn.Open()
@@ -136,14 +136,14 @@ Public Class clsPregledDokumenataData
                               "SpecifikacijaIsprava", "BrojDeklaracije", _
                               "SpecifikacijaVozila", "BrojDeklaracije", _
                               "DeklaracijaNaimenovanje", "BrojDeklaracije", _
-                              "ERPPrimalac", "BrojDokumenta", _
+                              "ERPPrimalac", "VrstaDokumentaID = 1 AND BrojDokumenta", _
                               "Deklaracija", "BrojDokumenta")
     End Sub
 
     Public Sub ObrisiSazetuDeklaraciju(ByVal BrojDokumenta As String)
         Obrisi(BrojDokumenta, "SpecifikacijaVozilaSD", "BrojDeklaracije", _
                               "SazetaDeklaracijaNaimenovanje", "BrojDeklaracije", _
-                              "ERPPrimalac", "BrojDokumenta", _
+                              "ERPPrimalac", "VrstaDokumentaID = 2 AND BrojDokumenta", _
                               "SazetaDeklaracija", "BrojDokumenta")
     End Sub
 

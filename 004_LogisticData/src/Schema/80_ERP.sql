@@ -9,13 +9,14 @@ GO
 ALTER TABLE dbo.SazetaDeklaracija ADD ERPStatus int
 GO
 
--- The org units a document goes to through the ERP; Status 1 once it is handed over.
+-- The org units a document goes to through the ERP, per kind (1 declaration, 2 summary declaration,
+-- numbered apart); Status 1 once it is handed over.
 CREATE TABLE dbo.ERPPrimalac (
     BrojDokumenta nvarchar(50) NOT NULL,
     OrgJedID nvarchar(50) NOT NULL,
-    VrstaDokumentaID int,
+    VrstaDokumentaID int NOT NULL,
     Status bit,
-    CONSTRAINT PK_ERPPrimalac PRIMARY KEY (BrojDokumenta, OrgJedID)
+    CONSTRAINT PK_ERPPrimalac PRIMARY KEY (BrojDokumenta, VrstaDokumentaID, OrgJedID)
 )
 GO
 
