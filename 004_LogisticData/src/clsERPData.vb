@@ -556,15 +556,9 @@ Public Class clsERPData
             Dim tr As SqlTransaction = cn.BeginTransaction()
             Try
                 Dim Kolone As List(Of String) = ZajednickeKolone(cn, tr, Tabela, "NalogSS")
-                Kolone.Remove("BrojNaloga")
                 For Each red As DataRow In Tabela.Rows
                     If red.RowState = DataRowState.Deleted Then Continue For
-                    Dim Pune As List(Of String) = Kolone.Where(Function(k) Not IsDBNull(red(k))).ToList()
-                    If Pune.Count = 0 Then Continue For
-                    Dim cmd As New SqlCommand(UpitIzmene("NalogSS", Pune, New String() {"BrojNaloga"}), cn, tr)
-                    DodajParametre(cmd, red, Pune)
-                    cmd.Parameters.AddWithValue("@BrojNaloga", red("BrojNaloga"))
-                    cmd.ExecuteNonQuery()
+                    Izmeni(cn, tr, red, "NalogSS", Kolone, "BrojNaloga")
                 Next
                 OznaciAzuriranERP(cn, tr, Tabela)
                 tr.Commit()
@@ -635,28 +629,34 @@ Public Class clsERPData
         Dim Kolone As List(Of String) = ZajednickeKolone(cn, tr, Tabela, NazivUBazi)
         For Each red As DataRow In Tabela.Rows
             If red.RowState = DataRowState.Deleted Then Continue For
-            Dim Pune As List(Of String) = Kolone.Where(Function(k) Not IsDBNull(red(k))).ToList()
             Dim cmdProvera As New SqlCommand("SELECT COUNT(*) FROM dbo." & NazivUBazi & " WHERE " & Uslov(Kljuc), cn, tr)
             DodajParametre(cmdProvera, red, Kljuc)
-            Dim cmd As SqlCommand
             If CInt(cmdProvera.ExecuteScalar()) > 0 Then
-                Dim Ostale As List(Of String) = Pune.Where(Function(k) Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
-                If Ostale.Count = 0 Then Continue For
-                cmd = New SqlCommand(UpitIzmene(NazivUBazi, Ostale, Kljuc), cn, tr)
-                DodajParametre(cmd, red, Ostale)
-                DodajParametre(cmd, red, Kljuc)
-            Else
-                Dim Dodate As List(Of String) = NoviRed.Keys.Where(Function(k) Not Pune.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
-                Dim Nove As IEnumerable(Of String) = Pune.Concat(Dodate)
-                cmd = New SqlCommand("INSERT INTO dbo." & NazivUBazi & " (" & String.Join(", ", Nove.Select(Function(k) "[" & k & "]")) & _
-                                     ") VALUES (" & String.Join(", ", Nove.Select(Function(k) "@" & k)) & ")", cn, tr)
-                DodajParametre(cmd, red, Pune)
-                For Each Kolona As String In Dodate
-                    cmd.Parameters.AddWithValue("@" & Kolona, NoviRed(Kolona))
-                Next
+                Izmeni(cn, tr, red, NazivUBazi, Kolone, Kljuc)
+                Continue For
             End If
+            Dim Pune As List(Of String) = Kolone.Where(Function(k) Not IsDBNull(red(k))).ToList()
+            Dim Dodate As List(Of String) = NoviRed.Keys.Where(Function(k) Not Pune.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
+            Dim Nove As IEnumerable(Of String) = Pune.Concat(Dodate)
+            Dim cmd As New SqlCommand("INSERT INTO dbo." & NazivUBazi & " (" & String.Join(", ", Nove.Select(Function(k) "[" & k & "]")) & _
+                                      ") VALUES (" & String.Join(", ", Nove.Select(Function(k) "@" & k)) & ")", cn, tr)
+            DodajParametre(cmd, red, Pune)
+            For Each Kolona As String In Dodate
+                cmd.Parameters.AddWithValue("@" & Kolona, NoviRed(Kolona))
+            Next
             cmd.ExecuteNonQuery()
         Next
+    End Sub
+
+    ''' <summary>Updates the row that the table has under its key with the columns (the key aside) that the row holds a value for.</summary>
+    Private Shared Sub Izmeni(cn As SqlConnection, tr As SqlTransaction, red As DataRow, NazivUBazi As String, Kolone As IEnumerable(Of String), _
+                              ByVal ParamArray Kljuc As String())
+        Dim Pune As List(Of String) = Kolone.Where(Function(k) Not IsDBNull(red(k)) AndAlso Not Kljuc.Contains(k, StringComparer.OrdinalIgnoreCase)).ToList()
+        If Pune.Count = 0 Then Return
+        Dim cmd As New SqlCommand(UpitIzmene(NazivUBazi, Pune, Kljuc), cn, tr)
+        DodajParametre(cmd, red, Pune)
+        DodajParametre(cmd, red, Kljuc)
+        cmd.ExecuteNonQuery()
     End Sub
 
     ''' <summary>[Kljuc] = @Kljuc AND ...</summary>
