@@ -261,7 +261,7 @@ Public Class KorisniciTests
     <InlineData("OJNaziv", "", 3)>
     <InlineData("OJID", " ", 4)>
     <InlineData("OJID", " BG ", 4)>
-    <InlineData("Mesto", "", 4)>
+    <InlineData("Mesto", "", 5)>
     <InlineData("Ime", "", 6)>
     <InlineData("Prezime", "", 7)>
     <InlineData("KorisnikID", "123", 8)>

@@ -108,7 +108,7 @@ Public Class clsPodesavanjeUser
             Throw New DataValidationException("Šifra organizacione jedinice mora biti dužine tri karaktera!", 4)
         End If
         If objOrgJed.Mesto.Trim = "" Then
-            Throw New DataValidationException("Morate uneti mesto organizacione jedinice!", 4)
+            Throw New DataValidationException("Morate uneti mesto organizacione jedinice!", 5)
         End If
 
         If objKorisnik.Ime.Trim = "" Then
