@@ -11,7 +11,7 @@ Public Class clsPregledDokumenataUser
 
         Dim DbPD As New Data.clsPregledDokumenataData
 
-        If Filter.IndexOf("UPDATE") > 0 Or Filter.IndexOf("INSERT") > 0 Or Filter.IndexOf("DELETE") > 0 Then
+        If NeispravanFilter(Filter) Then
             Throw New DataValidationException("Neispravan filter!", 1)
         End If
 
@@ -39,7 +39,7 @@ Public Class clsPregledDokumenataUser
 
         Dim DbPD As New Data.clsPregledDokumenataData
 
-        If Filter.IndexOf("UPDATE") > 0 Or Filter.IndexOf("INSERT") > 0 Or Filter.IndexOf("DELETE") > 0 Then
+        If NeispravanFilter(Filter) Then
             Throw New DataValidationException("Neispravan filter!", 1)
         End If
 
@@ -423,5 +423,9 @@ Public Class clsPregledDokumenataUser
         Dim DbPD As New Data.clsPregledDokumenataData
         DbPD.UpisiCarinskuOznaku(BrojDokumenta, VrstaDokumentaID, CarinskaOznaka, Datum)
     End Sub
+
+    Private Function NeispravanFilter(ByVal Filter As String) As Boolean
+        Return Text.RegularExpressions.Regex.IsMatch(Filter, "\b(UPDATE|INSERT|DELETE|DROP|ALTER|CREATE|TRUNCATE|EXEC|EXECUTE|MERGE|GRANT|REVOKE)\b", Text.RegularExpressions.RegexOptions.IgnoreCase)
+    End Function
 
 End Class
