@@ -430,6 +430,7 @@ Public Class DokumentiKopija
         Izvor.BrojDeklaracije = "D-1"
         Izvor.RedniBroj = 3
         Izvor.StopaCarine = 5D
+        Izvor.StopaPoreza = 20D
         Izvor.RUB31P4 = "Roba"
         Izvor.RUB35P1 = 12.5D
         Izvor.MRN = "MRN1"
@@ -445,6 +446,7 @@ Public Class DokumentiKopija
         Assert.Equal("D-1", Kopija.BrojDeklaracije)
         Assert.Equal(3, Kopija.RedniBroj)
         Assert.Equal(5D, Kopija.StopaCarine)
+        Assert.Equal(20D, Kopija.StopaPoreza)
         Assert.Equal("Roba", Kopija.RUB31P4)
         Assert.Equal(12.5D, Kopija.RUB35P1)
         Assert.Equal("MRN1", Kopija.MRN)
@@ -466,6 +468,9 @@ Public Class DokumentiKopija
         Assert.Equal("D-1", Isprava.BrojDeklaracije)
         Kopija.Obracuni(0).Vrsta = "B"
         Assert.Equal("A", Izvor.Obracuni(0).Vrsta)
+        Dim Druga As New clsNaimenovanje
+        Druga.KopirajPodatke(Izvor)
+        Assert.Equal(20D, Druga.StopaPoreza)
     End Sub
 
     <Fact>

@@ -92,6 +92,9 @@ Public Class clsNaimenovanje
             For Each o As clsObracunDazbina In Obracuni
                 o.BrojDeklaracije = _BrojDeklaracije
             Next
+            For Each p As clsPrilozeneIsprave In PrilozeneIsprave
+                p.BrojDeklaracije = _BrojDeklaracije
+            Next
         End Set
     End Property
 
@@ -653,6 +656,7 @@ Public Class clsNaimenovanje
             .BrojDeklaracije = _BrojDeklaracije
             .RedniBroj = _RedniBroj
             .StopaCarine = _StopaCarine
+            .StopaPoreza = _StopaPoreza
             .SifraAkciza = _SifraAkciza
             .SpecifikacijaIsprava = _SpecifikacijaIsprava
             .SpecifikacijaR44 = _SpecifikacijaR44
@@ -730,6 +734,7 @@ Public Class clsNaimenovanje
     Public Sub KopirajPodatke(Naimenovanje As clsNaimenovanje)
         With Naimenovanje
             StopaCarine = .StopaCarine
+            StopaPoreza = .StopaPoreza
             SpecifikacijaIsprava = .SpecifikacijaIsprava
             RUB31P1 = .RUB31P1
             RUB31P2 = .RUB31P2
