@@ -521,6 +521,7 @@ Public Class clsDCV
         NoviDokument.Postupak = Postupak
         NoviDokument.Posao = Posao
         NoviDokument.Ucitavanje = Ucitavanje
+        NoviDokument.EPDstatus = EPDstatus
         NoviDokument.RUB1P1 = RUB1P1
         NoviDokument.RUB1P2 = RUB1P2
         NoviDokument.RUB1P3 = RUB1P3
