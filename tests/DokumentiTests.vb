@@ -56,7 +56,7 @@ Public Class DokumentiKopiraj
         Assert.Equal("IM", Kopija.RUB1P1)
         Assert.Equal("3", Kopija.RUB25P1)
         Assert.Equal("", Kopija.BrojKontrolnik)
-        Assert.Equal("", Kopija.Napomena)
+        Assert.Equal("napomena", Kopija.Napomena)
         Assert.Equal(2, Kopija.Naimenovanja.Count)
         For i As Integer = 0 To 1
             Assert.NotSame(Izvor.Naimenovanja(i), Kopija.Naimenovanja(i))
@@ -333,6 +333,7 @@ Public Class DokumentiKolekcije
 
         Assert.Same(Naim, Assert.Single(Dodata))
         Assert.Same(Naim, Assert.Single(Obrisana))
+        Assert.Empty(New clsDeklaracija(40, False).Naimenovanja)
     End Sub
 
     <Fact>

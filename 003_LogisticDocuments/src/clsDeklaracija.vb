@@ -1207,7 +1207,7 @@ Public Class clsDeklaracija
     Public Delegate Sub OnObrisanoNaimenovanje(ByVal sender As Object, ByVal e As GoodsItemEventArgs)
 
     ''' <summary>
-    ''' DodajPrvoNaimenovanje is not read; one goods item is always added. The collection and its
+    ''' One goods item is added only when DodajPrvoNaimenovanje is True. The collection and its
     ''' handlers must exist before Postupak is set, because the Postupak setter loops over
     ''' Naimenovanja.
     ''' </summary>
@@ -1223,7 +1223,7 @@ Public Class clsDeklaracija
 
         ' Raises DodatoNaimenovanje, but no outside handler can be attached while the constructor
         ' is still running.
-        DodajNaimenovanje()
+        If DodajPrvoNaimenovanje Then DodajNaimenovanje()
     End Sub
     ''' <summary>
     ''' Starts with an empty goods item list. Kopiraj uses this constructor so that it can fill the
@@ -1261,8 +1261,7 @@ Public Class clsDeklaracija
     End Sub
     ''' <summary>
     ''' Builds a new declaration from header fields, boxes and copies of every goods item. Napomena,
-    ''' EPDstatus, KCDatum, KCStatus and SpisakPosiljke are not assigned here, so the copy keeps
-    ''' their field defaults.
+    ''' EPDstatus, KCDatum, KCStatus and SpisakPosiljke are copied from the source as well.
     ''' </summary>
     Public Function Kopiraj() As iDokument  Implements iDokument.Kopiraj
         Dim Kopija As New clsDeklaracija()
@@ -1284,6 +1283,11 @@ Public Class clsDeklaracija
             .Posao = Me.Posao
             .Ucitavanje = Me.Ucitavanje
             .SpecifikacijaVozila = Me.SpecifikacijaVozila
+            .SpisakPosiljke = Me.SpisakPosiljke
+            .Napomena = Me.Napomena
+            .EPDstatus = Me.EPDstatus
+            .KCDatum = Me.KCDatum
+            .KCStatus = Me.KCStatus
 
             .RUB1P1 = Me.RUB1P1
             .RUB1P2 = Me.RUB1P2
