@@ -157,6 +157,7 @@ Public Class DokumentiKopiraj
         Dim Izvor As New clsEUR
         PopuniZaglavlje(Izvor)
         Izvor.RUB1P1 = "EUR"
+        Izvor.RUB11P7 = "RUB11"
         Izvor.RUB12P4 = "kraj"
 
         Dim Kopija As clsEUR = CType(Izvor.Kopiraj(), clsEUR)
@@ -164,6 +165,7 @@ Public Class DokumentiKopiraj
         Assert.NotSame(Izvor, Kopija)
         ProveriZaglavlje(Kopija, "D-1", "O-1")
         Assert.Equal("EUR", Kopija.RUB1P1)
+        Assert.Equal("RUB11", Kopija.RUB11P7)
         Assert.Equal("kraj", Kopija.RUB12P4)
     End Sub
 

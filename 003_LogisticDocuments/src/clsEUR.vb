@@ -625,6 +625,12 @@ Public Class clsEUR
         res.RUB9P1 = Me.RUB9P1
         res.RUB10P1 = Me.RUB10P1
         res.RUB11P1 = Me.RUB11P1
+        res.RUB11P2 = Me.RUB11P2
+        res.RUB11P3 = Me.RUB11P3
+        res.RUB11P4 = Me.RUB11P4
+        res.RUB11P5 = Me.RUB11P5
+        res.RUB11P6 = Me.RUB11P6
+        res.RUB11P7 = Me.RUB11P7
         res.RUB12P1 = Me.RUB12P1
         res.RUB12P2 = Me.RUB12P2
         res.RUB12P3 = Me.RUB12P3
