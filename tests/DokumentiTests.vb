@@ -119,6 +119,7 @@ Public Class DokumentiKopiraj
         Dim Izvor As New clsEURCN
         PopuniZaglavlje(Izvor)
         Izvor.RUB0P1 = "CN"
+        Izvor.RUB3P1 = "RUB3"
         Izvor.RUB14P7 = "kraj"
         Izvor.Napomena = "napomena"
         Izvor.CT2BIS.Add(New clsCT2BIS)
@@ -127,6 +128,7 @@ Public Class DokumentiKopiraj
 
         ProveriZaglavlje(Kopija, "", "D-1")
         Assert.Equal("CN", Kopija.RUB0P1)
+        Assert.Equal("RUB3", Kopija.RUB3P1)
         Assert.Equal("kraj", Kopija.RUB14P7)
         Assert.Equal("", Kopija.Napomena)
         Assert.Equal(0, Kopija.CT2BIS.Count)

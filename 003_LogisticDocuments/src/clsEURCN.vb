@@ -724,6 +724,16 @@ Public Class clsEURCN
         doc.RUB2P2 = Me.RUB2P2
         doc.RUB2P3 = Me.RUB2P3
         doc.RUB2P4 = Me.RUB2P4
+        doc.RUB3P1 = Me.RUB3P1
+        doc.RUB3P2 = Me.RUB3P2
+        doc.RUB3P3 = Me.RUB3P3
+        doc.RUB3P4 = Me.RUB3P4
+        doc.RUB3P5 = Me.RUB3P5
+        doc.RUB3P11 = Me.RUB3P11
+        doc.RUB3P12 = Me.RUB3P12
+        doc.RUB3P13 = Me.RUB3P13
+        doc.RUB3P14 = Me.RUB3P14
+        doc.RUB3P15 = Me.RUB3P15
         doc.RUB4P1 = Me.RUB4P1
         doc.RUB4P2 = Me.RUB4P2
         doc.RUB4P3 = Me.RUB4P3
