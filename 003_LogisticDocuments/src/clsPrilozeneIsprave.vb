@@ -201,6 +201,7 @@ Public Class clsPrilozeneIsprave
             .Proizvod = Me._Proizvod
             .Datum = Me._Datum
             .PIB = Me._PIB
+            .Izabrana = Me._Izabrana
             .Valuta = Me._Valuta
         End With
 
