@@ -71,6 +71,7 @@ Public Class DokumentiKopiraj
     Public Sub SazetaDeklaracija_KopijaZadrziZaglavlje_NijeUcitavanje_KopiraNaimenovanja()
         Dim Izvor As New clsSazetaDeklaracija(True)
         PopuniZaglavlje(Izvor)
+        Izvor.RUB3P2 = "RUB3"
         Izvor.Naimenovanja(0).RUB8P1 = "Roba"
 
         Dim Kopija As clsSazetaDeklaracija = CType(Izvor.Kopiraj(), clsSazetaDeklaracija)
@@ -82,6 +83,7 @@ Public Class DokumentiKopiraj
         Assert.Equal(TipDokumenta.Strani, Kopija.TipDokumenta)
         Assert.Equal(DatumIzvora, Kopija.Datum)
         Assert.False(Kopija.Ucitavanje)
+        Assert.Equal("RUB3", Kopija.RUB3P2)
         Assert.Equal(1, Kopija.Naimenovanja.Count)
         Assert.NotSame(Izvor.Naimenovanja(0), Kopija.Naimenovanja(0))
         Assert.Equal("Roba", Kopija.Naimenovanja(0).RUB8P1)
@@ -360,6 +362,7 @@ Public Class DokumentiKolekcije
 
         Assert.Same(Naim, Assert.Single(Dodata))
         Assert.Same(Naim, Assert.Single(Obrisana))
+        Assert.Empty(New clsSazetaDeklaracija(False).Naimenovanja)
     End Sub
 
 End Class

@@ -499,7 +499,7 @@ Public Class clsSazetaDeklaracija
 
         ' This runs before the handlers below are attached, so this first item raises no
         ' DodatoNaimenovanje.
-        DodajNaimenovanje()
+        If DodajPrvoNaimenovanje Then DodajNaimenovanje()
 
         AddHandler _Naimenovanja.ItemAdded, AddressOf ItemNaimenovanjeAdded
         AddHandler _Naimenovanja.ItemRemoved, AddressOf ItemNaimenovanjeRemoved
@@ -576,6 +576,8 @@ Public Class clsSazetaDeklaracija
             .RUB2P5 = Me.RUB2P5
             .RUB2P6 = Me.RUB2P6
             .RUB3P1 = Me.RUB3P1
+            .RUB3P2 = Me.RUB3P2
+            .RUB3P3 = Me.RUB3P3
             .RUB4P1 = Me.RUB4P1
             .RUB4P2 = Me.RUB4P2
             .RUB5P1 = Me.RUB5P1
@@ -588,6 +590,7 @@ Public Class clsSazetaDeklaracija
             .RUB12P1 = Me.RUB12P1
             .RUB12P2 = Me.RUB12P2
             .RUB12P3 = Me.RUB12P3
+            .RUB12P4 = Me.RUB12P4
             .RUBAP1 = Me.RUBAP1
             .RUBAP2 = Me.RUBAP2
             .RUBCP1 = Me.RUBCP1
