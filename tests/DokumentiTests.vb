@@ -506,7 +506,7 @@ Public Class DokumentiKopija
     <Fact>
     Public Sub SazetaNaimenovanje_KopijaNosiBrojeveIRubrike()
         Dim Izvor As New clsSazetaNaimenovanje With {.BrojDeklaracije = "S-1", .RedniBroj = 2, .RUB8P1 = "a", .RUB9P3 = "b",
-            .RUB10P1 = 1.5D, .RUB11P5 = "c", .RUBBP1 = "d", .MRN = "M"}
+            .RUB10P1 = 1.5D, .RUB11P1 = "e", .RUB11P5 = "c", .RUBBP1 = "d", .MRN = "M"}
 
         Dim Kopija As clsSazetaNaimenovanje = Izvor.Kopija()
 
@@ -514,6 +514,7 @@ Public Class DokumentiKopija
         Assert.Equal({"S-1", "2", "a", "b", "1.5", "c", "d", "M"},
                      {Kopija.BrojDeklaracije, CStr(Kopija.RedniBroj), Kopija.RUB8P1, Kopija.RUB9P3,
                       Kopija.RUB10P1.ToString(Globalization.CultureInfo.InvariantCulture), Kopija.RUB11P5, Kopija.RUBBP1, Kopija.MRN})
+        Assert.Equal("e", Kopija.RUB11P1)
     End Sub
 
     <Fact>

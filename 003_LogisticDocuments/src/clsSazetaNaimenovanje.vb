@@ -211,6 +211,7 @@ Public Class clsSazetaNaimenovanje
             .RUB9P2 = Me._RUB9P2
             .RUB9P3 = Me._RUB9P3
             .RUB10P1 = Me._RUB10P1
+            .RUB11P1 = Me._RUB11P1
             .RUB11P2 = Me._RUB11P2
             .RUB11P3 = Me._RUB11P3
             .RUB11P4 = Me._RUB11P4
