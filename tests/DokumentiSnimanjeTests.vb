@@ -1,10 +1,10 @@
 Imports Logistic.Data
 
 ''' <summary>
-''' Part 4: CT2, DCV, EUR, EURCN and FBL documents and shipment lists, saved and opened through
+''' CT2, DCV, EUR, EURCN and FBL documents and shipment lists, saved and opened through
 ''' their clsXxxUser classes.
 ''' </summary>
-Public Class DokumentiPart4Tests
+Public Class DokumentiSnimanjeTests
 
     Private Const KorisnikID As String = "0101990710001"
 
